@@ -1,0 +1,582 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class G082_DataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class dtRep01Row
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DOW12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DOW12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DOW12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DOW12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property STIME12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.STIME12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'STIME12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.STIME12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ETIME12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.ETIME12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'ETIME12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.ETIME12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property RIYOTIME12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.RIYOTIME12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'RIYOTIME12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.RIYOTIME12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SNGAI12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SNGAI12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SNGAI12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SNGAI12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SANTEI12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SANTEI12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SANTEI12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SANTEI12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_CD12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_CD12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_CD12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_CD12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_NAME12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_NAME12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_NAME12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_NAME12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NAIYO12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.NAIYO12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'NAIYO12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.NAIYO12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_TKY_NM12() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_TKY_NM12Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_TKY_NM12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_TKY_NM12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NO13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.NO13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'NO13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.NO13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DAY13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DAY13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DAY13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DAY13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DOW13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DOW13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DOW13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DOW13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property STIME13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.STIME13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'STIME13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.STIME13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ETIME13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.ETIME13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'ETIME13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.ETIME13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property RIYOTIME13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.RIYOTIME13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'RIYOTIME13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.RIYOTIME13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SNGAI13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SNGAI13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SNGAI13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SNGAI13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SANTEI13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SANTEI13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SANTEI13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SANTEI13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_CD13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_CD13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_CD13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_CD13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_NAME13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_NAME13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_NAME13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_NAME13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NAIYO13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.NAIYO13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'NAIYO13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.NAIYO13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_TKY_NM13() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_TKY_NM13Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_TKY_NM13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_TKY_NM13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NO14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.NO14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'NO14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.NO14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DAY14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DAY14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DAY14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DAY14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DOW14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DOW14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DOW14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DOW14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property STIME14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.STIME14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'STIME14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.STIME14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ETIME14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.ETIME14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'ETIME14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.ETIME14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property RIYOTIME14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.RIYOTIME14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'RIYOTIME14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.RIYOTIME14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SNGAI14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SNGAI14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SNGAI14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SNGAI14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SANTEI14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SANTEI14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SANTEI14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SANTEI14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_CD14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_CD14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_CD14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_CD14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_NAME14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_NAME14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_NAME14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_NAME14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NAIYO14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.NAIYO14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'NAIYO14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.NAIYO14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SVC_TKY_NM14() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.SVC_TKY_NM14Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'SVC_TKY_NM14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.SVC_TKY_NM14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property NO15() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.NO15Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'NO15' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.NO15Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DAY15() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DAY15Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DAY15' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DAY15Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property DOW15() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.DOW15Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'DOW15' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.DOW15Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property STIME15() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabledtRep01.STIME15Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'dtRep01' にある列 'STIME15' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabledtRep01.STIME15Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
