@@ -215,7 +215,7 @@ Partial Public Class G071_SrvTeikyoInput01
                 dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells("SRVMEISAINO").ReadOnly = True
                 'サービス内容コンボボックス
                 If String.IsNullOrWhiteSpace(dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells("SEIKYU_SRV").Value) AndAlso (New System.Diagnostics.StackFrame(1)).GetMethod.Name <> "btnRowPast_Click" Then
-                    SetCmbSeikyuSrv(dgvMeisai.Rows.Count - 1)
+                    SetCmbSeikyuSrv(dgvMeisai.Rows.Count - 1, "")
                 End If
 
                 '大阪のみ、

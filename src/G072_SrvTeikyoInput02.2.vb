@@ -9,12 +9,6 @@ Partial Public Class G072_SrvTeikyoInput02
     Inherits System.Windows.Forms.Form
 
 #Region "プロパティ"
-    Public Property pSyokisaiCityNo As String
-    Public Property pJksyNo As String
-    ''' <summary>
-    ''' Expected as yyyyMM, since the load reads Substring(0, 4) and Substring(4, 2).
-    ''' </summary>
-    Public Property pSrvTeikyoYM As String
 #End Region
 
 #Region "フィールド"

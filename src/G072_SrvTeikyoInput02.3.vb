@@ -19,11 +19,6 @@ Partial Public Class G072_SrvTeikyoInput02
     '返り値  ：True:編集権限有 , False:編集権限無
     '==================================================================================================
 
-    Public Property pSyokisaiCityNo As String
-
-    Public Property pJksyNo As String
-
-    Public Property pSrvTeikyoYM As String
     ''' ------------------------------------------------------------------------
     ''' <summary>
     '''     受給者検索ボタン押下時処理 </summary>

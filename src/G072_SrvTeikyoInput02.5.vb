@@ -180,7 +180,7 @@ Partial Public Class G072_SrvTeikyoInput02
 
             '市町村独自項目登録
             If gCityNo = "273011" Then
-                Call RegSrvTeikyo_SytavelKasan(datbase, targetYM, txtJksyNo.Text)
+                Call RegSrvTeikyo_ShimamotoKasan(datbase, targetYM, txtJksyNo.Text)
             End If
 
             datbase.Commit()
@@ -397,6 +397,186 @@ Partial Public Class G072_SrvTeikyoInput02
             'E900	想定外のエラーが発生しました。処理を終了します。
             Common.Message.Message.ShowMessage("E900", Nothing)
 
+        End Try
+    End Sub
+    ''' <summary>
+    ''' 「行追加」ボタンを作動する処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks>選択された行が連続した行の場合、選択された行の位置に行を追加する</remarks>
+    Private Sub btnRowAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowAdd.Click
+        Try
+            '追加する行
+            Dim addRow As DataGridViewRow = Nothing
+            '選択された行番号を格納するリスト
+            Dim Index As List(Of Integer) = New List(Of Integer)
+            '選択された行をリストに格納する
+            For i As Integer = 0 To dgvMeisai.SelectedCells.Count - 1
+                If Index.IndexOf(dgvMeisai.SelectedCells.Item(i).RowIndex) <= -1 Then
+                    Index.Add(dgvMeisai.SelectedCells.Item(i).RowIndex)
+                    Index.Sort()
+                End If
+            Next
+            '行が追加できるかをチェックする
+            For i As Integer = 0 To Index.Count - 1
+                If i = 0 Then
+                    dgvMeisai.Rows(Index(i)).Selected = True
+                ElseIf Index(i - 1) + 1 = Index(i) Then
+                    dgvMeisai.Rows(Index(i)).Selected = True
+                Else
+                    'E013 連続していない行選択では行追加しない
+                    Common.Message.Message.ShowMessage("E013", "連続した行が選択されていないため、行追加")
+                    Exit Sub
+                End If
+            Next
+            '明細の行数が0の場合、デフォルトの行追加
+            If dgvMeisai.Rows.Count = 0 Then
+                addRow = New DataGridViewRow
+                dgvMeisai.Rows.Add(addRow)
+            Else
+                '行を追加する場所を確認し行を追加する
+                Dim addIndex As Integer = dgvMeisai.CurrentCell.RowIndex
+                For i As Integer = 0 To dgvMeisai.Rows.Count - 1
+                    If dgvMeisai.Rows(i).Selected = True Then
+                        addIndex = i
+                        Exit For
+                    End If
+                Next
+
+                '選択行数分の空行を、先頭の選択行の位置に挿入する
+                For i As Integer = 0 To dgvMeisai.SelectedRows.Count - 1
+                    addRow = New DataGridViewRow
+                    dgvMeisai.Rows.Insert(addIndex + i, addRow)
+                Next
+            End If
+
+            'No.を振り直す
+            For i As Integer = 0 To dgvMeisai.Rows.Count - 1
+                dgvMeisai.Rows(i).Cells("SRVMEISAINO").Value = (i + 1).ToString()
+                dgvMeisai.Rows(i).Cells("SRVMEISAINO").ReadOnly = True
+
+                '請求サービス未設定の行はコンボを初期化する(行貼付からの呼び出しを除く)
+                If String.IsNullOrWhiteSpace(dgvMeisai.Rows(i).Cells("SEIKYU_SRV").Value) AndAlso (New System.Diagnostics.StackFrame(1, False)).GetMethod().Name <> "btnRowPast_Click" Then
+                    SetCmbSeikyuSrv(i, "")
+                End If
+            Next
+            '画面に更新があったことを記録，前の画面でこの変数による制御を行われる
+            Editflg = True
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' 「行貼付」ボタンを作動する処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks>1.行貼付処理。複数の行も可能
+    '''          2.選択された行の位置に行を挿入し、セル単位でコピーする
+    ''' </remarks>
+    Private Sub btnRowPast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowPast.Click
+        Try
+            If dgvMeisai.Rows.Count = 0 Then
+                'E002 {0}を選択してください。
+                Common.Message.Message.ShowMessage("E002", "貼り付けをする行")
+                Exit Sub
+            End If
+            '1.
+            Dim index As Integer = dgvMeisai.CurrentCell.RowIndex
+            Dim rowscnt As Integer = RowCopyDate.GetLength(0)
+            '算定時間・請求サービスの列位置
+            Dim santeiCol As Integer = dgvMeisai.Columns("SANTEI_TIME_NUM").Index
+            Dim seikyuCol As Integer = dgvMeisai.Columns("SEIKYU_SRV").Index
+
+            If rowscnt >= 1 Then
+
+                For i As Integer = 0 To rowscnt - 1
+                    Dim colcnt As Integer = RowCopyDate.GetLength(1)
+
+                    If colcnt <> dgvMeisai.ColumnCount Then
+                        Throw New ApplicationException("列数が違います。")
+                    End If
+
+                    '2.選択セルのある先頭行の位置に行を挿入する
+                    Dim sel As Boolean = False
+                    For j As Integer = 0 To dgvMeisai.Rows.Count - 1
+                        For m As Integer = 0 To dgvMeisai.ColumnCount - 1
+                            If dgvMeisai.Rows(j).Cells(m).Selected = True Then
+                                index = j
+                                sel = True
+                                Exit For
+                            End If
+                        Next
+                        If sel = True Then
+                            Exit For
+                        End If
+                    Next
+
+                    dgvMeisai.Rows.Insert(index, New DataGridViewRow)
+
+                    For j As Integer = 0 To dgvMeisai.Rows.Count - 1
+                        dgvMeisai.Rows(j).Cells("SRVMEISAINO").Value = (j + 1).ToString()
+                    Next
+
+                    'No.と請求サービス以外をコピーする
+                    For j As Integer = 0 To colcnt - 1
+                        If j <> 0 And j <> seikyuCol Then
+                            dgvMeisai.Rows(index).Cells(j).Value = RowCopyDate(i, j)
+                        End If
+                    Next
+
+                    '算定時間から請求サービスのコンボを作成する
+                    If String.IsNullOrEmpty(dgvMeisai.Rows(index).Cells("SANTEI_TIME_NUM").Value) = False Then
+                        Call SetCmbSeikyuSrv(index, dgvMeisai.Rows(index).Cells("SANTEI_TIME_NUM").Value)
+                    End If
+
+                    'コピーした請求サービスがコンボにあれば選択する
+                    If String.IsNullOrEmpty(RowCopyDate(i, santeiCol)) = False Then
+                        Dim dc As DataGridViewComboBoxCell
+                        dc = dgvMeisai.Rows(index).Cells(seikyuCol)
+
+                        Dim maxCount As Integer = dc.DataSource.Rows.Count - 1
+                        For k As Integer = 0 To maxCount
+                            If RowCopyDate(i, seikyuCol) = dc.DataSource.rows(k).ItemArray(1) Then
+                                dc.Value = dc.Items(k).row.itemArray(1)
+                            End If
+                        Next
+                    End If
+                Next
+
+            End If
+
+            SetInputOK()
+
+            If Not SetTotalTable() Then
+                'E900	想定外のエラーが発生しました。処理を終了します。
+                Common.Message.Message.ShowMessage("E900", Nothing)
+            End If
+
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            '貼付に失敗した場合は、次の行コピーまで行貼付を不可にする
+            btnRowPast.Enabled = False
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+            SetInputOK()
         End Try
     End Sub
 

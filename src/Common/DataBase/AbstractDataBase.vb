@@ -293,7 +293,7 @@ Namespace Common.DataBase
         ''' <param name="ResourceFileName">リソースファイル名</param>
         ''' <param name="ResourceItemName">リソース中のアイテム名</param>
         ''' <param name="ChangeString">変更する文字の配列</param>
-        Public Function ExecuteSqlForResource(ByVal ResourceFileName As String, ByVal ResourceItemName As String, ByVal ChangeString As String()) As Boolean Implements  _
+        Public Function ExecuteSqlForResource(ByVal ResourceFileName As String, ByVal ResourceItemName As String, ByVal ParamArray ChangeString As String()) As Boolean Implements  _
             IDataBase.ExecuteSqlForResource
             Dim tSql As String
             tSql = Me.GetSqlResource(System.Reflection.Assembly.GetCallingAssembly, ResourceFileName, ResourceItemName, ChangeString)
@@ -305,7 +305,7 @@ Namespace Common.DataBase
         ''' <param name="ResourceItemName">リソース中のアイテム名</param>
         ''' <param name="ChangeString">変更する文字の配列</param>
         ''' <returns>データリーダ</returns>
-        Public Function GetDataReaderResource(ByVal ResourceFileName As String, ByVal ResourceItemName As String, ByVal ChangeString As String()) As System.Data.IDataReader Implements  _
+        Public Function GetDataReaderResource(ByVal ResourceFileName As String, ByVal ResourceItemName As String, ByVal ParamArray ChangeString As String()) As System.Data.IDataReader Implements  _
             IDataBase.GetDataReaderResource
             Dim tSql As String
             tSql = Me.GetSqlResource(System.Reflection.Assembly.GetCallingAssembly, ResourceFileName, ResourceItemName, ChangeString)
@@ -318,7 +318,7 @@ Namespace Common.DataBase
         ''' <param name="ResourceItemName">リソース中のアイテム名</param>
         ''' <param name="ChangeString">変更する文字の配列</param>
         ''' <returns>データセット</returns>
-        Public Function GetDataSetForResource(ByVal ResourceFileName As String, ByVal ResourceItemName As String, ByVal ChangeString As String()) As System.Data.DataSet Implements  _
+        Public Function GetDataSetForResource(ByVal ResourceFileName As String, ByVal ResourceItemName As String, ByVal ParamArray ChangeString As String()) As System.Data.DataSet Implements  _
             IDataBase.GetDataSetForResource
             Dim tSql As String
             tSql = Me.GetSqlResource(System.Reflection.Assembly.GetCallingAssembly, ResourceFileName, ResourceItemName, ChangeString)

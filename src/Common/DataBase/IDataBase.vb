@@ -20,14 +20,14 @@ Namespace Common.DataBase
         ''' </summary>
         Function ExecuteStoredProcedure(ProcedureName As String, Params As DataTable, OutParam As DataTable) As Integer
         Function ExecuteSqlForFile(SqlFilePath As String, ChangeString() As String) As Boolean
-        Function ExecuteSqlForResource(ResourceFileName As String, ResourceItemName As String, ChangeString() As String) As Boolean
+        Function ExecuteSqlForResource(ResourceFileName As String, ResourceItemName As String, ParamArray ChangeString() As String) As Boolean
 
         Function GetDataReader(Sql As String) As IDataReader
         Function GetDataReaderForFile(SqlFilePath As String, ChangeString() As String) As IDataReader
-        Function GetDataReaderResource(ResourceFileName As String, ResourceItemName As String, ChangeString() As String) As IDataReader
+        Function GetDataReaderResource(ResourceFileName As String, ResourceItemName As String, ParamArray ChangeString() As String) As IDataReader
         Function GetDataSet(Sql As String) As DataSet
         Function GetDataSetForFile(SqlFilePath As String, ChangeString() As String) As DataSet
-        Function GetDataSetForResource(ResourceFileName As String, ResourceItemName As String, ChangeString() As String) As DataSet
+        Function GetDataSetForResource(ResourceFileName As String, ResourceItemName As String, ParamArray ChangeString() As String) As DataSet
 
         Function IsConnect() As Boolean
     End Interface

@@ -7,7 +7,7 @@ Namespace Common.Message
 ''' <summary>
 ''' メッセージ
 ''' </summary>
-Public Class Message
+Public Module Message
 
     #Region "定数"
     '未定義メッセージID
@@ -27,8 +27,8 @@ Public Class Message
     ''' Returns the DialogResult as Integer. An unknown ID shows the E000 text with OK and an Error
     ''' icon.
     ''' </summary>
-    Public Shared Function ShowMessage(ByVal MessageID As String _
-                            , Optional ByVal ChangeString() As String = Nothing) As Integer
+    Public Function ShowMessage(ByVal MessageID As String _
+                            , ByVal ParamArray ChangeString() As String) As Integer
 
         Dim strButtonID As String = ""
         Dim strMessageID As String = MessageID
@@ -74,7 +74,7 @@ Public Class Message
     ''' <summary>
     ''' リソースファイル取得
     ''' </summary>
-    Public Shared Function GetMsgFromResource(ByVal MessageID As String _
+    Public Function GetMsgFromResource(ByVal MessageID As String _
                                 , ByRef ButtonID As String _
                                 , ByRef Message As String _
                                 , Optional ByVal ChangeString() As String = Nothing) As Boolean
@@ -120,5 +120,5 @@ Public Class Message
         End Try
     End Function
     #End Region
-End Class
+End Module
 End Namespace

@@ -1,0 +1,124 @@
+Imports System.IO
+Imports ChiikiSeikyuCreateTool
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' テスト用の実行フォルダ: Data（SQL テキストから新しく作成）、Log（空の Version.csv）、Template の写し。
+''' gExePath をそこへ向ける。
+''' </summary>
+Public Module TestEnv
+    Private ReadOnly binDir As String = Path.GetDirectoryName(GetType(TestEnv).Assembly.Location)
+
+    Public Function NewAppDir() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "csct-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(dir, "Data"))
+        Directory.CreateDirectory(Path.Combine(dir, "Log"))
+        File.WriteAllText(Path.Combine(dir, "Log", "Version.csv"), "")
+        For Each name In {"CSCTMST", "CSCTDATA"}
+            RunSqlite(Path.Combine(dir, "Data", name & ".accdb"), File.ReadAllText(Path.Combine(binDir, "Data", name & ".sql")))
+        Next
+        If Directory.Exists(Path.Combine(binDir, "Template")) Then
+            Directory.CreateDirectory(Path.Combine(dir, "Template"))
+            For Each f In Directory.GetFiles(Path.Combine(binDir, "Template"))
+                File.Copy(f, Path.Combine(dir, "Template", Path.GetFileName(f)))
+            Next
+        End If
+        gExePath = dir
+        gOfficeNo = Nothing
+        Return dir
+    End Function
+
+    ''' <summary>sqlite3 でデータファイルに SQL を流す（テストデータの用意と確認用）</summary>
+    Public Function RunSqlite(dbFile As String, sql As String) As String
+        Dim psi As New ProcessStartInfo("sqlite3", """" & dbFile & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True,
+            .StandardOutputEncoding = Text.Encoding.UTF8}
+        Using p = Process.Start(psi)
+            Dim w As New StreamWriter(p.StandardInput.BaseStream, New Text.UTF8Encoding(False))
+            w.Write(sql) : w.Close()
+            Dim out = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return out.TrimEnd()
+        End Using
+    End Function
+
+    ''' <summary>現在のデータ DB への問い合わせ結果（sqlite3 の既定出力）</summary>
+    Public Function Query(sql As String) As String
+        Return RunSqlite(Path.Combine(gExePath, "Data", "CSCTDATA.accdb"), sql)
+    End Function
+End Module
+
+''' <summary>
+''' 画面操作の手順を 1 タイマー刻みに 1 つずつ実行し、メッセージボックスには答えて ID を記録する。
+''' 手順は登録順に、対象のフォームが表示されたときに実行する。
+''' </summary>
+Public Class UiDriver
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly answers As New Queue(Of DialogResult)
+    Private ReadOnly steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly answered As New HashSet(Of Form)
+    Private WithEvents tmr As New Timer With {.Interval = 40}
+    Private ReadOnly deadline As Date = Now.AddSeconds(60)
+    Private failure As Exception
+
+    Public Sub New()
+        tmr.Start()
+    End Sub
+
+    ''' <summary>次の確認（Q）メッセージへの答え。既定は OK。</summary>
+    Public Sub Answer(ParamArray results() As DialogResult)
+        For Each r In results : answers.Enqueue(r) : Next
+    End Sub
+
+    Public Sub OnForm(Of T As Form)(act As Action(Of T))
+        steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(DirectCast(f, T))))
+    End Sub
+
+    Public ReadOnly Property LastMessage As String
+        Get
+            Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
+        End Get
+    End Property
+
+    Private Sub Tick(sender As Object, e As EventArgs) Handles tmr.Tick
+        Try
+            Dim forms = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList()
+            For Each f In forms
+                If f.Text.StartsWith("ﾒｯｾｰｼﾞ:") AndAlso answered.Add(f) Then
+                    Dim id = f.Text.Substring(f.Text.IndexOf(":") + 1)
+                    Messages.Add(id)
+                    f.DialogResult = If(id.StartsWith("Q") AndAlso answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                    Return
+                End If
+            Next
+            If Now > deadline Then Throw New TimeoutException("画面操作が終わらない: " & String.Join(",", forms.Select(Function(f) f.Text)))
+            If steps.Count = 0 Then Return
+            Dim target = forms.FirstOrDefault(Function(f) steps.Peek().Key.IsInstanceOfType(f))
+            If target Is Nothing Then Return
+            steps.Dequeue().Value.Invoke(target)
+        Catch ex As Exception
+            If failure Is Nothing Then failure = ex
+            steps.Clear()
+            For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : Next
+        End Try
+    End Sub
+
+    ''' <summary>画面を開き、閉じるまで待つ（その間に手順を実行する）</summary>
+    Public Sub Run(form As Form)
+        form.ShowDialog()
+        Check()
+    End Sub
+
+    Public Sub Check()
+        If failure IsNot Nothing Then Throw New Exception("画面操作中の失敗", failure)
+        Assert.Empty(steps)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmr.Stop()
+        tmr.Dispose()
+    End Sub
+End Class
