@@ -8,7 +8,19 @@ Imports ChiikiSeikyuCreateTool
 ''' gExePath をそこへ向ける。
 ''' </summary>
 Public Module TestEnv
-    Private ReadOnly binDir As String = Path.GetDirectoryName(GetType(TestEnv).Assembly.Location)
+    Private ReadOnly binDir As String = AppDomain.CurrentDomain.BaseDirectory
+
+    Public Const OfficeNo As String = "2760000001"
+    Public Const Password As String = "password1"
+
+    ''' <summary>新しい実行フォルダを作り、マスタを同期し（起動時と同じ SyncTables）、事業所を 1 件登録してログイン状態にする</summary>
+    Public Function NewLoggedInAppDir(Optional service01 As String = "2", Optional service02 As String = "2") As String
+        Dim dir = NewAppDir()
+        AccessDBManagement.SyncTables()
+        Query($"INSERT INTO TBD001_OFFICE VALUES ('{OfficeNo}', 'ﾃｽﾄ', 'テスト事業所', '{Password}', '{service01}', '{service02}');")
+        gOfficeNo = OfficeNo
+        Return dir
+    End Function
 
     Public Function NewAppDir() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "csct-" & Guid.NewGuid().ToString("N"))
