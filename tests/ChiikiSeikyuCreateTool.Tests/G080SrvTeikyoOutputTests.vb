@@ -32,8 +32,16 @@ Public Class G080SrvTeikyoOutputTests
 
     ''' <summary>メニューから G080 を開いて手順を実行し、閉じるボタンでメニューへ戻り、メニューを閉じる</summary>
     Private Shared Sub RunG080(ui As UiDriver, ParamArray steps() As Action(Of G080_SrvTeikyoOutput))
-        ui.OnForm(Of G020_Menu)(Sub(m) Post(m, AddressOf m.btnG080.PerformClick))
+        OpenG080(ui)
         For Each s In steps : ui.OnForm(s) : Next
+        CloseG080(ui)
+    End Sub
+
+    Private Shared Sub OpenG080(ui As UiDriver)
+        ui.OnForm(Of G020_Menu)(Sub(m) Post(m, AddressOf m.btnG080.PerformClick))
+    End Sub
+
+    Private Shared Sub CloseG080(ui As UiDriver)
         ui.OnForm(Of G080_SrvTeikyoOutput)(Sub(f) f.btnClose.PerformClick())
         ui.OnForm(Of G020_Menu)(Sub(m)
                                     Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is G080_SrvTeikyoOutput)
@@ -163,6 +171,35 @@ Public Class G080SrvTeikyoOutputTests
                     End Sub)
             Assert.Equal({"E007", "E007", "E012", "E009"}, ui.Messages)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub 参照は種類に応じた入力画面を受給者と月で開き_閉じると再検索する()
+        Setup()
+        Dim seen As New List(Of String)
+        Using ui As New UiDriver
+            OpenG080(ui)
+            ui.OnForm(SearchAll)
+            ui.OnForm(Of G080_SrvTeikyoOutput)(Sub(f) Post(f, Sub() ClickCell(f, 1, 0)))
+            ui.OnForm(Of G071_SrvTeikyoInput01)(
+                Sub(g)
+                    seen.Add(g.pSrvTeikyoYM & g.pSyokisaiCityNo & g.pJksyNo & TypeOf g.Owner Is G080_SrvTeikyoOutput)
+                    Query("INSERT INTO TBD007_SRVTEIKYO_JISSEKI VALUES " & Rec("202406", "271021", "0000000001", "01", "1", "3", "A00001", "S00001|0100|0100|0000", "", "", "1") & ";")
+                    g.DialogResult = DialogResult.Cancel
+                End Sub)
+            ui.OnForm(Of G080_SrvTeikyoOutput)(
+                Sub(f)
+                    Assert.Equal("202404,202405,202405,202406", Col(f, "SVC_YM"))
+                    Post(f, Sub() ClickCell(f, 1, 2))
+                End Sub)
+            ui.OnForm(Of G072_SrvTeikyoInput02)(
+                Sub(g)
+                    seen.Add(g.pSrvTeikyoYM & g.pSyokisaiCityNo & g.pJksyNo & TypeOf g.Owner Is G080_SrvTeikyoOutput)
+                    g.DialogResult = DialogResult.Cancel
+                End Sub)
+            CloseG080(ui)
+        End Using
+        Assert.Equal({"2024042710210000000001True", "2024052730110000000002True"}, seen)
     End Sub
 
 End Class
