@@ -202,4 +202,81 @@ Public Class G080SrvTeikyoOutputTests
         Assert.Equal({"2024042710210000000001True", "2024052730110000000002True"}, seen)
     End Sub
 
+    <Fact>
+    Public Sub 作成はチェックした月の行をShiftJISのCSVに書き作成済にして出力先を保存する()
+        Setup()
+        Settings.G080_OutputPath_CSV = ""
+        Dim sjis = Text.Encoding.GetEncoding("Shift_JIS")
+        Dim create = Sub(f As G080_SrvTeikyoOutput) Post(f, AddressOf f.btnCleate.PerformClick)
+        Dim csvs = Function() Directory.GetFiles(OutDir, "Z61_*.csv")
+        ' 同名ファイル: これから数秒の間に作られる名前の CSV を先に置く
+        Dim occupy = Sub()
+                         For i = 0 To 4
+                             File.WriteAllText(Path.Combine(OutDir, $"Z61_202406_{OfficeNo}_{Now.AddSeconds(i):yyyyMMddHHmmss}.csv"), "old")
+                         Next
+                     End Sub
+        Using ui As New UiDriver
+            RunG080(ui, SearchAll,
+                    Sub(f)
+                        f.txtSeikyuYY.Text = ""
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        f.txtSeikyuYY.Text = "6" : f.txtSeikyuMM.Text = "6"
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        f.txtOutFldr.Text = New String("a"c, 201)
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        f.txtOutFldr.Text = OutDir : f.txtSeikyuMM.Text = "13"
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        f.txtSeikyuMM.Text = "6" : f.txtOutFldr.Text = OutDir & "x"
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        f.txtOutFldr.Text = OutDir
+                        f.btnAllCan.PerformClick()
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        f.btnAllSel.PerformClick()
+                        ClickCell(f, 0, 0)
+                        ui.Answer(DialogResult.Cancel)
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        Assert.Empty(csvs())
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        Assert.Equal("未作成,作成済,作成済", Col(f, "CRE_STATUS"))
+                        Assert.Equal($"202404|1||{vbLf}202404|1||{vbLf}202405|2|202406|1{vbLf}202405|2|202406|1{vbLf}202405|2|202406|1",
+                                     Query($"SELECT SRV_TEIKYO_YM, CREATE_STATUS, SEIKYU_YM, CREATE_DATE LIKE '{Now:yyyy/MM/dd} __:__' FROM TBD007_SRVTEIKYO_JISSEKI ORDER BY SRV_TEIKYO_YM, SYOKISAI_CITY_NO, ROW_NO;"))
+                        Assert.Equal(OutDir, Settings.G080_OutputPath_CSV)
+                        Dim csv = Assert.Single(csvs())
+                        Assert.Matches($"Z61_202406_{OfficeNo}_\d{{14}}\.csv$", csv)
+                        Assert.Equal($"202406,202405,272035,{OfficeNo},0000000003,01,1,9,A00001,09:00,13:00,0,S00001|0100|0100|0000,,,,,,通院,提供者1" & vbCrLf &
+                                     $"202406,202405,273011,{OfficeNo},0000000002,02,1,7,B00001,09:00,13:00,0,S00002|0400|0400|,,,,,,,提供者1" & vbCrLf &
+                                     $"202406,202405,273011,{OfficeNo},0000000002,02,2,7,,09:00,13:00,0,029202|0000|0000|,1,,,,,,提供者2" & vbCrLf,
+                                     File.ReadAllText(csv, sjis))
+                        Assert.Contains(BitConverter.ToString(sjis.GetBytes("通院")), BitConverter.ToString(File.ReadAllBytes(csv)))
+                        File.Delete(csv)
+                        occupy()
+                        ui.Answer(DialogResult.OK, DialogResult.Cancel)
+                        create(f)
+                    End Sub,
+                    Sub(f)
+                        Assert.All(csvs(), Sub(c) Assert.Equal("old", File.ReadAllText(c)))
+                        occupy()
+                        create(f)
+                    End Sub)
+            Assert.Equal({"E003", "E003", "E005", "E007", "E009", "E002", "Q001", "Q001", "I001", "Q001", "Q001", "Q001", "Q001", "I001"}, ui.Messages)
+        End Using
+        Assert.Single(Directory.GetFiles(OutDir, "Z61_*.csv"), Function(c) File.ReadAllText(c) <> "old")
+    End Sub
+
 End Class
