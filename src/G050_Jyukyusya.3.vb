@@ -216,6 +216,8 @@ Partial Public Class G050_Jyukyusya
             If InitScope = 0 Then
                 ' 初期表示市町村
                 cmbSyokisaiCityNo.SelectedIndex = -1
+                ' Mono では選択中の行から -1 にすると先頭行が選ばれるため、もう一度 -1 にする（Windows では変化なし）
+                cmbSyokisaiCityNo.SelectedIndex = -1
                 ' 被保険者番号
                 txtJksyNo.Text = String.Empty
                 pJksyNo = String.Empty

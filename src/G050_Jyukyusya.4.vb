@@ -36,7 +36,8 @@ Partial Public Class G050_Jyukyusya
             ' Rows are removed from the bottom up so RemoveAt does not shift rows not yet visited.
             For index As Integer = dgvRiyoFtnList.Rows.Count - 1 To 0 Step -1
                 If dgvRiyoFtnList.Rows(index).Cells("RIYOFTN_CHECK").Value = True Then
-                    dgvRiyoFtnList.Rows.RemoveAt(index)
+                    ' 連結中は元の DataTable の行を削除する（Mono の RemoveAt は一覧の行だけを消し DataTable の行を残す）
+                    If dgvRiyoFtnList.DataSource Is Nothing Then dgvRiyoFtnList.Rows.RemoveAt(index) Else CType(dgvRiyoFtnList.Rows(index).DataBoundItem, DataRowView).Delete()
                 End If
             Next index
 
@@ -444,7 +445,8 @@ Partial Public Class G050_Jyukyusya
             ' Removal runs bottom up for the same reason as in the other delete handler.
             For index As Integer = dgvKeiyakuList.Rows.Count - 1 To 0 Step -1
                 If dgvKeiyakuList.Rows(index).Cells("KEIYAKU_CHECK").Value = True Then
-                    dgvKeiyakuList.Rows.RemoveAt(index)
+                    ' 連結中は元の DataTable の行を削除する（Mono の RemoveAt は一覧の行だけを消し DataTable の行を残す）
+                    If dgvKeiyakuList.DataSource Is Nothing Then dgvKeiyakuList.Rows.RemoveAt(index) Else CType(dgvKeiyakuList.Rows(index).DataBoundItem, DataRowView).Delete()
                 End If
             Next index
 
@@ -471,6 +473,8 @@ Partial Public Class G050_Jyukyusya
         Try
             ' Index -1 leaves no service code selected, so a new add fails the required check
             ' until one is chosen.
+            cmbKetteiSrvCd.SelectedIndex = -1
+            ' Mono では選択中の行から -1 にすると先頭行が選ばれるため、もう一度 -1 にする（Windows では変化なし）
             cmbKetteiSrvCd.SelectedIndex = -1
             txtKeiyakuShikyuryo.Text = String.Empty
             ' The era combos go back to their first entry.

@@ -95,6 +95,10 @@ Public Class G051_JyukyusyaSearch
 
             ShowMessage("E900", Nothing)
         Finally
+            ' 呼出元から渡された値は検索条件にのみ使う。選択されるまでは未選択（空文字）とし、
+            ' ×ボタンで閉じた場合も閉じるボタンと同じく未選択を返す
+            pSyokisaiCityNo = String.Empty
+            pJksyNo = String.Empty
             ' Connect may have failed, so disconnect only when a connection is actually open.
             If Not IsNothing(DB) Then
                 If DB.IsConnect() = True Then
