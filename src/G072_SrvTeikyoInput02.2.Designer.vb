@@ -55,6 +55,4 @@ Partial Class G072_SrvTeikyoInput02
     Friend WithEvents JITSURIYO_TIME As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SANTEI_TIME_NUM As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SEIKYU_SRV As System.Windows.Forms.DataGridViewComboBoxColumn
-    Friend WithEvents SHIMAMOTO_SOGEI As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SHIMAMOTO_TYOKYORI As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

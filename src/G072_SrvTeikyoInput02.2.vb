@@ -129,12 +129,12 @@ Partial Public Class G072_SrvTeikyoInput02
                     ' this query's rows are expected to carry those columns.
                     If gCityNo = "273011" Then
                         dgvMeisai.Rows(rowIdx).Cells("SRVMEISAINO").Value = (rowIdx + 1).ToString
-                        dgvMeisai.Rows(rowIdx).Cells("SHIMAMOTO_SOGEI").Value = seikyuSrvDT.Rows(rowIdx)("IND_1").ToString
-                        dgvMeisai.Rows(rowIdx).Cells("SHIMAMOTO_TYOKYORI").Value = seikyuSrvDT.Rows(rowIdx)("IND_2").ToString
-                        dgvMeisai.Rows(rowIdx).Cells("SHIMAMOTO_SYOKUJI").Value = seikyuSrvDT.Rows(rowIdx)("IND_3").ToString
-                        dgvMeisai.Rows(rowIdx).Cells("SHIMAMOTO_JYUDO").Value = seikyuSrvDT.Rows(rowIdx)("IND_4").ToString
-                        dgvMeisai.Rows(rowIdx).Cells("SHIMAMOTO_NYUYOKU").Value = seikyuSrvDT.Rows(rowIdx)("IND_5").ToString
-                        dgvMeisai.Rows(rowIdx).Cells("SHIMAMOTO_IRYOCARE").Value = seikyuSrvDT.Rows(rowIdx)("IND_6").ToString
+                        dgvMeisai.Rows(rowIdx).Cells("SYTAVEL_SOGEI").Value = seikyuSrvDT.Rows(rowIdx)("IND_1").ToString
+                        dgvMeisai.Rows(rowIdx).Cells("SYTAVEL_TYOKYORI").Value = seikyuSrvDT.Rows(rowIdx)("IND_2").ToString
+                        dgvMeisai.Rows(rowIdx).Cells("SYTAVEL_SYOKUJI").Value = seikyuSrvDT.Rows(rowIdx)("IND_3").ToString
+                        dgvMeisai.Rows(rowIdx).Cells("SYTAVEL_JYUDO").Value = seikyuSrvDT.Rows(rowIdx)("IND_4").ToString
+                        dgvMeisai.Rows(rowIdx).Cells("SYTAVEL_NYUYOKU").Value = seikyuSrvDT.Rows(rowIdx)("IND_5").ToString
+                        dgvMeisai.Rows(rowIdx).Cells("SYTAVEL_IRYOCARE").Value = seikyuSrvDT.Rows(rowIdx)("IND_6").ToString
                     End If
                 Next
 

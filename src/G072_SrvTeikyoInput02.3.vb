@@ -11,8 +11,6 @@ Partial Public Class G072_SrvTeikyoInput02
 
     '二度押し防止
 
-    Private gMeisaiHeaderCell_Sytavel() As PaintHeader.HeaderCell
-
     '==================================================================================================
     '処理名  ：version.1　6.編集者(管理者)条件追加
     '機能    ：編集権限があるか否か

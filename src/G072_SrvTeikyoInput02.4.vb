@@ -14,7 +14,7 @@ Partial Public Class G072_SrvTeikyoInput02
     ''' </summary>
     ''' <param name="sender">イベントソース</param>
     ''' <param name="e">イベント引数</param>
-    Private Sub dgvMeisai_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs, Optional ByRef PasteFlg As Boolean = False, Optional ByRef PasteRow As Integer = 0, Optional ByRef PasteCol As Integer = 0)
+    Private Sub dgvMeisai_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs, Optional ByRef PasteFlg As Boolean = False, Optional ByRef PasteRow As Integer = 0, Optional ByRef PasteCol As Integer = 0) Handles dgvMeisai.CellEndEdit
 
         ' Every Exit Sub below still runs the Finally block. Totals are recalculated and Editflg
         ' is set even when an input is rejected and cleared.

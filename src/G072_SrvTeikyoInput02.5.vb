@@ -580,7 +580,411 @@ Partial Public Class G072_SrvTeikyoInput02
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 「行削除」ボタンを作動する処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks>1.最後の行のセルが選択されている場合は削除しない
+    '''          2.選択されたセルが属する行を選択状態にする
+    '''          3.選択状態の行が1つ、またはセルが1つの場合に行削除
+    '''          4.複数のセルが選択されている場合は、それに属される行を行削除
+    '''          5.削除後、番号を表示する
+    ''' </remarks>
+    Private Sub btnRowDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowDel.Click
+        Try
+            If dgvMeisai.Rows.Count = 0 Then
+                'E002 {0}を選択してください。
+                Common.Message.Message.ShowMessage("E002", "削除する行")
+                Exit Sub
+            End If
+            '1.
+            For i As Integer = 0 To dgvMeisai.ColumnCount - 1
+                If dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells(i).Selected Then
+                    Exit Sub
+                End If
+            Next
+            '2.
+            For j As Integer = 0 To dgvMeisai.Rows.Count - 1
+                For k As Integer = 0 To dgvMeisai.ColumnCount - 1
+                    If dgvMeisai.Rows(j).Cells(k).Selected = True Then
+                        dgvMeisai.Rows(j).Selected = True
+                        Exit For
+                    End If
+                Next
+            Next
+            '3
+            Dim selRows As Integer = dgvMeisai.SelectedRows.Count
+
+            If dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Selected Then
+                Exit Sub
+            ElseIf selRows = 1 Or dgvMeisai.SelectedCells.Count = 1 Then
+                dgvMeisai.Rows.RemoveAt(dgvMeisai.CurrentCell.RowIndex)
+            ElseIf selRows > 1 Then
+                For Each Row As DataGridViewRow In dgvMeisai.SelectedRows
+                    If Row.IsNewRow = False Then
+                        dgvMeisai.Rows.Remove(Row)
+                    End If
+                Next
+            ElseIf dgvMeisai.SelectedCells.Count > 1 Then
+                '4
+                Dim index As New List(Of Integer)
+                For i As Integer = 0 To dgvMeisai.SelectedCells.Count - 1
+                    If index.IndexOf(dgvMeisai.SelectedCells.Item(i).RowIndex) <= -1 Then
+                        index.Add(dgvMeisai.SelectedCells.Item(i).RowIndex)
+                    End If
+                Next
+
+                For i As Integer = 0 To index.Count - 1
+                    If i <= index.Count - 1 Then
+                        dgvMeisai.Rows.RemoveAt(index(i))
+                    End If
+                Next
+            End If
+            '5
+            For i As Integer = 0 To dgvMeisai.Rows.Count - 1
+                dgvMeisai.Rows(i).Cells("SRVMEISAINO").Value = (i + 1).ToString()
+            Next
+            If Not SetTotalTable() Then
+                'E900	想定外のエラーが発生しました。処理を終了します。
+                Common.Message.Message.ShowMessage("E900", Nothing)
+                Exit Sub
+            End If
+            '画面に更新があったことを記録，前の画面でこの変数による制御を行われる
+            Editflg = True
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' 「行コピー」ボタンを作動する処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks>1.複数行コピーが可能
+    '''          2.選択されていない状態でコピー処理を行われた場合メッセージを表示する
+    ''' </remarks>
+    Private Sub btnRowCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowCopy.Click
+        Try
+            If dgvMeisai.SelectedCells.Count = 0 Then
+                'E002 {0}を選択してください。
+                Common.Message.Message.ShowMessage("E002", "コピーする行")
+                Exit Sub
+            End If
+
+            If dgvMeisai.SelectedCells.Count = 1 Then
+                dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Selected = True
+
+                '表示されている列だけを保持する（翌日は"0"/"1"）
+                ReDim RowCopyDate(0, dgvMeisai.ColumnCount - 1)
+                For j As Integer = 0 To dgvMeisai.ColumnCount - 1
+                    If dgvMeisai.Columns(j).Visible Then
+                        If dgvMeisai.Columns(j).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
+                            If Not CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
+                                RowCopyDate(0, j) = "0"
+                            ElseIf CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
+                                RowCopyDate(0, j) = "1"
+                            End If
+                        Else
+                            RowCopyDate(0, j) = dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells(j).Value
+                        End If
+                    End If
+                Next
+
+                dgvMeisai.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+                Clipboard.SetDataObject(dgvMeisai.GetClipboardContent())
+
+                SetInputOK()
+                btnRowPast.Enabled = True
+            ElseIf dgvMeisai.SelectedCells.Count > 1 Then
+                Dim index As New List(Of Integer)
+                For i As Integer = 0 To dgvMeisai.SelectedCells.Count - 1
+                    If index.IndexOf(dgvMeisai.SelectedCells.Item(i).RowIndex) <= -1 Then
+                        index.Add(dgvMeisai.SelectedCells.Item(i).RowIndex)
+                        index.Sort()
+                    End If
+                Next
+
+                For i As Integer = 0 To index.Count - 1
+                    If i = 0 Then
+                        dgvMeisai.Rows(index(i)).Selected = True
+                    ElseIf index(i - 1) + 1 = index(i) Then
+                        dgvMeisai.Rows(index(i)).Selected = True
+                    Else
+                        'E013 連続していない行選択では行コピーしない
+                        Common.Message.Message.ShowMessage("E013", "連続した行が選択されていないため、行コピー")
+                        Exit Sub
+                    End If
+                Next
+
+                ReDim RowCopyDate(index.Count - 1, dgvMeisai.ColumnCount - 1)
+                For i As Integer = index(0) To index(index.Count - 1)
+                    For j As Integer = 0 To dgvMeisai.ColumnCount - 1
+                        If dgvMeisai.Columns(j).Visible Then
+                            If dgvMeisai.Columns(j).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
+                                If Not CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) Then
+                                    RowCopyDate(i - index(0), j) = "0"
+                                ElseIf CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) Then
+                                    RowCopyDate(i - index(0), j) = "1"
+                                End If
+                            Else
+                                RowCopyDate(i - index(0), j) = dgvMeisai.Rows(i).Cells(j).Value
+                            End If
+                        End If
+                    Next
+                Next
+
+                SetInputOK()
+                btnRowPast.Enabled = True
+            End If
+            '画面に更新があったことを記録，前の画面でこの変数による制御を行われる
+            Editflg = True
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' 「項目コピー」ボタンを作動する処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks>1.複数の項目コピーが不可能(複数選択されている場合エラー)
+    ''' </remarks>
+    Private Sub btnItemCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItemCopy.Click
+        Try
+            If dgvMeisai.SelectedCells.Count = 0 Then
+                'E002 {0}を選択してください。
+                Common.Message.Message.ShowMessage("E002", "コピーする項目")
+                Exit Sub
+            End If
+
+            'E013 No.・曜日・請求サービスは項目コピーしない
+            If CStr(dgvMeisai.Columns.Item(dgvMeisai.CurrentCell.ColumnIndex).HeaderCell.Value) = "No." Then
+                Common.Message.Message.ShowMessage("E013", "No.の項目コピー")
+                Exit Sub
+            ElseIf CStr(dgvMeisai.Columns.Item(dgvMeisai.CurrentCell.ColumnIndex).HeaderCell.Value) = "曜日" Then
+                Common.Message.Message.ShowMessage("E013", "曜日の項目コピー")
+                Exit Sub
+            ElseIf CStr(dgvMeisai.Columns.Item(dgvMeisai.CurrentCell.ColumnIndex).HeaderCell.Value) = "請求サービス" Then
+                Common.Message.Message.ShowMessage("E013", "請求サービスの項目コピー")
+                Exit Sub
+            End If
+
+            '1.
+            If dgvMeisai.SelectedCells.Count = 1 Then
+                If dgvMeisai.Columns(dgvMeisai.CurrentCell.ColumnIndex).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
+                    If Not CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
+                        ItemCopyDate = "0"
+                    ElseIf CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
+                        ItemCopyDate = "1"
+                    End If
+                Else
+                    ItemCopyDate = dgvMeisai.CurrentCell.Value
+                End If
+
+                'コピー元の列（項目貼付は同じ列にのみ可能）
+                gCopyColNo = dgvMeisai.CurrentCell.ColumnIndex
+                SetInputOK()
+                btnItemPast.Enabled = True
+            Else
+                Common.Message.Message.ShowMessage("E013", "複数の項目コピー")
+                Exit Sub
+            End If
+            '画面に更新があったことを記録，前の画面でこの変数による制御を行われる
+            Editflg = True
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' 「項目貼付」ボタンを作動する処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub btnItemPast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItemPast.Click
+        Try
+            If dgvMeisai.Rows.Count = 0 Then
+                'E002 {0}を選択してください。
+                Common.Message.Message.ShowMessage("E002", "貼り付けをする項目")
+                Exit Sub
+            End If
+            '貼り付け先は1セルのみ
+            If dgvMeisai.GetCellCount(DataGridViewElementStates.Selected) <> 1 Then
+                Common.Message.Message.ShowMessage("E002", "貼り付けをする項目")
+                Exit Sub
+            End If
+            Dim index As Integer = dgvMeisai.CurrentCell.ColumnIndex
+            Dim indexRow As Integer = dgvMeisai.CurrentCell.RowIndex
+            If CStr(dgvMeisai.Columns.Item(index).HeaderCell.Value) <> "請求サービス" Then
+                If gCopyColNo = index Then
+                    dgvMeisai.Rows(indexRow).Cells(index).Value = ItemCopyDate
+                    '算定時間を貼り付けた場合は請求サービスのコンボを作成する
+                    If index = dgvMeisai.Columns("SANTEI_TIME_NUM").Index AndAlso Not String.IsNullOrWhiteSpace(ItemCopyDate) Then
+                        Call SetCmbSeikyuSrv(indexRow, ItemCopyDate)
+                    End If
+                Else
+                    'E013 コピー元と異なる列には貼り付けしない
+                    Common.Message.Message.ShowMessage("E013", "項目コピーをした列と貼り付け先の列が異なるため、貼り付け")
+                    Exit Sub
+                End If
+            Else
+                Common.Message.Message.ShowMessage("E013", "項目コピーをした列と貼り付け先の列が異なるため、貼り付け")
+                Exit Sub
+            End If
+            '貼り付けたセルの入力チェックと再計算
+            Call dgvMeisai_CellEndEdit(sender, Nothing, True, indexRow, index)
+            SetInputOK()
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+            SetInputOK()
+        End Try
+    End Sub
+
 #End Region 'ボタンのイベント
+
+#Region "セルの編集"
+
+    ''' <summary>
+    ''' 編集中のセルの編集用コントロールを入手
+    ''' </summary>
+    Private Sub dgvMeisai_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles dgvMeisai.EditingControlShowing
+        dgvEditorControl = CType(sender, DataGridView).EditingControl
+    End Sub
+
+    ''' <summary>
+    ''' 編集中のEnterキーは明細のキーダウンと同じ移動を行う
+    ''' </summary>
+    Private Sub dgvEditorControl_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs) Handles dgvEditorControl.PreviewKeyDown
+        Try
+            Dim ex As KeyEventArgs = New KeyEventArgs(e.KeyData)
+            If e.KeyCode = Keys.Enter Then
+                Call dgvMeisai_KeyDown(DirectCast(sender, IDataGridViewEditingControl).EditingControlDataGridView, ex)
+                If ex.Handled = True Then
+                    e.IsInputKey = False
+                End If
+            End If
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' データグリッドのキーダウンイベント
+    ''' </summary>
+    ''' <param name="sender">オブジェクト</param>
+    ''' <param name="e">キーイベント</param>
+    ''' <remarks>エンター押下で右のセルに移動する(右のセルがない場合は最初の列の次の行へ移動)</remarks>
+    Private Sub dgvMeisai_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgvMeisai.KeyDown
+        Try
+            Dim dgv As DataGridView = CType(sender, DataGridView)
+            If e.KeyCode = Keys.Enter Then
+                Dim cn As Integer
+                Dim rn As Integer
+                If dgv.CurrentCell Is Nothing Then
+                    cn = 0
+                    rn = 0
+                Else
+                    cn = dgv.CurrentCell.ColumnIndex + 1
+                    rn = dgv.CurrentCell.RowIndex
+                End If
+
+                For i As Integer = rn To dgv.Rows.Count - 1
+                    If dgv.Rows(i).Visible Then
+                        For j As Integer = cn To dgv.Columns.Count - 1
+                            If dgv.Columns(j).Visible Then
+                                '移動先のセルが見えている時
+                                '現在のセルを変更する
+                                dgv.CurrentCell = dgv(j, i)
+
+                                '行の先頭に移ったとき、元の行の最終列がDBNullなら最終列へ移動する
+                                If dgv.CurrentCell.ColumnIndex = 0 Then
+
+                                    Dim DelColumnsCnt As Integer = dgvMeisai.Columns.Count - 1
+
+                                    If dgvMeisai.Rows(rn).Cells(DelColumnsCnt).Value Is DBNull.Value Then
+                                        dgv.CurrentCell = dgv(j + DelColumnsCnt, i)
+                                    End If
+                                End If
+
+                                'イベントを処理したとする
+                                e.Handled = True
+                                Exit Sub
+                            End If
+                        Next
+                        cn = 0
+                    End If
+                Next
+                '移動先のセルが無い時
+                dgv.CurrentCell = Nothing
+
+                '先頭のセルから探し直す（明細が0行のときは探し直さない）
+                If dgv.Rows.Count > 0 Then
+                    dgvMeisai_KeyDown(sender, e)
+                End If
+
+                e.Handled = True
+            End If
+        Catch ex As Exception
+            Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
+            logger.WriteLine(vbCrLf _
+                             & "エラー発生日時：" & Now.ToString & vbCrLf _
+                             & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf _
+                             & "エラー内容：" & ex.ToString & vbCrLf)
+            logger.Close()
+            logger = Nothing
+
+            'E900	想定外のエラーが発生しました。処理を終了します。
+            Common.Message.Message.ShowMessage("E900", Nothing)
+        End Try
+    End Sub
+
+#End Region 'セルの編集
 
 #End Region '画面内でのイベント
 

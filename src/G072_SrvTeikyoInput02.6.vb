@@ -319,7 +319,7 @@ Partial Public Class G072_SrvTeikyoInput02
             '実績記録票欄初期化
             SwitchMaisaiColumns("000000")
 
-            ' The code "000000" above matches no city, so the SHIMAMOTO_ columns are hidden. The
+            ' The code "000000" above matches no city, so the SYTAVEL_ columns are hidden. The
             ' grid then stays read-only, with the row buttons off, until input is enabled again.
             SetInputNG()
 
@@ -491,21 +491,21 @@ Partial Public Class G072_SrvTeikyoInput02
     ''' <param name="CityNo">市町No</param>
     Private Sub SwitchMaisaiColumns(ByVal CityNo As String)
         Try
-            ' Only code "273011" shows the SHIMAMOTO_ columns. Every other code hides them.
+            ' Only code "273011" shows the SYTAVEL_ columns. Every other code hides them.
             If CityNo = "273011" Then
-                dgvMeisai.Columns("SHIMAMOTO_SOGEI").Visible = True
-                dgvMeisai.Columns("SHIMAMOTO_TYOKYORI").Visible = True
-                dgvMeisai.Columns("SHIMAMOTO_SYOKUJI").Visible = True  '島本町_食事提供
-                dgvMeisai.Columns("SHIMAMOTO_JYUDO").Visible = True  '島本町_充実加算_中重度
-                dgvMeisai.Columns("SHIMAMOTO_NYUYOKU").Visible = True  '島本町_充実加算_入浴介助加算
-                dgvMeisai.Columns("SHIMAMOTO_IRYOCARE").Visible = True  '島本町_医療的ケア支援
+                dgvMeisai.Columns("SYTAVEL_SOGEI").Visible = True
+                dgvMeisai.Columns("SYTAVEL_TYOKYORI").Visible = True
+                dgvMeisai.Columns("SYTAVEL_SYOKUJI").Visible = True  '島本町_食事提供
+                dgvMeisai.Columns("SYTAVEL_JYUDO").Visible = True  '島本町_充実加算_中重度
+                dgvMeisai.Columns("SYTAVEL_NYUYOKU").Visible = True  '島本町_充実加算_入浴介助加算
+                dgvMeisai.Columns("SYTAVEL_IRYOCARE").Visible = True  '島本町_医療的ケア支援
             Else
-                dgvMeisai.Columns("SHIMAMOTO_SOGEI").Visible = False
-                dgvMeisai.Columns("SHIMAMOTO_TYOKYORI").Visible = False
-                dgvMeisai.Columns("SHIMAMOTO_SYOKUJI").Visible = False  '島本町_食事提供
-                dgvMeisai.Columns("SHIMAMOTO_JYUDO").Visible = False  '島本町_充実加算_中重度
-                dgvMeisai.Columns("SHIMAMOTO_NYUYOKU").Visible = False  '島本町_充実加算_入浴介助加算
-                dgvMeisai.Columns("SHIMAMOTO_IRYOCARE").Visible = False  '島本町_医療的ケア支援
+                dgvMeisai.Columns("SYTAVEL_SOGEI").Visible = False
+                dgvMeisai.Columns("SYTAVEL_TYOKYORI").Visible = False
+                dgvMeisai.Columns("SYTAVEL_SYOKUJI").Visible = False  '島本町_食事提供
+                dgvMeisai.Columns("SYTAVEL_JYUDO").Visible = False  '島本町_充実加算_中重度
+                dgvMeisai.Columns("SYTAVEL_NYUYOKU").Visible = False  '島本町_充実加算_入浴介助加算
+                dgvMeisai.Columns("SYTAVEL_IRYOCARE").Visible = False  '島本町_医療的ケア支援
             End If
 
             ' The header is rebuilt for the same code after the visibility is set.

@@ -12,9 +12,6 @@ Partial Public Class G072_SrvTeikyoInput02
     Friend WithEvents SYTAVEL_NYUYOKU As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SYTAVEL_IRYOCARE As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    'メンバー変数定義
-    Dim gSytavelKasanMst(,) As String
-
     ''' <summary>
     ''' 島本独自加算ワーク設定
     ''' </summary>

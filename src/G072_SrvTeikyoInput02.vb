@@ -19,10 +19,6 @@ Partial Public Class G072_SrvTeikyoInput02
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents SHIMAMOTO_SYOKUJI As DataGridViewTextBoxColumn
-    Friend WithEvents SHIMAMOTO_JYUDO As DataGridViewTextBoxColumn
-    Friend WithEvents SHIMAMOTO_NYUYOKU As DataGridViewTextBoxColumn
-    Friend WithEvents SHIMAMOTO_IRYOCARE As DataGridViewTextBoxColumn
     Friend WithEvents SRVTEIKYO_NAME As DataGridViewTextBoxColumn
 
     '市区町村No
@@ -65,7 +61,7 @@ Partial Public Class G072_SrvTeikyoInput02
     ''' column indexes 0 to 15 and the six-column add-on group must stay the same as in the standard
     ''' layout.
     ''' </summary>
-    Dim gMeisaiHeaderCell_Shimamoto() As PaintHeader.HeaderCell = New PaintHeader.HeaderCell() _
+    Dim gMeisaiHeaderCell_Sytavel() As PaintHeader.HeaderCell = New PaintHeader.HeaderCell() _
     {
     New PaintHeader.HeaderCell(0, 0, 3, 1, "No."),
     New PaintHeader.HeaderCell(0, 1, 3, 1, "日付"),
@@ -108,13 +104,13 @@ Partial Public Class G072_SrvTeikyoInput02
     ''' Pairs each add-on column name with its code. The names must match the column fields exactly,
     ''' so renaming a column also means changing its entry here.
     ''' </summary>
-    Dim gShimamotoKasanMst As String(,) = {
-        {"SHIMAMOTO_SOGEI", "029202"},
-    {"SHIMAMOTO_TYOKYORI", "029203"},
-    {"SHIMAMOTO_SYOKUJI", "029205"},
-    {"SHIMAMOTO_JYUDO", "029206"},
-    {"SHIMAMOTO_NYUYOKU", "029207"},
-    {"SHIMAMOTO_IRYOCARE", "029208"}
+    Dim gSytavelKasanMst As String(,) = {
+        {"SYTAVEL_SOGEI", "029202"},
+    {"SYTAVEL_TYOKYORI", "029203"},
+    {"SYTAVEL_SYOKUJI", "029205"},
+    {"SYTAVEL_JYUDO", "029206"},
+    {"SYTAVEL_NYUYOKU", "029207"},
+    {"SYTAVEL_IRYOCARE", "029208"}
         }
 
     ''' <summary>
