@@ -72,6 +72,7 @@ Public Class UiDriver
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private ReadOnly steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly answered As New HashSet(Of Form)
+    Private ReadOnly running As New HashSet(Of Form)
     Private WithEvents tmr As New Timer With {.Interval = 40}
     Private ReadOnly deadline As Date = Now.AddSeconds(60)
     Private failure As Exception
@@ -108,14 +109,30 @@ Public Class UiDriver
             Next
             If Now > deadline Then Throw New TimeoutException("画面操作が終わらない: " & String.Join(",", forms.Select(Function(f) f.Text)))
             If steps.Count = 0 Then Return
-            Dim target = forms.FirstOrDefault(Function(f) steps.Peek().Key.IsInstanceOfType(f))
+            ' 手順実行中のフォーム（その手順が開いた画面やメッセージを待っている）には次の手順を重ねない
+            Dim target = forms.FirstOrDefault(Function(f) steps.Peek().Key.IsInstanceOfType(f) AndAlso Not running.Contains(f))
             If target Is Nothing Then Return
-            steps.Dequeue().Value.Invoke(target)
+            Dim act = steps.Dequeue().Value
+            running.Add(target)
+            ' タイマーの Tick の中では入れ子のモーダル中に Tick が来ないので、メッセージループから実行する
+            target.BeginInvoke(New Action(Sub()
+                                              Try
+                                                  act.Invoke(target)
+                                              Catch ex As Exception
+                                                  Fail(ex)
+                                              Finally
+                                                  running.Remove(target)
+                                              End Try
+                                          End Sub))
         Catch ex As Exception
-            If failure Is Nothing Then failure = ex
-            steps.Clear()
-            For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : Next
+            Fail(ex)
         End Try
+    End Sub
+
+    Private Sub Fail(ex As Exception)
+        If failure Is Nothing Then failure = ex
+        steps.Clear()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Close() : Next
     End Sub
 
     ''' <summary>画面を開き、閉じるまで待つ（その間に手順を実行する）</summary>
