@@ -93,6 +93,7 @@ Public Class G060TaniCntTests
         Query($"INSERT INTO TBD002_OFFICE_CITY VALUES ('{OfficeNo}', '272035'); INSERT INTO TBD002_OFFICE_CITY VALUES ('{OfficeNo}', '271021');
                INSERT INTO TBD006_TANI_CNT ({Cols}) VALUES ('{OfficeNo}', '2', '272035', '01', 'OLD001', 'OLD101');
                INSERT INTO TBD006_TANI_CNT ({Cols}) VALUES ('{OfficeNo}', '2', '271007', '01', 'OSA001', 'OSA101');
+               INSERT INTO TBD006_TANI_CNT ({Cols}) VALUES ('{OfficeNo}', '2', '273011', '02', 'SHI001', 'SHI101');
                INSERT INTO TBD006_TANI_CNT ({Cols}) VALUES ('2760000002', '2', '272035', '01', 'OTH001', 'OTH101');")
         Dim broken = WriteCsv(dir, "broken.csv", SampleLine("272035", 0), SampleLine("272035", 1).Replace("時間,", "時'間,"))
         Using ui As New UiDriver
@@ -107,7 +108,7 @@ Public Class G060TaniCntTests
         Assert.Equal("21", Count($"OFFICE_NO = '{OfficeNo}' AND CITY_NO = '272035'"))
         Assert.Equal("10", Count($"OFFICE_NO = '{OfficeNo}' AND CITY_NO = '271007'"))
         Assert.Equal("0", Count("KETTEI_SRV_CD IN ('OLD001', 'OSA001')"))
-        Assert.Equal("1", Count("OFFICE_NO = '2760000002' AND KETTEI_SRV_CD = 'OTH001'"))
+        Assert.Equal("2", Count("KETTEI_SRV_CD IN ('OTH001', 'SHI001')"))
     End Sub
 
     <Fact>
