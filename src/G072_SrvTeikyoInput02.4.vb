@@ -582,6 +582,13 @@ Partial Public Class G072_SrvTeikyoInput02
                 End If
             End If
 
+            '請求サービス（Mono では選択後の値が表示文字列 TEXT_M になるため、コード VALUE_M に戻す）
+            If dgvMeisai.Columns(iCol).HeaderCell.Value = "請求サービス" Then
+                For Each itm As DataRowView In CType(dgvMeisai.Rows(iRow).Cells("SEIKYU_SRV"), DataGridViewComboBoxCell).Items
+                    If itm("TEXT_M").ToString.Equals(CStr(dgvMeisai.Rows(iRow).Cells("SEIKYU_SRV").Value)) Then dgvMeisai.Rows(iRow).Cells("SEIKYU_SRV").Value = itm("VALUE_M")
+                Next
+            End If
+
             '送迎入力時
             If dgvMeisai.Columns(iCol).HeaderCell.Value = "送迎" Then
                 If Not String.IsNullOrWhiteSpace(dgvMeisai.Rows(iRow).Cells("SYTAVEL_SOGEI").Value) Then

@@ -376,14 +376,13 @@ Partial Public Class G072_SrvTeikyoInput02
                 End If
             End If
 
-            ' These shared key values are cleared before closing so the next screen does not reuse
-            ' them.
+            ' Close は先に呼ぶ（Mono は閉じるときに全入力欄の Validating を起こすため、キーを消してからだと
+            ' 受給者証番号が変わったと見なされ E009 で閉じられない）。キーはそのあと消す。
+            Me.Close()
             pSyokisaiCityNo = ""
             pJksyNo = ""
             pSrvTeikyoYM = ""
             gCityNo = ""
-
-            Me.Close()
 
         Catch ex As Exception
             Dim logger As Common.Log.LogTextFile = New Common.Log.LogTextFile("_CSCT")
@@ -960,11 +959,11 @@ Partial Public Class G072_SrvTeikyoInput02
                         cn = 0
                     End If
                 Next
-                '移動先のセルが無い時
-                dgv.CurrentCell = Nothing
+                '移動先のセルが無い時（先頭から探しても無い時は移動しない）
+                If dgv.CurrentCell IsNot Nothing Then
+                    dgv.CurrentCell = Nothing
 
-                '先頭のセルから探し直す（明細が0行のときは探し直さない）
-                If dgv.Rows.Count > 0 Then
+                    '現在のセルが無い状態で再実行し、先頭のセルへ移動する
                     dgvMeisai_KeyDown(sender, e)
                 End If
 
@@ -982,6 +981,16 @@ Partial Public Class G072_SrvTeikyoInput02
             'E900	想定外のエラーが発生しました。処理を終了します。
             Common.Message.Message.ShowMessage("E900", Nothing)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' 明細にフォーカスがあるときのEnterはフォームで先に処理する
+    ''' </summary>
+    ''' <remarks>Mono の DataGridView は KeyDown の Handled を見ずに Enter で下の行へ移るため（Windows では同じ結果）</remarks>
+    Private Sub G072_SrvTeikyoInput02_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso Me.ActiveControl Is dgvMeisai Then
+            Call dgvMeisai_KeyDown(dgvMeisai, e)
+        End If
     End Sub
 
 #End Region 'セルの編集

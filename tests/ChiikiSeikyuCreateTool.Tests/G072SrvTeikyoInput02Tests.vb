@@ -1,77 +1,232 @@
 Imports ChiikiSeikyuCreateTool
+Imports F72 = ChiikiSeikyuCreateTool.G072_SrvTeikyoInput02
 
-' 日中一時支援の実績記録票入力（G072）: G070 から開く新規入力と G080 から開く編集、島本町の加算列
+' 日中一時支援サービス提供実績記録票入力（G070 → G072、G080 からの参照、島本町の加算列）
 Public Class G072SrvTeikyoInput02Tests
-    Private Const JksyNo As String = "1234567890"
+    Implements IDisposable
+
+    Private Const No As String = "1234567890"
     Private ReadOnly ym As String = Now.AddMonths(-1).ToString("yyyyMM")
+    Private ReadOnly ui As New UiDriver
 
-    ''' <summary>事業所の市町村登録・受給者・契約・単位数（4時間 029101、1.5時間 029102、加算 0292xx）</summary>
-    Private Sub Seed(city As String, Optional jksy As String = JksyNo)
-        Dim o = TestEnv.OfficeNo
-        Dim sql = $"INSERT INTO TBD002_OFFICE_CITY VALUES ('{o}','{city}');
-INSERT INTO TBD003_JKSY_KIHON VALUES ('{o}','{city}','{jksy}','ｼｹﾝ','試験太郎','20000101','1','','','','');
-INSERT INTO TBD004_JKSY_RIYOFTN VALUES ('{o}','{city}','{jksy}','37200','20000101','99991231');
-INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{jksy}','021001','20','20000101','99991231');"
-        For Each t In {"029101|日中一時4時間|400", "029102|日中一時1.5時間|150", "029202|送迎|", "029203|長距離|", "029205|食事|",
-                       "029206|重度|", "029207|入浴|", "029208|医療ケア|"}
-            Dim p = t.Split("|"c)
-            sql &= $"INSERT INTO TBD006_TANI_CNT VALUES ('{o}','2','{city}','02','日中一時支援','021001','日中一時','時間','{p(0)}','{p(1)}','100','{p(2)}',
-'20000101','99991231','01','10','','','','021001 日中一時','{p(0)} {p(1)}');"
+    Public Sub New()
+        NewLoggedInAppDir()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ui.Dispose()
+    End Sub
+
+    ''' <summary>市町村登録・受給者・契約 021001・単位数表（4時間 029101、1.5時間 029102、加算 0292xx）</summary>
+    Private Sub Seed(city As String)
+        Dim o = OfficeNo
+        Query($"INSERT INTO TBD002_OFFICE_CITY VALUES ('{o}','{city}');
+INSERT INTO TBD003_JKSY_KIHON VALUES ('{o}','{city}','{No}','ｼｹﾝ','試験　太郎','','','','試験　花子','','');
+INSERT INTO TBD004_JKSY_RIYOFTN VALUES ('{o}','{city}','{No}','37200','20000101','99991231');
+INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','20000101','99991231');")
+        For Each t In {"029101,4時間,400", "029102,1.5時間,150", "029202,送迎,", "029203,長距離,", "029205,食事,", "029206,重度,", "029207,入浴,", "029208,医療ケア,"}
+            Dim v = t.Split(","c)
+            Query($"INSERT INTO TBD006_TANI_CNT VALUES ('{o}','2','{city}','02','日中一時支援','021001','日中一時','時間','{v(0)}','{v(1)}','100','{v(2)}','20000101','99991231','01','10','','','','021001 日中一時','{v(0)} {v(1)}');")
         Next
-        TestEnv.Query(sql)
     End Sub
 
-    ''' <summary>セルを編集する（利用者の入力と同じく BeginEdit → 値 → EndEdit で CellEndEdit が走る）</summary>
-    Private Shared Sub Cell(f As G072_SrvTeikyoInput02, row As Integer, col As String, value As Object)
-        Dim g = f.dgvMeisai
-        IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "cell " & row & col & "=" & CStr(value))
-        g.CurrentCell = g.Rows(row).Cells(col)
-        g.BeginEdit(True)
-        If TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then
-            DirectCast(g.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = value
-        ElseIf TypeOf g.EditingControl Is ComboBox Then
-            DirectCast(g.EditingControl, ComboBox).SelectedIndex = CInt(value)
-        Else
-            g.EditingControl.Text = CStr(value)
-        End If
-        g.EndEdit()
+    Private Function Records(Optional month As String = Nothing) As String
+        Return Query($"SELECT ROW_NO, [DAY], KETTEI_SRV_CD, SRV_STR_TIME, SRV_END_TIME, NEXTDAY_FLG, BIKO, OYA_ROW_NO, SRV_TEIKYO_NAME FROM TBD007_SRVTEIKYO_JISSEKI WHERE SRV_TEIKYO_YM = '{If(month, ym)}' ORDER BY ROW_NO * 1")
+    End Function
+
+    Private Sub Go(a As Action(Of F72))
+        ui.OnForm(a)
     End Sub
 
-    ''' <summary>受給者証番号を入力してフォーカスを移す（Validating が走る）</summary>
-    Private Shared Sub EnterJksy(f As G072_SrvTeikyoInput02, no As String)
-        IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "jksy " & no)
-        f.txtJksyNo.Focus()
-        f.txtJksyNo.Text = no
-        f.btnJksyRef.Focus()
+    ''' <summary>セルの編集開始 → 入力 → 編集終了（翌日は True/False、請求サービスは一覧の番号）</summary>
+    Private Sub Ed(row As Integer, col As String, value As String)
+        Go(Sub(f)
+               Dim g = f.dgvMeisai
+               g.CurrentCell = g.Rows(row).Cells(col)
+               g.BeginEdit(True)
+               If col = "NEXT_DAY" Then
+                   DirectCast(g.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = CBool(value)
+               ElseIf col = "SEIKYU_SRV" Then
+                   DirectCast(g.EditingControl, ComboBox).SelectedIndex = CInt(value)
+               Else
+                   g.EditingControl.Text = value
+               End If
+               g.EndEdit()
+           End Sub)
+    End Sub
+
+    ''' <summary>日付・10:00～14:00・算定時間の 1 行</summary>
+    Private Sub FillRow(row As Integer, day As String, santei As String)
+        Ed(row, "DAY", day) : Ed(row, "SRV_STA_TIME", "10") : Ed(row, "SRV_END_TIME", "1400") : Ed(row, "SANTEI_TIME_NUM", santei)
+    End Sub
+
+    ''' <summary>入力して欄を離れる（Validating）</summary>
+    Private Sub Lv(box As Func(Of F72, Control), text As String)
+        Go(Sub(f)
+               f.ActiveControl = box(f)
+               box(f).Text = text
+               f.ActiveControl = f.dgvTotal
+           End Sub)
+    End Sub
+
+    Private Sub Jksy()
+        Lv(Function(f) f.txtJksyNo, No)
+    End Sub
+
+    Private Sub FromMenu()
+        ui.OnForm(Of G070_SrvTeikyoMenu)(Sub(m) m.btnSrvTeikyoInput02.PerformClick())
+    End Sub
+
+    Private Sub Start(Optional city As String = "272035")
+        Seed(city)
+        FromMenu()
+        Jksy()
+    End Sub
+
+    Private Sub RunMenu()
+        ui.Run(New G070_SrvTeikyoMenu)
+    End Sub
+
+    ''' <summary>G080 の参照と同じく、キーを渡して G080 を持ち主に開く</summary>
+    Private Sub RunFromG080(month As String, city As String)
+        Dim g072 As New F72 With {.pSrvTeikyoYM = month, .pSyokisaiCityNo = city, .pJksyNo = No}
+        g072.ShowDialog(New G080_SrvTeikyoOutput)
+        ui.Check()
+    End Sub
+
+    ''' <summary>先頭を現在のセルにし、指定のセルだけ選ぶ</summary>
+    Private Shared Sub Pick(f As F72, ParamArray cells()() As Integer)
+        f.dgvMeisai.CurrentCell = f.dgvMeisai.Rows(cells(0)(0)).Cells(cells(0)(1))
+        f.dgvMeisai.ClearSelection()
+        For Each rc In cells : f.dgvMeisai.Rows(rc(0)).Cells(rc(1)).Selected = True : Next
+    End Sub
+
+    Private Shared Function Cells(f As F72, row As Integer, ParamArray cols() As String) As String
+        Return String.Join(" ", cols.Select(Function(k) f.dgvMeisai.Rows(row).Cells(k).Value))
+    End Function
+
+    ''' <summary>Enter キーのメッセージを、メッセージループと同じく前処理してからコントロールに送る</summary>
+    Private Shared Sub PressEnter(c As Control)
+        Dim m = Message.Create(c.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+        If c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
     End Sub
 
     <Fact>
-    Public Sub 探索()
-        TestEnv.NewLoggedInAppDir()
+    Public Sub J1_メニューから前月で開く()
+        FromMenu()
+        Go(Sub(f)
+               Assert.Equal("テスト事業所", f.lblSrvOfficeName.Text)
+               Assert.Equal(ym, WarekiToSeireki(f.cmbSrvTeikyoYM_E.SelectedValue & f.txtSrvTeikyoYM_Y.Text.PadLeft(2, "0"c) & "年" & f.txtSrvTeikyoYM_M.Text.PadLeft(2, "0"c) & "月", "ggyy年MM月"))
+               Assert.Equal("False 0 2", f.dgvMeisai.Columns("SYTAVEL_SOGEI").Visible & " " & f.dgvMeisai.Rows.Count & " " & PaintHeader.ColumnHeaderRowCount)
+               ' 空の明細で Enter を押しても KeyDown が自分を呼び続けない
+               PressEnter(f.dgvMeisai)
+               f.btnSrvClose.PerformClick()
+           End Sub)
+        RunMenu()
+        Assert.Empty(ui.Messages)
+    End Sub
+    <Fact>
+    Public Sub J2_提供年月と受給者の選択()
         Seed("272035")
-        Using ui As New UiDriver
-            ui.OnForm(Of G070_SrvTeikyoMenu)(Sub(m) m.btnSrvTeikyoInput02.PerformClick())
-            ui.OnForm(Of G072_SrvTeikyoInput02)(Sub(f)
-                                                   IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "office=" & f.lblSrvOfficeName.Text & " Y=" & f.txtSrvTeikyoYM_Y.Text & " M=" & f.txtSrvTeikyoYM_M.Text & " msgs=" & String.Join(",", ui.Messages))
-                                                   EnterJksy(f, JksyNo)
-                                               End Sub)
-            ui.OnForm(Of G072_SrvTeikyoInput02)(Sub(f)
-                                                   IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "name=" & f.lblSrvJksyName.Text & " rows=" & f.dgvMeisai.Rows.Count & " msgs=" & String.Join(",", ui.Messages))
-                                                   Cell(f, 0, "DAY", "3")
-                                                   Cell(f, 0, "SRV_STA_TIME", "0900")
-                                                   Cell(f, 0, "SRV_END_TIME", "1300")
-                                                   Cell(f, 0, "SANTEI_TIME_NUM", "4")
-                                                   Dim c = f.dgvMeisai.Rows(0).Cells("SEIKYU_SRV")
-                                                   IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "week=" & f.dgvMeisai.Rows(0).Cells("WEEK").Value & " jitsu=" & f.dgvMeisai.Rows(0).Cells("JITSURIYO_TIME").Value & " seikyu=" & c.Value & " fmt=" & c.FormattedValue & " rows=" & f.dgvMeisai.Rows.Count & " msgs=" & String.Join(",", ui.Messages))
-                                                   Cell(f, 0, "SEIKYU_SRV", 0)
-                                                   IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "after pick seikyu=" & c.Value & " fmt=" & c.FormattedValue & " total=" & f.dgvTotal.Rows.Count & " msgs=" & String.Join(",", ui.Messages))
-                                                   f.btnSrvRegist.PerformClick()
-                                               End Sub)
-            ui.OnForm(Of G072_SrvTeikyoInput02)(Sub(f)
-                                                   IO.File.AppendAllText("/tmp/in02_trace.txt", vbLf & "db=" & TestEnv.Query("SELECT * FROM TBD007_SRVTEIKYO_JISSEKI") & " msgs=" & String.Join(",", ui.Messages))
-                                                   f.btnSrvClose.PerformClick()
-                                               End Sub)
-            ui.Run(New G070_SrvTeikyoMenu)
-        End Using
+        FromMenu()
+        Lv(Function(f) f.txtSrvTeikyoYM_M, "")
+        Lv(Function(f) f.txtSrvTeikyoYM_M, "13")
+        Lv(Function(f) f.txtSrvTeikyoYM_M, CInt(ym.Substring(4)).ToString)
+        Lv(Function(f) f.txtJksyNo, "12345")
+        Lv(Function(f) f.txtJksyNo, "9999999999")
+        Go(Sub(f) Assert.Equal({"E003", "E007", "E005", "E011"}, ui.Messages))
+        ' 同じ番号が 2 件 → 受給者検索。単位数表の無い市町村を選ぶと E009
+        Query($"INSERT INTO TBD003_JKSY_KIHON VALUES ('{OfficeNo}','271021','{No}','ｼｹﾝ','試験　次郎','','','','','','');")
+        Jksy()
+        ui.OnForm(Of G051_JyukyusyaSearch)(Sub(s)
+                                              s.pSyokisaiCityNo = "271021" : s.pJksyNo = No
+                                              s.Close()
+                                          End Sub)
+        Go(Sub(f)
+               Assert.Equal("E009", ui.LastMessage)
+               Assert.Equal("0", f.lblSrvJksyName.Text & f.dgvMeisai.Rows.Count)
+               f.btnJksyRef.PerformClick()
+           End Sub)
+        ui.OnForm(Of G051_JyukyusyaSearch)(Sub(s)
+                                              s.pSyokisaiCityNo = "272035" : s.pJksyNo = No
+                                              s.Close()
+                                          End Sub)
+        Go(Sub(f)
+               Assert.Equal("試験　太郎/試験　花子/豊中市/37,200 円", String.Join("/", f.lblSrvJksyName.Text, f.lblSrvJidoName.Text, f.lblSrvCityName.Text, f.lblSrvRiyoFtnMaxGaku.Text))
+               Assert.Equal("021001 20", f.dgvKeiyaku.Rows(0).Cells(0).Value & " " & f.dgvKeiyaku.Rows(0).Cells(1).Value)
+               Assert.Equal(1, f.dgvMeisai.Rows.Count)
+               f.Close()
+           End Sub)
+        RunMenu()
+        Assert.Equal({"E003", "E007", "E005", "E011", "E009"}, ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J3_明細の入力と決定サービスごとの合計()
+        Start()
+        Ed(0, "DAY", "32") : Ed(0, "DAY", "3")
+        Ed(0, "SRV_STA_TIME", "1:2:3") : Ed(0, "SRV_STA_TIME", "22") : Ed(0, "SRV_END_TIME", "2")
+        Ed(0, "NEXT_DAY", "True")
+        Go(Sub(f) Assert.Equal(DateTime.ParseExact(ym & "03", "yyyyMMdd", Nothing).ToString("ddd", New Globalization.CultureInfo("ja-JP")) & " 22:00 02:00 04:00", Cells(f, 0, "WEEK", "SRV_STA_TIME", "SRV_END_TIME", "JITSURIYO_TIME")))
+        Ed(0, "SANTEI_TIME_NUM", "2") : Ed(0, "SANTEI_TIME_NUM", "4")
+        Ed(0, "SRVTEIKYO_NAME", "abc") : Ed(0, "SRVTEIKYO_NAME", "山田")
+        FillRow(1, "4", "")
+        Ed(1, "JITSURIYO_TIME", "0130") : Ed(1, "SANTEI_TIME_NUM", "1.5")
+        Ed(1, "SEIKYU_SRV", "0")  ' 一覧から選ぶ
+        Go(Sub(f)
+               Assert.Equal({"E007", "E005", "E012", "E009", "E005"}, ui.Messages)
+               Assert.Equal("04:00 4 029101 山田", Cells(f, 0, "JITSURIYO_TIME", "SANTEI_TIME_NUM", "SEIKYU_SRV", "SRVTEIKYO_NAME"))
+               Assert.Equal("01:30 1.5 029102", Cells(f, 1, "JITSURIYO_TIME", "SANTEI_TIME_NUM", "SEIKYU_SRV"))
+               Assert.Equal(3, f.dgvMeisai.Rows.Count)
+               Assert.Equal("021001 5:30 5.50", String.Join(" ", f.dgvTotal.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(x) x.Value)))
+               f.Close()
+           End Sub)
+        RunMenu()
+    End Sub
+    <Fact>
+    Public Sub J4_行と項目の操作とEnterでの移動()
+        Start()
+        FillRow(0, "3", "4")
+        FillRow(1, "4", "1.5")
+        Go(Sub(f)
+               Pick(f, {0, 1}, {2, 1}) : f.btnRowAdd.PerformClick()
+               Pick(f, {1, 1}) : f.btnRowAdd.PerformClick()
+           End Sub)
+        Go(Sub(f) Assert.Equal("3  4 ", String.Join(" ", {0, 1, 2, 3}.Select(Function(r) Cells(f, r, "DAY")))))
+        Go(Sub(f)
+               Pick(f, {1, 1}) : f.btnRowDel.PerformClick()
+               f.dgvMeisai.ClearSelection() : f.btnRowCopy.PerformClick()
+               Pick(f, {0, 1}, {2, 1}) : f.btnRowCopy.PerformClick()
+               Pick(f, {0, 1}) : f.btnRowCopy.PerformClick()
+               Pick(f, {1, 1}) : f.btnRowPast.PerformClick()
+           End Sub)
+        Go(Sub(f) Assert.Equal("1 3 029101,2 3 029101,3 4 029102,4  ", String.Join(",", {0, 1, 2, 3}.Select(Function(r) Cells(f, r, "SRVMEISAINO", "DAY", "SEIKYU_SRV")))))
+        Go(Sub(f)
+               f.dgvMeisai.ClearSelection() : f.btnItemCopy.PerformClick()
+               Pick(f, {0, 0}) : f.btnItemCopy.PerformClick()
+               Pick(f, {0, 1}, {0, 3}) : f.btnItemCopy.PerformClick()
+               Pick(f, {2, 7}) : f.btnItemCopy.PerformClick()
+               Pick(f, {0, 3}) : f.btnItemPast.PerformClick()
+               Pick(f, {0, 7}, {1, 7}) : f.btnItemPast.PerformClick()
+               Pick(f, {0, 7}) : f.btnItemPast.PerformClick()
+           End Sub)
+        Go(Sub(f)
+               Assert.Equal({"E013", "E002", "E013", "E002", "E013", "E013", "E013", "E002"}, ui.Messages)
+               Assert.Equal("1.5 029102 04:00", Cells(f, 0, "SANTEI_TIME_NUM", "SEIKYU_SRV", "JITSURIYO_TIME"))
+               ' Enter は（編集中でも）右のセルへ、最後のセルでは先頭のセルへ
+               f.ActiveControl = f.dgvMeisai
+               f.dgvMeisai.CurrentCell = f.dgvMeisai.Rows(0).Cells("DAY")
+               PressEnter(f.dgvMeisai)
+               Assert.Equal("0 2", f.dgvMeisai.CurrentCell.RowIndex & " " & f.dgvMeisai.CurrentCell.ColumnIndex)
+               f.dgvMeisai.CurrentCell = f.dgvMeisai.Rows(0).Cells("SRV_END_TIME")
+               f.dgvMeisai.BeginEdit(True)
+               PressEnter(f.dgvMeisai.EditingControl)
+               Assert.Equal("0 5", f.dgvMeisai.CurrentCell.RowIndex & " " & f.dgvMeisai.CurrentCell.ColumnIndex)
+               f.dgvMeisai.CurrentCell = f.dgvMeisai.Rows(3).Cells("SRVTEIKYO_NAME")
+               PressEnter(f.dgvMeisai)
+               Assert.Equal("0 0", f.dgvMeisai.CurrentCell.RowIndex & " " & f.dgvMeisai.CurrentCell.ColumnIndex)
+               f.Close()
+           End Sub)
+        RunMenu()
     End Sub
 End Class
