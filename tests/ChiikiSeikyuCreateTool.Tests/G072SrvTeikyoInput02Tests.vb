@@ -229,4 +229,106 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
            End Sub)
         RunMenu()
     End Sub
+
+    ''' <summary>保存済みの本体の行（行 r は r+2 日、09:00～13:00）</summary>
+    Private Sub AddRecords(month As String, city As String, ParamArray bikos() As String)
+        For r = 1 To bikos.Length
+            Query($"INSERT INTO TBD007_SRVTEIKYO_JISSEKI VALUES ('{month}','{city}','{OfficeNo}','{No}','02','{r}','{r + 2}','021001','09:00','13:00','0','{bikos(r - 1)}','','','','','','','佐藤','1',NULL,NULL);")
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J5_登録と削除とクリアと閉じる()
+        Seed("272035")
+        AddRecords(ym, "272035", "029101|0400|0400|", "029101|0400|0400|")
+        ui.Answer(DialogResult.Cancel)
+        FromMenu()
+        Jksy()
+        FillRow(0, "3", "4")
+        Ed(1, "DAY", "4")
+        Go(Sub(f)
+               Dim m = f.txtSrvTeikyoYM_M.Text
+               f.txtSrvTeikyoYM_M.Text = "" : f.btnSrvRegist.PerformClick()
+               f.txtSrvTeikyoYM_M.Text = m
+               f.txtJksyNo.Text = "abc" : f.btnSrvRegist.PerformClick()
+               f.txtJksyNo.Text = No
+               f.btnSrvRegist.PerformClick()  ' 2 行目が未入力
+           End Sub)
+        ui.OnForm(Of Form)(Sub(b)
+                               Assert.Equal("エラー", b.Text)
+                               b.DialogResult = DialogResult.OK
+                           End Sub)
+        Go(Sub(f)
+               Assert.Equal(Drawing.Color.LightCoral, f.dgvMeisai.Rows(1).Cells("JITSURIYO_TIME").Style.BackColor)
+               Assert.Equal(3, f.dgvMeisai.Rows.Count)
+               Pick(f, {1, 1}) : f.btnRowDel.PerformClick()
+               f.btnSrvRegist.PerformClick()  ' Q001 取消
+               f.btnSrvRegist.PerformClick()
+           End Sub)
+        Go(Sub(f)
+               Assert.Equal({"E003", "E005", "Q001", "Q001", "I001"}, ui.Messages)
+               Assert.Equal("1|3|021001|10:00|14:00|0|029101|0400|0400|||", Records())
+               Assert.Equal("0 ", f.dgvMeisai.Rows.Count & " " & f.txtJksyNo.Text)
+           End Sub)
+        ' 削除、クリア、閉じる（編集中は Q002）
+        Jksy()
+        Go(Sub(f) f.btnSrvDelete.PerformClick())
+        Go(Sub(f) Assert.Equal("/", Records() & "/" & f.txtJksyNo.Text))
+        Jksy()
+        Go(Sub(f)
+               f.btnSrvClear.PerformClick()
+               Assert.Equal("/0", f.txtJksyNo.Text & f.lblSrvJksyName.Text & "/" & f.dgvMeisai.Rows.Count)
+           End Sub)
+        Jksy()
+        Go(Sub(f)
+               ui.Answer(DialogResult.Cancel)
+               f.btnSrvClose.PerformClick()
+           End Sub)
+        Go(Sub(f) f.btnSrvClose.PerformClick())
+        RunMenu()
+        Assert.Equal({"E003", "E005", "Q001", "Q001", "I001", "Q001", "I001", "Q002", "Q002"}, ui.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub J6_集計画面から保存済みの月を開く()
+        Seed("272035")
+        AddRecords("202404", "272035", "029101|0400|0400|", "029999|0130|0150|")  ' 2 行目は選べないコード
+        ui.OnForm(Of F72)(Sub(f)
+                              Assert.Equal({"E002"}, ui.Messages)
+                              Assert.False(f.txtJksyNo.Enabled)
+                              Assert.Equal("3 水 04:00 4 029101 佐藤", Cells(f, 0, "DAY", "WEEK", "JITSURIYO_TIME", "SANTEI_TIME_NUM", "SEIKYU_SRV", "SRVTEIKYO_NAME"))
+                              Assert.Equal("3 / 1.5 021001 4:00", f.dgvMeisai.Rows.Count & " /" & Cells(f, 1, "SEIKYU_SRV", "SANTEI_TIME_NUM") & " " & f.dgvTotal.Rows(0).Cells(0).Value & " " & f.dgvTotal.Rows(0).Cells(1).Value)
+                          End Sub)
+        Ed(1, "SEIKYU_SRV", "0")
+        Go(Sub(f)
+               f.btnSrvRegist.PerformClick()
+               f.btnSrvClose.PerformClick()
+           End Sub)
+        RunFromG080("202404", "272035")
+        Assert.Equal({"E002", "Q001", "I001"}, ui.Messages)
+        Assert.Equal("1|3|021001|09:00|13:00|0|029101|0400|0400|||佐藤" & vbLf & "2|4|021001|09:00|13:00|0|029102|0130|0150|||佐藤", Records("202404"))
+    End Sub
+
+    <Fact>
+    Public Sub J7_島本町の加算列()
+        Start("273011")
+        FillRow(0, "3", "4")
+        Ed(0, "SYTAVEL_SOGEI", "3") : Ed(0, "SYTAVEL_SOGEI", "2") : Ed(0, "SYTAVEL_SYOKUJI", "a") : Ed(0, "SYTAVEL_IRYOCARE", "1")
+        Go(Sub(f)
+               Assert.Equal({"E005", "E005"}, ui.Messages)
+               Assert.True(f.dgvMeisai.Columns("SYTAVEL_IRYOCARE").Visible)
+               Assert.Equal("3 3 18", PaintHeader.ColumnHeaderRowCount & " " & PaintHeader.HC_G070_dgvMeisai(0).RowSpan & " " & PaintHeader.HC_G070_dgvMeisai.Length)
+               f.btnSrvRegist.PerformClick()
+               f.btnSrvClose.PerformClick()
+           End Sub)
+        RunMenu()
+        Assert.Equal("1|3|021001|10:00|14:00|0|029101|0400|0400|||" & vbLf & "2|3|021001|10:00|14:00|0|029202|0000|0000||1|" & vbLf & "3|3|021001|10:00|14:00|0|029202|0000|0000||1|" & vbLf & "4|3|021001|10:00|14:00|0|029208|0000|0000||1|", Records())
+        ' 集計画面から開くと同じ欄に戻る
+        ui.OnForm(Of F72)(Sub(f)
+                              Assert.Equal("2 0 0 0 0 1", Cells(f, 0, "SYTAVEL_SOGEI", "SYTAVEL_TYOKYORI", "SYTAVEL_SYOKUJI", "SYTAVEL_JYUDO", "SYTAVEL_NYUYOKU", "SYTAVEL_IRYOCARE"))
+                              Assert.Equal("2 3", f.dgvMeisai.Rows.Count & " " & PaintHeader.ColumnHeaderRowCount)
+                              f.Close()
+                          End Sub)
+        RunFromG080(ym, "273011")
+    End Sub
 End Class
