@@ -367,6 +367,8 @@ Public Class G040_City
             ' Init is called only inside the Try blocks of Load and registration, so its
             ' exceptions reach their logging and the E900 message.
             cmbSyokisaiCityNo.SelectedIndex = -1
+            ' Mono ではバインド中の選択を -1 にすると先頭行へ戻るため、もう一度 -1 にする（Windows では何もしない）
+            cmbSyokisaiCityNo.SelectedIndex = -1
             lblSyokisaiCityName.Text = String.Empty
             lblSeireiCityNo.Text = String.Empty
             lblSeireiCityName.Text = String.Empty
