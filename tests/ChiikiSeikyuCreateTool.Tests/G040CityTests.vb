@@ -7,18 +7,13 @@ Public Class G040CityTests
     Private Shared Function RunFromMenu(steps As Action(Of UiDriver), ParamArray answers() As DialogResult) As UiDriver
         Dim ui As New UiDriver
         ui.Answer(answers)
-        ui.OnForm(Of G020_Menu)(Sub(m) Click(m.btnG040))
+        ui.OnForm(Of G020_Menu)(Sub(m) m.btnG040.PerformClick())
         steps(ui)
         ui.OnForm(Of G020_Menu)(Sub(m) m.Close())
         ui.Run(New G020_Menu)
         ui.Dispose()
         Return ui
     End Function
-
-    ''' <summary>ボタンを押す。Mono のタイマーは Tick の処理中は次の Tick を出さないので、押下（その中で開くダイアログ）は Tick の外で行う</summary>
-    Private Shared Sub Click(b As Button)
-        b.BeginInvoke(New Action(AddressOf b.PerformClick))
-    End Sub
 
     Private Shared Function GridCities(f As G040_City) As String
         Return String.Join(",", f.dgvCityList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("SYOKISAI_CITY_NO").Value.ToString))
@@ -40,7 +35,7 @@ Public Class G040CityTests
                 combo = String.Join(",", f.cmbSyokisaiCityNo.Items.Cast(Of DataRowView).Select(Function(v) v("TEXT_M") & "=" & v("VALUE_M")))
                 index = f.cmbSyokisaiCityNo.SelectedIndex
                 row = GridCities(f) & ":" & String.Join("/", {"SYOKISAI_CITY_NAME", "SEIREI_CITY_NO", "SEIREI_CITY_NAME"}.Select(Function(c) f.dgvCityList.Rows(0).Cells(c).FormattedValue))
-                Click(f.btnClose)
+                f.btnClose.PerformClick()
             End Sub))
         Assert.Equal("271007=271007,271021=271021,271039=271039,272035=272035,273011=273011", combo)
         Assert.Equal(-1, index)
@@ -58,7 +53,7 @@ Public Class G040CityTests
                     f.cmbSyokisaiCityNo.SelectedValue = city
                     shown.Add(f.lblSyokisaiCityName.Text & "/" & f.lblSeireiCityNo.Text & "/" & f.lblSeireiCityName.Text)
                 Next
-                Click(f.btnClose)
+                f.btnClose.PerformClick()
             End Sub))
         Assert.Equal({"大阪市都島区/271007/大阪市", "豊中市//"}, shown)
     End Sub
@@ -69,17 +64,17 @@ Public Class G040CityTests
         Query("INSERT INTO TBD002_OFFICE_CITY VALUES ('" & OfficeNo & "', '271021');")
         Dim grid As String = Nothing, after As String = Nothing
         Dim ui = RunFromMenu(Sub(d)
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnRegist))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnRegist.PerformClick())
                                  d.OnForm(Of G040_City)(Sub(f) f.cmbSyokisaiCityNo.SelectedValue = "271021")
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnRegist))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnRegist.PerformClick())
                                  ' 確認で取り消すと登録しない
                                  d.OnForm(Of G040_City)(Sub(f) f.cmbSyokisaiCityNo.SelectedValue = "272035")
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnRegist))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnRegist.PerformClick())
                                  d.OnForm(Of G040_City)(Sub(f) after = Query("SELECT COUNT(*) FROM TBD002_OFFICE_CITY;"))
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnRegist))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnRegist.PerformClick())
                                  d.OnForm(Of G040_City)(Sub(f)
                                                             grid = GridCities(f) & ":" & f.cmbSyokisaiCityNo.SelectedIndex & f.lblSyokisaiCityName.Text
-                                                            Click(f.btnClose)
+                                                            f.btnClose.PerformClick()
                                                         End Sub)
                              End Sub, DialogResult.Cancel, DialogResult.OK)
         Assert.Equal({"E002", "E006", "Q001", "Q001", "I001"}, ui.Messages)
@@ -95,15 +90,15 @@ Public Class G040CityTests
               "INSERT INTO TBD003_JKSY_KIHON (OFFICE_NO, SYOKISAI_CITY_NO, JKSY_NO) VALUES ('" & OfficeNo & "', '271021', '0000000001'), ('9990000001', '272035', '0000000002');")
         Dim grid As String = Nothing
         Dim ui = RunFromMenu(Sub(d)
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnDelete))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnDelete.PerformClick())
                                  d.OnForm(Of G040_City)(Sub(f) Tick(f, "271021", "272035"))
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnDelete))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnDelete.PerformClick())
                                  ' 他の事業所の受給者は妨げにならない
                                  d.OnForm(Of G040_City)(Sub(f) Tick(f, "272035", "273011"))
-                                 d.OnForm(Of G040_City)(Sub(f) Click(f.btnDelete))
+                                 d.OnForm(Of G040_City)(Sub(f) f.btnDelete.PerformClick())
                                  d.OnForm(Of G040_City)(Sub(f)
                                                             grid = GridCities(f)
-                                                            Click(f.btnClose)
+                                                            f.btnClose.PerformClick()
                                                         End Sub)
                              End Sub)
         Assert.Equal({"E002", "E014", "Q001", "I001"}, ui.Messages)
@@ -116,10 +111,10 @@ Public Class G040CityTests
         NewLoggedInAppDir()
         Dim menuBack = False, screen As G040_City = Nothing
         Dim ui As New UiDriver
-        ui.OnForm(Of G020_Menu)(Sub(m) Click(m.btnG040))
+        ui.OnForm(Of G020_Menu)(Sub(m) m.btnG040.PerformClick())
         ui.OnForm(Of G040_City)(Sub(f)
                                     screen = f
-                                    Click(f.btnClose)
+                                    f.btnClose.PerformClick()
                                 End Sub)
         ui.OnForm(Of G020_Menu)(Sub(m)
                                     menuBack = m.Visible AndAlso screen.IsDisposed
