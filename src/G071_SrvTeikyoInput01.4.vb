@@ -17,7 +17,7 @@ Partial Public Class G071_SrvTeikyoInput01
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub dgvMeisai_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs, Optional ByRef PasteFlg As Boolean = False, Optional ByRef PasteRow As Integer = 0, Optional ByRef PasteCol As Integer = 0)
+    Private Sub dgvMeisai_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs, Optional ByRef PasteFlg As Boolean = False, Optional ByRef PasteRow As Integer = 0, Optional ByRef PasteCol As Integer = 0) Handles dgvMeisai.CellEndEdit
 
         Try
             Dim strStart_DateTime As String        '開始日時
@@ -953,6 +953,13 @@ Partial Public Class G071_SrvTeikyoInput01
                     cmbSkeSrv.DataSource = Nothing
                     cmbSkeSrv.Items.Clear()
                 End If
+            End If
+
+            '請求サービス（Mono では選択後の値が表示文字列 TEXT_M になるため、コード VALUE_M に戻す）
+            If CStr(Me.dgvMeisai.Columns(lngColIndex).HeaderCell.Value) = "請求サービス" Then
+                For Each itm As DataRowView In CType(Me.dgvMeisai.Rows(lngRowIndex).Cells("SEIKYU_SRV"), DataGridViewComboBoxCell).Items
+                    If itm("TEXT_M").ToString.Equals(CStr(Me.dgvMeisai.Rows(lngRowIndex).Cells("SEIKYU_SRV").Value)) Then Me.dgvMeisai.Rows(lngRowIndex).Cells("SEIKYU_SRV").Value = itm("VALUE_M")
+                Next
             End If
 
 

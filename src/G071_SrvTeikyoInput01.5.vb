@@ -100,12 +100,14 @@ Partial Public Class G071_SrvTeikyoInput01
                         cn = 0
                     End If
                 Next
-                '移動先のセルが無い時
-                dgv.CurrentCell = Nothing
+                '移動先のセルが無い時（先頭から探しても無い時は移動しない）
+                If dgv.CurrentCell IsNot Nothing Then
+                    dgv.CurrentCell = Nothing
 
-                ' With no current cell, the re-run starts at column 0 of row 0, so Enter on the
-                ' last visible cell wraps to the first visible cell.
-                dgvMeisai_KeyDown(sender, e)
+                    ' With no current cell, the re-run starts at column 0 of row 0, so Enter on the
+                    ' last visible cell wraps to the first visible cell.
+                    dgvMeisai_KeyDown(sender, e)
+                End If
 
                 e.Handled = True
             End If
