@@ -434,13 +434,13 @@ Partial Public Class G071_SrvTeikyoInput01
             End If
 
 
-            ' The key globals are cleared before Close, so the next screen opened does not inherit
-            ' this recipient.
+            ' Close は先に呼ぶ（Mono は閉じるときに全入力欄の Validating を起こすため、キーを消してからだと
+            ' 受給者証番号が変わったと見なされ E009 で閉じられない）。キーはそのあと消す。
+            Me.Close()
             pSyokisaiCityNo = ""
             pJksyNo = ""
             pSrvTeikyoYM = ""
             gCityNo = ""
-            Me.Close()
 
         Catch ex As Exception
             With New Log.LogTextFile("_CSCT")
