@@ -41,16 +41,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
         Return Query($"SELECT ROW_NO, [DAY], KETTEI_SRV_CD, SRV_STR_TIME, SRV_END_TIME, NEXTDAY_FLG, BIKO, SRV_NAIYO FROM TBD007_SRVTEIKYO_JISSEKI WHERE SRV_TEIKYO_YM = '{If(ym, lastYM)}' ORDER BY ROW_NO * 1")
     End Function
 
-    ''' <summary>操作は手順の外で実行する（Mono のタイマーは Tick 中に Tick を出さず、手順の中のメッセージに答えられない）</summary>
-    Private Sub Act(Of T As Form)(act As Action(Of T))
-        ui.OnForm(Of T)(Sub(f) f.BeginInvoke(New Action(Sub() act(f))))
-    End Sub
-
     Private Sub Go(a As Action(Of F71))
-        Act(a)
-    End Sub
-
-    Private Sub Chk(a As Action(Of F71))
         ui.OnForm(a)
     End Sub
 
@@ -95,7 +86,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     Private Sub FromMenu()
-        Act(Of G070_SrvTeikyoMenu)(Sub(m) m.btnSrvTeikyoInput01.PerformClick())
+        ui.OnForm(Of G070_SrvTeikyoMenu)(Sub(m) m.btnSrvTeikyoInput01.PerformClick())
     End Sub
 
     Private Sub RunMenu()
@@ -120,17 +111,17 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     <Fact>
     Public Sub J1_2_メニューから前月で開く()
         Query("UPDATE TBD001_OFFICE SET SERVICE02 = '1'")
-        Act(Of G020_Menu)(Sub(m) m.btnG070.PerformClick())
+        ui.OnForm(Of G020_Menu)(Sub(m) m.btnG070.PerformClick())
         ui.OnForm(Of G070_SrvTeikyoMenu)(Sub(m) Assert.False(m.btnSrvTeikyoInput02.Enabled))
         FromMenu()
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal("テスト事業所", f.lblSrvOfficeName.Text)
             Assert.Equal(lastYM, WarekiToSeireki(f.cmbSrvTeikyoYM_E.SelectedValue & f.txtSrvTeikyoYM_Y.Text.PadLeft(2, "0"c) & "年" & f.txtSrvTeikyoYM_M.Text.PadLeft(2, "0"c) & "月", "ggyy年MM月"))
             ' 空の明細で Enter を押しても KeyDown が自分を呼び続けない
             GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvMeisai, {New KeyEventArgs(Keys.Enter)})
         End Sub)
         Go(Sub(f) f.btnSrvClose.PerformClick())
-        Act(Of G020_Menu)(Sub(m)
+        ui.OnForm(Of G020_Menu)(Sub(m)
             Query("UPDATE TBD001_OFFICE SET SERVICE01 = '1', SERVICE02 = '2'")
             m.btnG070.PerformClick()
         End Sub)
@@ -152,18 +143,18 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
         Mon(lastYM.Substring(4).TrimStart("0"c))
         Lv(Function(f) f.txtJksyNo, "12345")
         Lv(Function(f) f.txtJksyNo, "9999999999")
-        Chk(Sub(f) Assert.Equal({"E003", "E007", "E005", "E011"}, ui.Messages))
+        Go(Sub(f) Assert.Equal({"E003", "E007", "E005", "E011"}, ui.Messages))
         ' 同じ番号が 2 件 → 受給者検索（選ばずに閉じる）。参照からも選ぶ
         Query($"INSERT INTO TBD003_JKSY_KIHON VALUES ('{OfficeNo}','271021','{No}','ﾔﾏﾀﾞ','山田　次郎','','','','','','');")
         Jksy()
-        Act(Of G051_JyukyusyaSearch)(Sub(s) s.btnClose.PerformClick())
-        Chk(Sub(f) Assert.Equal("", f.lblSrvJksyName.Text))
+        ui.OnForm(Of G051_JyukyusyaSearch)(Sub(s) s.btnClose.PerformClick())
+        Go(Sub(f) Assert.Equal("", f.lblSrvJksyName.Text))
         Go(Sub(f) f.btnJksyRef.PerformClick())
-        Act(Of G051_JyukyusyaSearch)(Sub(s)
+        ui.OnForm(Of G051_JyukyusyaSearch)(Sub(s)
             s.pSyokisaiCityNo = "272035" : s.pJksyNo = No
             s.Close()
         End Sub)
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal("山田　太郎/山田　花子/豊中市/37,200 円", String.Join("/", f.lblSrvJksyName.Text, f.lblSrvJidoName.Text, f.lblSrvCityName.Text, f.lblSrvRiyoFtnMaxGaku.Text))
             Assert.Equal("161111 20", f.dgvKeiyaku.Rows(0).Cells(0).Value & " " & f.dgvKeiyaku.Rows(0).Cells(1).Value)
             Assert.Equal(1, f.dgvMeisai.Rows.Count)
@@ -173,7 +164,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             f.txtSrvTeikyoYM_Y.Text = "31"
         End Sub)
         Mon("3")
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal({"E009"}, ui.Messages)
             Assert.Equal("", f.lblSrvJksyName.Text)
             f.Close()
@@ -186,13 +177,13 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
         Start()
         Ed(0, "DAY", "32") : Ed(0, "DAY", "5")
         Ed(0, "SRV_STA_TIME", "1:2:3") : Ed(0, "SRV_STA_TIME", "22") : Ed(0, "SRV_END_TIME", "1")
-        Chk(Sub(f) Assert.Equal(Week("05") & " 22:00 01:00 ", Cells(f, 0, "WEEK", "SRV_STA_TIME", "SRV_END_TIME", "JITSURIYO_TIME")))
+        Go(Sub(f) Assert.Equal(Week("05") & " 22:00 01:00 ", Cells(f, 0, "WEEK", "SRV_STA_TIME", "SRV_END_TIME", "JITSURIYO_TIME")))
         Ed(0, "NEXT_DAY", "True") : Ed(0, "SANTEIGAI_TIME", "0030")
         Ed(0, "SANTEI_TIME_NUM", "2") : Ed(0, "SANTEI_TIME_NUM", "1.5")
         Ed(0, "GO_OUT", "abc") : Ed(0, "GO_OUT", "買物")
         FillRow(1, "6", "1")
         Ed(1, "SEIKYU_SRV", "161002 身体有１．０")  ' 一覧から選ぶ
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal({"E007", "E005", "E012", "E009", "E005"}, ui.Messages)
             Assert.Equal("02:30 00:30 1.5 161003 買物", Cells(f, 0, "JITSURIYO_TIME", "SANTEIGAI_TIME", "SANTEI_TIME_NUM", "SEIKYU_SRV", "GO_OUT"))
             Assert.Equal("161002", Cells(f, 1, "SEIKYU_SRV"))
@@ -212,7 +203,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             Pick(f, {0, 1}, {2, 1}) : f.btnRowAdd.PerformClick()
             Pick(f, {1, 1}) : f.btnRowAdd.PerformClick()
         End Sub)
-        Chk(Sub(f) Assert.Equal("5  6 ", String.Join(" ", {0, 1, 2, 3}.Select(Function(r) Cells(f, r, "DAY")))))
+        Go(Sub(f) Assert.Equal("5  6 ", String.Join(" ", {0, 1, 2, 3}.Select(Function(r) Cells(f, r, "DAY")))))
         Go(Sub(f)
             Pick(f, {1, 1}) : f.btnRowDel.PerformClick()
             f.dgvMeisai.ClearSelection() : f.btnRowCopy.PerformClick()
@@ -220,7 +211,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             Pick(f, {0, 1}) : f.btnRowCopy.PerformClick()
             Pick(f, {1, 1}) : f.btnRowPast.PerformClick()
         End Sub)
-        Chk(Sub(f) Assert.Equal("1 5 161003,2 5 161003,3 6 161002,4  ", String.Join(",", {0, 1, 2, 3}.Select(Function(r) Cells(f, r, "SRVMEISAINO", "DAY", "SEIKYU_SRV")))))
+        Go(Sub(f) Assert.Equal("1 5 161003,2 5 161003,3 6 161002,4  ", String.Join(",", {0, 1, 2, 3}.Select(Function(r) Cells(f, r, "SRVMEISAINO", "DAY", "SEIKYU_SRV")))))
         Go(Sub(f)
             f.dgvMeisai.ClearSelection() : f.btnItemCopy.PerformClick()
             Pick(f, {0, 0}) : f.btnItemCopy.PerformClick()
@@ -230,7 +221,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             Pick(f, {0, 1}, {1, 1}) : f.btnItemPast.PerformClick()
             Pick(f, {0, 1}) : f.btnItemPast.PerformClick()
         End Sub)
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal({"E013", "E002", "E013", "E002", "E013", "E013", "E013", "E002"}, ui.Messages)
             Assert.Equal("6 " & Week("06"), Cells(f, 0, "DAY", "WEEK"))
             f.Close()
@@ -253,8 +244,11 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             f.txtJksyNo.Text = No
             f.btnSrvRegist.PerformClick()  ' 2 行目が未入力
         End Sub)
-        Chk(Sub(f) Application.OpenForms.Cast(Of Form).Single(Function(x) x.Text = "エラー").DialogResult = DialogResult.OK)
-        Chk(Sub(f)
+        ui.OnForm(Of Form)(Sub(x)
+            Assert.Equal("エラー", x.Text)
+            x.DialogResult = DialogResult.OK
+        End Sub)
+        Go(Sub(f)
             Assert.Equal({"E003", "E007", "E005"}, ui.Messages)
             Assert.Equal(Drawing.Color.LightCoral, f.dgvMeisai.Rows(1).Cells("JITSURIYO_TIME").Style.BackColor)
             Assert.Equal(3, f.dgvMeisai.Rows.Count)
@@ -265,7 +259,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             f.btnSrvRegist.PerformClick()
             f.btnSrvRegist.PerformClick()
         End Sub)
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal({"E003", "E007", "E005", "Q001", "Q001", "I001"}, ui.Messages)
             Assert.Equal("1|5|161111|10:00|11:30|0|161003|0130|0150|0000|", Records())
             Assert.Equal("0 ", f.dgvMeisai.Rows.Count & " " & f.txtJksyNo.Text)
@@ -280,12 +274,12 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
         ui.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.Cancel, DialogResult.OK)
         Start()
         Go(Sub(f) f.btnSrvDelete.PerformClick())
-        Chk(Sub(f) Assert.Equal(2, Records().Split(CChar(vbLf)).Length))
+        Go(Sub(f) Assert.Equal(2, Records().Split(CChar(vbLf)).Length))
         Go(Sub(f) f.btnSrvDelete.PerformClick())
-        Chk(Sub(f) Assert.Equal("/", Records() & "/" & f.txtJksyNo.Text))
+        Go(Sub(f) Assert.Equal("/", Records() & "/" & f.txtJksyNo.Text))
         Jksy()
         Ed(0, "DAY", "5")
-        Chk(Sub(f)
+        Go(Sub(f)
             f.btnSrvClear.PerformClick()
             Assert.Equal("/0", f.txtJksyNo.Text & f.lblSrvJksyName.Text & "/" & f.dgvMeisai.Rows.Count)
         End Sub)
@@ -300,7 +294,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     Public Sub J8_集計画面から開いて登録()
         AddRecipient()
         AddRecords("202404", "161003|0130|0150|0000", "169999|0100|0100|0000")  ' 2 行目は選べないコード
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal({"E002"}, ui.Messages)
             Assert.False(f.txtJksyNo.Enabled)
             Assert.Equal("5 金 01:30 1.5 161003 買物 佐藤", Cells(f, 0, "DAY", "WEEK", "JITSURIYO_TIME", "SANTEI_TIME_NUM", "SEIKYU_SRV", "GO_OUT", "SRVTEIKYO_NAME"))
@@ -308,7 +302,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
         End Sub)
         Ed(1, "SANTEI_TIME_NUM", "1")
         Go(Sub(f) f.btnSrvRegist.PerformClick())
-        Chk(Sub(f) f.btnSrvClose.PerformClick())
+        Go(Sub(f) f.btnSrvClose.PerformClick())
         Dim g071 As New F71 With {.pSrvTeikyoYM = "202404", .pSyokisaiCityNo = "272035", .pJksyNo = No}
         g071.ShowDialog(New G080_SrvTeikyoOutput)
         ui.Check()
@@ -322,13 +316,13 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
         FillRow(0, "5", "1.5")
         Ed(0, "OSAKA_GO_OUT_DISTINATION", "駅｜前") : Ed(0, "OSAKA_GO_OUT_DISTINATION", "市役所")
         Ed(0, "OSAKA_GO_OUT_PURPOSE", "")
-        Chk(Sub(f)
+        Go(Sub(f)
             Assert.Equal("False True", f.dgvMeisai.Columns("GO_OUT").Visible & " " & f.dgvMeisai.Columns("OSAKA_GO_OUT_PURPOSE").Visible)
             Assert.Equal({"E013"}, ui.Messages)
             Assert.Equal("公共機関での各種手続 市役所", Cells(f, 0, "OSAKA_GO_OUT_PURPOSE", "OSAKA_GO_OUT_DISTINATION"))
         End Sub)
         Go(Sub(f) f.btnSrvRegist.PerformClick())
-        Chk(Sub(f) f.Close())
+        Go(Sub(f) f.Close())
         RunMenu()
         Assert.Equal("公共機関での各種手続｜市役所", Query("SELECT SRV_NAIYO FROM TBD007_SRVTEIKYO_JISSEKI"))
     End Sub
