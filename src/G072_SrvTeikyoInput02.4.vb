@@ -14,7 +14,7 @@ Partial Public Class G072_SrvTeikyoInput02
     ''' </summary>
     ''' <param name="sender">イベントソース</param>
     ''' <param name="e">イベント引数</param>
-    Private Sub dgvMeisai_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs, Optional ByRef PasteFlg As Boolean = False, Optional ByRef PasteRow As Integer = 0, Optional ByRef PasteCol As Integer = 0)
+    Private Sub dgvMeisai_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs, Optional ByRef PasteFlg As Boolean = False, Optional ByRef PasteRow As Integer = 0, Optional ByRef PasteCol As Integer = 0) Handles dgvMeisai.CellEndEdit
 
         ' Every Exit Sub below still runs the Finally block. Totals are recalculated and Editflg
         ' is set even when an input is rejected and cleared.
@@ -580,6 +580,13 @@ Partial Public Class G072_SrvTeikyoInput02
                     End If
 
                 End If
+            End If
+
+            '請求サービス（Mono では選択後の値が表示文字列 TEXT_M になるため、コード VALUE_M に戻す）
+            If dgvMeisai.Columns(iCol).HeaderCell.Value = "請求サービス" Then
+                For Each itm As DataRowView In CType(dgvMeisai.Rows(iRow).Cells("SEIKYU_SRV"), DataGridViewComboBoxCell).Items
+                    If itm("TEXT_M").ToString.Equals(CStr(dgvMeisai.Rows(iRow).Cells("SEIKYU_SRV").Value)) Then dgvMeisai.Rows(iRow).Cells("SEIKYU_SRV").Value = itm("VALUE_M")
+                Next
             End If
 
             '送迎入力時
