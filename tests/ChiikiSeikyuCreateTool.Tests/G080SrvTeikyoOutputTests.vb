@@ -39,7 +39,7 @@ Public Class G080SrvTeikyoOutputTests
     End Sub
 
     Private Shared Sub OpenG080(ui As UiDriver, ParamArray steps() As Steps)
-        ui.OnForm(Of G020_Menu)(Sub(m) Post(m, AddressOf m.btnG080.PerformClick))
+        ui.OnForm(Of G020_Menu)(Sub(m) m.btnG080.PerformClick())
         For Each s In steps : ui.OnForm(Of G080)(Sub(f) s(f)) : Next
     End Sub
 
@@ -52,16 +52,11 @@ Public Class G080SrvTeikyoOutputTests
         ui.Run(New G020_Menu)
     End Sub
 
-    ''' <summary>画面の操作をメッセージループから実行する（モーダル画面やメッセージを開く操作は手順の外で動かす）</summary>
-    Private Shared Sub Post(c As Control, act As Action)
-        c.BeginInvoke(act)
-    End Sub
-
     ''' <summary>準備してからボタンを押す手順</summary>
     Private Shared Function Press(btn As Func(Of G080, Button), prepare As Steps) As Steps
         Return Sub(f)
             prepare(f)
-            Post(f, AddressOf btn(f).PerformClick)
+            btn(f).PerformClick()
         End Sub
     End Function
 
@@ -165,14 +160,14 @@ Public Class G080SrvTeikyoOutputTests
             g.DialogResult = DialogResult.Cancel
         End Sub
         Using ui As New UiDriver
-            OpenG080(ui, SearchAll, Sub(f) Post(f, Sub() ClickCell(f, 1, 0)))
+            OpenG080(ui, SearchAll, Sub(f) ClickCell(f, 1, 0))
             ui.OnForm(Of G071_SrvTeikyoInput01)(Sub(g)
                 Query("INSERT INTO TBD007_SRVTEIKYO_JISSEKI VALUES " & Rec("202406", "271021", "0000000001", "01", "1", "3", "A00001", "S00001|0100|0100|0000", "", "", "1") & ";")
                 look(g, g.pSrvTeikyoYM, g.pSyokisaiCityNo, g.pJksyNo)
             End Sub)
             ui.OnForm(Of G080)(Sub(f)
                 Assert.Equal("202404,202405,202405,202406", Col(f, "SVC_YM"))
-                Post(f, Sub() ClickCell(f, 1, 2))
+                ClickCell(f, 1, 2)
             End Sub)
             ui.OnForm(Of G072_SrvTeikyoInput02)(Sub(g) look(g, g.pSrvTeikyoYM, g.pSyokisaiCityNo, g.pJksyNo))
             CloseG080(ui)
