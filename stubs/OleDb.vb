@@ -13,7 +13,7 @@
 '   #yyyy/mm/dd# の日付リテラルは書き換えない (値はパラメータで渡すこと)。"..." も '...' に変えない
 '   (SQLite は同名の列が無いときだけ文字列として読む。文字列は '...' で書くこと)。
 ' ・ALTER TABLE t ALTER COLUMN c 型 は、新しい型の表を作り、行を写し、元の表を削除して改名する。
-' ・Access の関数 (SqliteFunction で登録): NZ, FORMAT, MID, LEFT, RIGHT, LEN, CSTR, CLNG, CINT, CDBL,
+' ・Access の関数 (SqliteFunction で登録): NZ, NOW, FORMAT, MID, LEFT, RIGHT, LEN, CSTR, CLNG, CINT, CDBL,
 '   VAL, INSTR。IIF と TRIM は SQLite 自身の iif() / trim() を使う。
 Imports System.Globalization
 Imports System.Text.RegularExpressions
@@ -464,6 +464,15 @@ Namespace Global.System.Data.OleDb
             Protected Overrides Function Calculate(ByVal args() As Object) As Object
                 If Not IsDBNull(args(0)) Then Return args(0)
                 Return If(args.Length > 1, args(1), "")
+            End Function
+        End Class
+
+        ' Now(): 現在日時を日付文字列で返す (FORMAT がそのまま読める形)
+        <SqliteFunction(Name:="NOW", Arguments:=0, FuncType:=FunctionType.Scalar)>
+        Friend Class NowFunction
+            Inherits AceFunction
+            Protected Overrides Function Calculate(ByVal args() As Object) As Object
+                Return Date.Now.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
             End Function
         End Class
 
