@@ -77,8 +77,16 @@ Public Class UiDriver
     Private ReadOnly deadline As Date = Now.AddSeconds(60)
     Private failure As Exception
 
+    Private idleSeen As Boolean
+
     Public Sub New()
+        AddHandler Application.Idle, AddressOf OnIdle
         tmr.Start()
+    End Sub
+
+    ' 画面の二度押し防止フラグは Idle で戻るので、前の手順の後に Idle が来てから次の手順を実行する
+    Private Sub OnIdle(sender As Object, e As EventArgs)
+        idleSeen = True
     End Sub
 
     ''' <summary>次の確認（Q）メッセージへの答え。既定は OK。</summary>
@@ -111,7 +119,8 @@ Public Class UiDriver
             If steps.Count = 0 Then Return
             ' 手順実行中のフォーム（その手順が開いた画面やメッセージを待っている）には次の手順を重ねない
             Dim target = forms.FirstOrDefault(Function(f) steps.Peek().Key.IsInstanceOfType(f) AndAlso Not running.Contains(f))
-            If target Is Nothing Then Return
+            If target Is Nothing OrElse Not idleSeen Then Return
+            idleSeen = False
             Dim act = steps.Dequeue().Value
             running.Add(target)
             ' タイマーの Tick の中では入れ子のモーダル中に Tick が来ないので、メッセージループから実行する
@@ -147,6 +156,7 @@ Public Class UiDriver
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.Idle, AddressOf OnIdle
         tmr.Stop()
         tmr.Dispose()
     End Sub
