@@ -8,14 +8,6 @@ Public Class G060TaniCntTests
     Private Shared ReadOnly SampleDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Sample")
     Private Const Cols As String = "OFFICE_NO, KETTEI_SEIKYU_KBN, CITY_NO, SRV_KIND_CD, KETTEI_SRV_CD, SEIKYU_SRV_CD"
 
-    ''' <summary>
-    ''' ボタンを押す。手順の刻みの外で押すので、開いた画面やメッセージの間も UiDriver の刻みが進む
-    ''' （Mono のタイマーは刻みの処理中に次の刻みを出さない）
-    ''' </summary>
-    Private Shared Sub Click(b As Button)
-        b.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
-    End Sub
-
     Private Shared Function Sample(city As String) As String
         Return Path.Combine(SampleDir, "TaniCnt_" & city & ".csv")
     End Function
@@ -35,14 +27,14 @@ Public Class G060TaniCntTests
     Private Shared Sub Import(ui As UiDriver, filePath As String, Optional check As Action = Nothing)
         ui.OnForm(Of G060_TaniCnt)(Sub(f)
                                        f.txtImportFilePath.Text = filePath
-                                       Click(f.btnImport)
+                                       f.btnImport.PerformClick()
                                    End Sub)
         If check IsNot Nothing Then ui.OnForm(Of G060_TaniCnt)(Sub(f) check())
     End Sub
 
     ''' <summary>メニューから単位数表マスタ取込を開き、手順のあと閉じるでメニューへ戻り、メニューを閉じる</summary>
     Private Shared Sub RunFromMenu(ui As UiDriver, steps As Action)
-        ui.OnForm(Of G020_Menu)(Sub(m) Click(m.btnG060))
+        ui.OnForm(Of G020_Menu)(Sub(m) m.btnG060.PerformClick())
         steps()
         ui.OnForm(Of G060_TaniCnt)(Sub(f) f.btnClose.PerformClick())
         ui.OnForm(Of G020_Menu)(Sub(m) m.Close())
@@ -116,7 +108,7 @@ Public Class G060TaniCntTests
         NewLoggedInAppDir()
         Dim back As Boolean
         Using ui As New UiDriver
-            ui.OnForm(Of G020_Menu)(Sub(m) Click(m.btnG060))
+            ui.OnForm(Of G020_Menu)(Sub(m) m.btnG060.PerformClick())
             ui.OnForm(Of G060_TaniCnt)(Sub(f) f.btnClose.PerformClick())
             ui.OnForm(Of G020_Menu)(Sub(m)
                                         back = Not Application.OpenForms.OfType(Of G060_TaniCnt).Any()
