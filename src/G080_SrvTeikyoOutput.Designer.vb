@@ -1022,7 +1022,7 @@ Partial Class G080_SrvTeikyoOutput
         'G080_SrvTeikyoOutput
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 18.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1197, 671)
         Me.Controls.Add(Me.cmbSeikyuGG)
         Me.Controls.Add(Me.cmbOutSts)

@@ -63,7 +63,7 @@ Partial Class G081_Process
         'G081_Process
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(394, 171)
         Me.Controls.Add(Me.txtPrecess)
         Me.Controls.Add(Me.txtTitle)

@@ -9,7 +9,7 @@ Public Class G080SrvTeikyoOutputTests
     Private Shared OutDir As String
     Private Delegate Sub Steps(f As G080)
 
-    ' 実績: 令和6年4月 都島区 移動支援 2行、5月 豊中市 移動支援（作成済）、5月 島本町 日中一時 1行（+送迎の加算行）
+    ' 実績: 令和6年4月 都島区 移動支援 2行、5月 豊中市 移動支援（作成済）、5月 島本町 日中一時 1行（+送迎の加算行）、単位数は決定と請求の 2 区分
     Private Shared Sub Setup()
         NewLoggedInAppDir()
         OutDir = Path.Combine(gExePath, "out")
@@ -18,8 +18,9 @@ Public Class G080SrvTeikyoOutputTests
         Query($"INSERT INTO TBD002_OFFICE_CITY VALUES ('{o}','271021'),('{o}','273011'),('{o}','272035');" &
               $"INSERT INTO TBD003_JKSY_KIHON VALUES ('{o}','271021','0000000001','ﾄﾞｳｼﾞﾏ','都島太郎','','','ｼﾞﾄﾞｳ','','','')," &
               $"('{o}','273011','0000000002','ｼﾏﾓﾄ','島本次郎','','','','','',''),('{o}','272035','0000000003','ﾄﾖﾅｶ','豊中三郎','','','','','','');" &
-              "INSERT INTO TBD006_TANI_CNT (OFFICE_NO, CITY_NO, SRV_KIND_CD, KETTEI_SRV_CD, SEIKYU_SRV_CD, SEIKYU_SRV_NAME, YUKOKIKAN_STR_YMD, YUKOKIKAN_END_YMD) VALUES " &
-              $"('{o}','271007','01','A00001','S00001','移動身体介護','20240101','99991231'),('{o}','273011','02','B00001','S00002','日中一時４時間','20240101','99991231');" &
+              "INSERT INTO TBD006_TANI_CNT (OFFICE_NO, KETTEI_SEIKYU_KBN, CITY_NO, SRV_KIND_CD, KETTEI_SRV_CD, SEIKYU_SRV_CD, SEIKYU_SRV_NAME, YUKOKIKAN_STR_YMD, YUKOKIKAN_END_YMD) VALUES " &
+              $"('{o}','1','271007','01','A00001','','','20240101','99991231'),('{o}','2','271007','01','A00001','S00001','移動身体介護','20240101','99991231')," &
+              $"('{o}','1','273011','02','B00001','','','20240101','99991231'),('{o}','2','273011','02','B00001','S00002','日中一時４時間','20240101','99991231');" &
               "INSERT INTO TBD007_SRVTEIKYO_JISSEKI VALUES " & String.Join(",",
               Rec("202404", "271021", "0000000001", "01", "1", "1", "A00001", "S00001|0130|0150|0000", "", "趣味・買物・レジャー｜スーパー", "1"),
               Rec("202404", "271021", "0000000001", "01", "2", "2", "A00001", "S00001|0200|0200|0030", "", "その他｜公園", "1"),
@@ -87,6 +88,7 @@ Public Class G080SrvTeikyoOutputTests
         Dim items = Function(c As ComboBox, i As Integer) String.Join(",", c.Items.Cast(Of DataRowView).Select(Function(r) r(i)))
         Using ui As New UiDriver
             RunG080(ui, Sub(f)
+                Assert.Equal(New Drawing.Size(1197, 671), f.ClientSize) ' 設計どおりの大きさ（フォントで縮めない）
                 Assert.Equal(ym(Now.AddMonths(-1)), f.cmbSvcYMSt_GG.SelectedValue & f.txtSvcYMSt_YY.Text & "/" & f.txtSvcYMSt_MM.Text)
                 Assert.Equal(ym(Now.AddMonths(-1)), f.cmbSvcYMEnd_GG.SelectedValue & f.txtSvcYMEnd_YY.Text & "/" & f.txtSvcYMEnd_MM.Text)
                 Assert.Equal(ym(Now), f.cmbSeikyuGG.SelectedValue & f.txtSeikyuYY.Text & "/" & f.txtSeikyuMM.Text)
