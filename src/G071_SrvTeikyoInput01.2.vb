@@ -90,7 +90,7 @@ Partial Public Class G071_SrvTeikyoInput01
                     '終了時刻
                     dgvMeisai.Rows(rowIdx).Cells("SRV_END_TIME").Value = dtMeisai.Rows(rowIdx).Item("SRV_END_TIME").ToString
                     '翌日フラグ
-                    dgvMeisai.Rows(rowIdx).Cells("NEXT_DAY").Value = dtMeisai.Rows(rowIdx).Item("NEXTDAY_FLG").ToString
+                    dgvMeisai.Rows(rowIdx).Cells("NEXT_DAY").Value = dtMeisai.Rows(rowIdx).Item("NEXTDAY_FLG").ToString = "1"
                     '外出先/内容
                     dgvMeisai.Rows(rowIdx).Cells("GO_OUT").Value = dtMeisai.Rows(rowIdx).Item("SRV_NAIYO").ToString
                     'サービス提供者

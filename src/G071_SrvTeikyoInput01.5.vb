@@ -269,7 +269,7 @@ Partial Public Class G071_SrvTeikyoInput01
             If dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Selected Then
                 Exit Sub
             ElseIf selRows = 1 Or dgvMeisai.SelectedCells.Count = 1 Then
-                dgvMeisai.Rows.RemoveAt(dgvMeisai.CurrentCell.RowIndex)
+                dgvMeisai.Rows.RemoveAt(If(selRows = 1, dgvMeisai.SelectedRows(0).Index, dgvMeisai.CurrentCell.RowIndex))
             ElseIf selRows > 1 Then
 
                 For Each Row As DataGridViewRow In dgvMeisai.SelectedRows
@@ -495,7 +495,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         ' Column 0 keeps the number just assigned. Column 9 is restored further
                         ' down, after its list has been rebuilt.
                         If j <> 0 And j <> 9 Then
-                            dgvMeisai.Rows(index).Cells(j).Value = RowCopyDate(i, j)
+                            dgvMeisai.Rows(index).Cells(j).Value = If(j = dgvMeisai.Columns("NEXT_DAY").Index, CBool(RowCopyDate(i, j)), RowCopyDate(i, j))
                         End If
                     Next
 
@@ -631,7 +631,7 @@ Partial Public Class G071_SrvTeikyoInput01
             ' The 請求サービス column is refused even when it is the column that was copied.
             If CStr(dgvMeisai.Columns.Item(index).HeaderCell.Value) <> "請求サービス" Then
                 If gCopyColNo = index Then
-                    dgvMeisai.Rows(indexRow).Cells(index).Value = ItemCopyDate
+                    dgvMeisai.Rows(indexRow).Cells(index).Value = If(index = dgvMeisai.Columns("NEXT_DAY").Index, CBool(ItemCopyDate), ItemCopyDate)
                     ' A non-blank value pasted into column 8 rebuilds that row's service list from
                     ' the pasted value.
                     If index = 8 AndAlso Not String.IsNullOrWhiteSpace(ItemCopyDate) Then

@@ -63,7 +63,7 @@ Partial Public Class G072_SrvTeikyoInput02
                     dgvMeisai.Rows(rowIdx).Cells("DAY").Value = seikyuSrvDT.Rows(rowIdx)("DAY").ToString
                     dgvMeisai.Rows(rowIdx).Cells("SRV_STA_TIME").Value = seikyuSrvDT.Rows(rowIdx)("SRV_STR_TIME").ToString
                     dgvMeisai.Rows(rowIdx).Cells("SRV_END_TIME").Value = seikyuSrvDT.Rows(rowIdx)("SRV_END_TIME").ToString
-                    dgvMeisai.Rows(rowIdx).Cells("NEXT_DAY").Value = seikyuSrvDT.Rows(rowIdx)("NEXTDAY_FLG").ToString
+                    dgvMeisai.Rows(rowIdx).Cells("NEXT_DAY").Value = seikyuSrvDT.Rows(rowIdx)("NEXTDAY_FLG").ToString = "1"
                     dgvMeisai.Rows(rowIdx).Cells("SRVTEIKYO_NAME").Value = seikyuSrvDT.Rows(rowIdx)("SRV_TEIKYO_NAME").ToString
 
                     'WEEK列

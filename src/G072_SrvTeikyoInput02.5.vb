@@ -530,7 +530,7 @@ Partial Public Class G072_SrvTeikyoInput02
                     'No.と請求サービス以外をコピーする
                     For j As Integer = 0 To colcnt - 1
                         If j <> 0 And j <> seikyuCol Then
-                            dgvMeisai.Rows(index).Cells(j).Value = RowCopyDate(i, j)
+                            dgvMeisai.Rows(index).Cells(j).Value = If(j = dgvMeisai.Columns("NEXT_DAY").Index, CBool(RowCopyDate(i, j)), RowCopyDate(i, j))
                         End If
                     Next
 
@@ -618,7 +618,7 @@ Partial Public Class G072_SrvTeikyoInput02
             If dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Selected Then
                 Exit Sub
             ElseIf selRows = 1 Or dgvMeisai.SelectedCells.Count = 1 Then
-                dgvMeisai.Rows.RemoveAt(dgvMeisai.CurrentCell.RowIndex)
+                dgvMeisai.Rows.RemoveAt(If(selRows = 1, dgvMeisai.SelectedRows(0).Index, dgvMeisai.CurrentCell.RowIndex))
             ElseIf selRows > 1 Then
                 For Each Row As DataGridViewRow In dgvMeisai.SelectedRows
                     If Row.IsNewRow = False Then
@@ -844,7 +844,7 @@ Partial Public Class G072_SrvTeikyoInput02
             Dim indexRow As Integer = dgvMeisai.CurrentCell.RowIndex
             If CStr(dgvMeisai.Columns.Item(index).HeaderCell.Value) <> "請求サービス" Then
                 If gCopyColNo = index Then
-                    dgvMeisai.Rows(indexRow).Cells(index).Value = ItemCopyDate
+                    dgvMeisai.Rows(indexRow).Cells(index).Value = If(index = dgvMeisai.Columns("NEXT_DAY").Index, CBool(ItemCopyDate), ItemCopyDate)
                     '算定時間を貼り付けた場合は請求サービスのコンボを作成する
                     If index = dgvMeisai.Columns("SANTEI_TIME_NUM").Index AndAlso Not String.IsNullOrWhiteSpace(ItemCopyDate) Then
                         Call SetCmbSeikyuSrv(indexRow, ItemCopyDate)

@@ -77,8 +77,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{OfficeNo}','271021','{No}','110001','2
         Dim g = s.dgvJksyInfoList
         Dim r = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("SYOKISAI_CITY_NO").Value = city AndAlso x.Cells("JKSY_NO").Value = no)
         Dim c = g.GetCellDisplayRectangle(g.Columns("LNK").Index, r.Index, False)
-        Dim p = g.PointToScreen(New Drawing.Point(c.X + c.Width \ 2, c.Y + c.Height \ 2))
-        Process.Start("xdotool", $"mousemove {p.X} {p.Y} click 1").WaitForExit()
+        MouseClick(g, c.X + c.Width \ 2, c.Y + c.Height \ 2)
     End Sub
 
     <Fact>

@@ -311,6 +311,41 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
+    Public Sub J10_行見出しで選んだ行を行削除する()
+        Start()
+        FillRow(0, "5", "1.5")
+        FillRow(1, "6", "1")
+        Go(Sub(f) f.dgvMeisai.CurrentCell = f.dgvMeisai.Rows(2).Cells(1))
+        Go(Sub(f) MouseClick(f.dgvMeisai, 15, f.dgvMeisai.GetRowDisplayRectangle(0, False).Y + 10))
+        Go(Sub(f) f.btnRowDel.PerformClick())
+        Go(Sub(f)
+            Assert.Equal("6 ", String.Join(" ", {0, 1}.Select(Function(r) Cells(f, r, "DAY"))))
+            f.Close()
+        End Sub)
+        RunMenu()
+    End Sub
+
+    <Fact>
+    Public Sub J11_翌日の行は読み込みと行貼り付けでもチェックを表示し登録で1を書く()
+        AddRecipient()
+        AddRecords("202404", "161003|0130|0150|0000")
+        Query("UPDATE TBD007_SRVTEIKYO_JISSEKI SET SRV_STR_TIME = '23:30', SRV_END_TIME = '01:00', NEXTDAY_FLG = '1'")
+        Go(Sub(f)
+            Assert.Equal(True, f.dgvMeisai.Rows(0).Cells("NEXT_DAY").FormattedValue)
+            Pick(f, {0, 1}) : f.btnRowCopy.PerformClick()
+            Pick(f, {0, 1}) : f.btnRowPast.PerformClick()
+            Assert.Equal(True, f.dgvMeisai.Rows(0).Cells("NEXT_DAY").FormattedValue)
+            f.btnSrvRegist.PerformClick()
+            f.btnSrvClose.PerformClick()
+        End Sub)
+        Dim g071 As New F71 With {.pSrvTeikyoYM = "202404", .pSyokisaiCityNo = "272035", .pJksyNo = No}
+        g071.ShowDialog(New G080_SrvTeikyoOutput)
+        ui.Check()
+        Assert.Equal({"Q001", "I001"}, ui.Messages)
+        Assert.Equal("1" & vbLf & "1", Query("SELECT NEXTDAY_FLG FROM TBD007_SRVTEIKYO_JISSEKI ORDER BY ROW_NO * 1"))
+    End Sub
+
+    <Fact>
     Public Sub J9_大阪市の外出目的と行き先()
         Start("271021", "271007")
         FillRow(0, "5", "1.5")

@@ -291,4 +291,37 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
            End Sub)
         RunFromG080(ym, "273011")
     End Sub
+
+    <Fact>
+    Public Sub J8_行見出しで選んだ行を行削除する()
+        Start()
+        FillRow(0, "3", "4")
+        FillRow(1, "4", "4")
+        Go(Sub(f) f.dgvMeisai.CurrentCell = f.dgvMeisai.Rows(2).Cells(1))
+        Go(Sub(f) MouseClick(f.dgvMeisai, 15, f.dgvMeisai.GetRowDisplayRectangle(0, False).Y + 10))
+        Go(Sub(f) f.btnRowDel.PerformClick())
+        Go(Sub(f)
+               Assert.Equal("4 ", String.Join(" ", {0, 1}.Select(Function(r) Cells(f, r, "DAY"))))
+               f.Close()
+           End Sub)
+        RunMenu()
+    End Sub
+
+    <Fact>
+    Public Sub J9_翌日の行は読み込みと行貼り付けでもチェックを表示し登録で1を書く()
+        Seed("272035")
+        AddRecords("202404", "029101|0400|0400|")
+        Query("UPDATE TBD007_SRVTEIKYO_JISSEKI SET SRV_STR_TIME = '22:00', SRV_END_TIME = '02:00', NEXTDAY_FLG = '1'")
+        Go(Sub(f)
+               Assert.Equal(True, f.dgvMeisai.Rows(0).Cells("NEXT_DAY").FormattedValue)
+               Pick(f, {0, 1}) : f.btnRowCopy.PerformClick()
+               Pick(f, {0, 1}) : f.btnRowPast.PerformClick()
+               Assert.Equal(True, f.dgvMeisai.Rows(0).Cells("NEXT_DAY").FormattedValue)
+               f.btnSrvRegist.PerformClick()
+               f.btnSrvClose.PerformClick()
+           End Sub)
+        RunFromG080("202404", "272035")
+        Assert.Equal({"Q001", "I001"}, ui.Messages)
+        Assert.Equal("1" & vbLf & "1", Query("SELECT NEXTDAY_FLG FROM TBD007_SRVTEIKYO_JISSEKI ORDER BY ROW_NO * 1"))
+    End Sub
 End Class

@@ -59,6 +59,12 @@ Public Module TestEnv
     Public Function Query(sql As String) As String
         Return RunSqlite(Path.Combine(gExePath, "Data", "CSCTDATA.accdb"), sql)
     End Function
+
+    ''' <summary>コントロール上の点を実際のマウス操作（xdotool）でクリックする</summary>
+    Public Sub MouseClick(c As Control, x As Integer, y As Integer)
+        Dim p = c.PointToScreen(New Drawing.Point(x, y))
+        Process.Start("xdotool", $"mousemove {p.X} {p.Y} click 1").WaitForExit()
+    End Sub
 End Module
 
 ''' <summary>
