@@ -8,13 +8,11 @@
 ' ・"?" パラメータは位置で結び付ける。
 ' ・SQL の書き換え (文字列 '...' "..." と [名前] の外側のみ):
 '     &        → ||          (Access の文字列連結。Null の扱いと優先順位は SQLite の || のまま)
-'     LEFT(    → [LEFT](     (SQLite では LEFT/RIGHT がキーワードのため関数名を括弧で囲む)
-'     RIGHT(   → [RIGHT](
 '   #yyyy/mm/dd# の日付リテラルは書き換えない (値はパラメータで渡すこと)。"..." も '...' に変えない
 '   (SQLite は同名の列が無いときだけ文字列として読む。文字列は '...' で書くこと)。
 ' ・ALTER TABLE t ALTER COLUMN c 型 は、新しい型の表を作り、行を写し、元の表を削除して改名する。
-' ・Access の関数 (SqliteFunction で登録): NZ, NOW, FORMAT, MID, LEFT, RIGHT, LEN, CSTR, CLNG, CINT, CDBL,
-'   VAL, INSTR。IIF と TRIM は SQLite 自身の iif() / trim() を使う。
+' ・Access の関数 (SqliteFunction で登録): NOW, FORMAT, MID, CSTR, INSTR。IIF と TRIM は SQLite 自身の
+'   iif() / trim() を使う。
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -294,23 +292,6 @@ Namespace Global.System.Data.OleDb
                 ElseIf c = "&"c Then
                     tResult.Append("||")
                     i += 1
-                ElseIf Char.IsLetter(c) OrElse c = "_"c Then
-                    Dim tEnd As Integer = i
-                    While tEnd < sql.Length AndAlso (Char.IsLetterOrDigit(sql(tEnd)) OrElse sql(tEnd) = "_"c)
-                        tEnd += 1
-                    End While
-                    Dim tWord As String = sql.Substring(i, tEnd - i)
-                    Dim tNext As Integer = tEnd
-                    While tNext < sql.Length AndAlso Char.IsWhiteSpace(sql(tNext))
-                        tNext += 1
-                    End While
-                    If (String.Equals(tWord, "LEFT", StringComparison.OrdinalIgnoreCase) OrElse String.Equals(tWord, "RIGHT", StringComparison.OrdinalIgnoreCase)) _
-                        AndAlso tNext < sql.Length AndAlso sql(tNext) = "("c Then
-                        tResult.Append("[").Append(tWord).Append("]")
-                    Else
-                        tResult.Append(tWord)
-                    End If
-                    i = tEnd
                 Else
                     tResult.Append(c)
                     i += 1
@@ -458,15 +439,6 @@ Namespace Global.System.Data.OleDb
             Protected MustOverride Function Calculate(ByVal args() As Object) As Object
         End Class
 
-        <SqliteFunction(Name:="NZ", Arguments:=-1, FuncType:=FunctionType.Scalar)>
-        Friend Class Nz
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If Not IsDBNull(args(0)) Then Return args(0)
-                Return If(args.Length > 1, args(1), "")
-            End Function
-        End Class
-
         ' Now(): 現在日時を日付文字列で返す (FORMAT がそのまま読める形)
         <SqliteFunction(Name:="NOW", Arguments:=0, FuncType:=FunctionType.Scalar)>
         Friend Class NowFunction
@@ -483,33 +455,6 @@ Namespace Global.System.Data.OleDb
                 If IsDBNull(args(0)) Then Return DBNull.Value
                 If args.Length > 2 Then Return Strings.Mid(CStr(args(0)), CInt(args(1)), CInt(args(2)))
                 Return Strings.Mid(CStr(args(0)), CInt(args(1)))
-            End Function
-        End Class
-
-        <SqliteFunction(Name:="LEFT", Arguments:=2, FuncType:=FunctionType.Scalar)>
-        Friend Class LeftFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Return DBNull.Value
-                Return Strings.Left(CStr(args(0)), CInt(args(1)))
-            End Function
-        End Class
-
-        <SqliteFunction(Name:="RIGHT", Arguments:=2, FuncType:=FunctionType.Scalar)>
-        Friend Class RightFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Return DBNull.Value
-                Return Strings.Right(CStr(args(0)), CInt(args(1)))
-            End Function
-        End Class
-
-        <SqliteFunction(Name:="LEN", Arguments:=1, FuncType:=FunctionType.Scalar)>
-        Friend Class LenFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Return DBNull.Value
-                Return CStr(args(0)).Length
             End Function
         End Class
 
@@ -533,48 +478,7 @@ Namespace Global.System.Data.OleDb
             End Function
         End Class
 
-        ''' <summary>Access の Long は 32 ビット (VB の Integer)</summary>
-        <SqliteFunction(Name:="CLNG", Arguments:=1, FuncType:=FunctionType.Scalar)>
-        Friend Class CLngFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Throw NullUseError()
-                Return CInt(args(0))
-            End Function
-        End Class
-
-        ''' <summary>Access の Integer は 16 ビット</summary>
-        <SqliteFunction(Name:="CINT", Arguments:=1, FuncType:=FunctionType.Scalar)>
-        Friend Class CIntFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Throw NullUseError()
-                Return CShort(args(0))
-            End Function
-        End Class
-
-        <SqliteFunction(Name:="CDBL", Arguments:=1, FuncType:=FunctionType.Scalar)>
-        Friend Class CDblFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Throw NullUseError()
-                Return CDbl(args(0))
-            End Function
-        End Class
-
-        <SqliteFunction(Name:="VAL", Arguments:=1, FuncType:=FunctionType.Scalar)>
-        Friend Class ValFunction
-            Inherits AceFunction
-            Protected Overrides Function Calculate(ByVal args() As Object) As Object
-                If IsDBNull(args(0)) Then Throw NullUseError()
-                Return Conversion.Val(CStr(args(0)))
-            End Function
-        End Class
-
-        ''' <summary>
-        ''' Format(値[, 書式])。書式に日付の記号 (y m d h n s g e a) があれば日付として、無ければ
-        ''' 数値の書式 (0 # , . %) として整える。日付の値は日付文字列か日付のシリアル値。
-        ''' </summary>
+        ''' <summary>Format(値[, 書式]): 日付文字列の値を Access の日付書式で整える (日付でなければそのまま)</summary>
         <SqliteFunction(Name:="FORMAT", Arguments:=-1, FuncType:=FunctionType.Scalar)>
         Friend Class FormatFunction
             Inherits AceFunction
@@ -582,43 +486,13 @@ Namespace Global.System.Data.OleDb
                 Dim tValue As Object = args(0)
                 If IsDBNull(tValue) Then Return DBNull.Value
                 Dim tFormat As String = If(args.Length > 1 AndAlso Not IsDBNull(args(1)), CStr(args(1)), "")
-                If tFormat = "" Then Return CStr(tValue)
-                Dim tNumber As Decimal
-                Dim tIsNumber As Boolean = TypeOf tValue Is Long OrElse TypeOf tValue Is Double _
-                    OrElse Decimal.TryParse(CStr(tValue), NumberStyles.Float, CultureInfo.InvariantCulture, tNumber)
-                If HasDateToken(tFormat) Then
-                    Dim tDate As Date
-                    If tIsNumber Then
-                        tDate = Date.FromOADate(Convert.ToDouble(tValue))
-                    ElseIf Not Date.TryParse(CStr(tValue), CultureInfo.InvariantCulture, DateTimeStyles.None, tDate) Then
-                        Return CStr(tValue)
-                    End If
-                    Return FormatDate(tDate, tFormat)
-                End If
-                If Not tIsNumber Then Return CStr(tValue)
-                Return Convert.ToDecimal(tValue, CultureInfo.InvariantCulture).ToString(tFormat, CultureInfo.InvariantCulture)
+                Dim tDate As Date
+                If tFormat = "" OrElse Not Date.TryParse(CStr(tValue), CultureInfo.InvariantCulture, DateTimeStyles.None, tDate) Then Return CStr(tValue)
+                Return FormatDate(tDate, tFormat)
             End Function
         End Class
 
         Private Const DateTokens As String = "ymdhnsgea"
-
-        Private Shared Function HasDateToken(ByVal format As String) As Boolean
-            Dim i As Integer = 0
-            While i < format.Length
-                Dim c As Char = Char.ToLowerInvariant(format(i))
-                If c = """"c Then
-                    Dim tEnd As Integer = format.IndexOf(""""c, i + 1)
-                    i = If(tEnd < 0, format.Length, tEnd + 1)
-                ElseIf c = "\"c Then
-                    i += 2
-                ElseIf DateTokens.IndexOf(c) >= 0 Then
-                    Return True
-                Else
-                    i += 1
-                End If
-            End While
-            Return False
-        End Function
 
         ''' <summary>
         ''' Access の日付書式: yyyy yy y(年内の日) / m mm mmm mmmm / d dd ddd dddd / h hh / n nn
