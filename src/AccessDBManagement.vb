@@ -154,9 +154,13 @@ Module AccessDBManagement
                             ' OleDb binds "?" by position, and the INSERT has no column list, so
                             ' the master's column order must match the DDL's.
                             inssql = inssql & "?,"
-                            ' Every value is sent as text. DBNull becomes an empty string, and the
-                            ' provider converts each value to its column type.
-                            cmdInsert.Parameters.AddWithValue("@p" & c, cDataTable.Rows(i).Item(c).ToString())
+                            ' Every non-null value is sent as text, and the provider converts each
+                            ' value to its column type. DBNull is passed through as a null.
+                            If IsDBNull(cDataTable.Rows(i).Item(c)) Then
+                                cmdInsert.Parameters.AddWithValue("@p" & c, DBNull.Value)
+                            Else
+                                cmdInsert.Parameters.AddWithValue("@p" & c, cDataTable.Rows(i).Item(c).ToString())
+                            End If
                         Next c
                         If inssql.EndsWith(",") = True Then inssql = inssql.Substring(0, inssql.Length - 1)
                         inssql = "INSERT INTO [" & TableName & "] VALUES (" & inssql & ")"
