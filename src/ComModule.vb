@@ -171,6 +171,8 @@ Friend Module ComModule
 
             dtDataTable.AcceptChanges()
 
+            Return True
+
         Catch ex As Exception
             Throw ex
         End Try
