@@ -77,13 +77,16 @@ Namespace Common.Config
 
             Catch ex As Exception
                 System.Console.Write(ex.ToString)
+                Throw
             End Try
         End Function
 
         Public Function SetValue(ByVal KeyWord As String, ByVal Value As String) As Boolean Implements  _
             IConf.SetValue
 
-            mXmlConf.SelectSingleNode(KeyWord).InnerText = Value
+            Dim tXmlNode As System.Xml.XmlNode = mXmlConf.SelectSingleNode(KeyWord)
+            If tXmlNode Is Nothing Then Return False
+            tXmlNode.InnerText = Value
             Return True
 
         End Function
@@ -92,7 +95,7 @@ Namespace Common.Config
             Dim tXmlNodeList As System.Xml.XmlNodeList
             tXmlNodeList = mXmlConf.SelectNodes(KeyWord)
             Dim i As Integer
-            Dim tArrayString() As String
+            Dim tArrayString() As String = New String() {}
             For i = 0 To tXmlNodeList.Count - 1
                 ReDim Preserve tArrayString(i)
                 tArrayString(i) = tXmlNodeList.Item(i).InnerText
