@@ -176,6 +176,11 @@ Namespace Global.System.Data.OleDb
             ParameterName = name
             Me.Value = value
         End Sub
+
+        ''' <summary>型と長さは SQLite では値から決まるため保持しない</summary>
+        Public Sub New(ByVal name As String, ByVal type As OleDbType, Optional ByVal size As Integer = 0)
+            ParameterName = name
+        End Sub
     End Class
 
     Public Class OleDbParameterCollection

@@ -45,7 +45,7 @@ Namespace Common.DataBase
             If IsNothing(myTrans) = True Then
                 myTrans = myConnection.BeginTransaction()
             Else
-                Err.Raise(-9999, "トランザクションは既に開始されています")
+                Err.Raise(-9999, , "トランザクションは既に開始されています")
             End If
             Return True
         End Function
@@ -55,7 +55,7 @@ Namespace Common.DataBase
         Public Function Commit() As Boolean Implements  _
             IDataBase.Commit
             If IsNothing(myTrans) Then
-                Err.Raise(-9999, "トランザクションは開始されていません")
+                Err.Raise(-9999, , "トランザクションは開始されていません")
             Else
                 myTrans.Commit()
                 myTrans = Nothing
@@ -68,7 +68,7 @@ Namespace Common.DataBase
         Public Function Rollback() As Boolean Implements  _
             IDataBase.Rollback
             If IsNothing(myTrans) Then
-                Err.Raise(-9999, "トランザクションは開始されていません")
+                Err.Raise(-9999, , "トランザクションは開始されていません")
             Else
                 myTrans.Rollback()
                 myTrans = Nothing
@@ -113,52 +113,58 @@ Namespace Common.DataBase
         ''' <param name="OutParam">パラメータ</param>
         Public Function ExecuteStoredProcedure(ByVal ProcedureName As String, ByVal Params As DataTable, ByVal OutParam As DataTable) As Integer Implements  _
                 IDataBase.ExecuteStoredProcedure
-            myConnection.Open()
-            Dim tOdbCom As New System.Data.OleDb.OleDbCommand(ProcedureName, myConnection)
-            With tOdbCom
-                .CommandType = CommandType.StoredProcedure
-                .CommandText = ProcedureName
-            End With
-
-            '入力パラメータ設定
-            For i As Integer = 0 To Params.Rows.Count - 1
-                If Params.Rows(i).Item("型").Equals("VARCHAR2") Then
-                    tOdbCom.Parameters.Add(CStr(Params.Rows(i).Item("パラメータ名")), _
-                                                    OleDb.OleDbType.VarChar).Value = _
-                                                            CStr(Params.Rows(i).Item("値"))
-                ElseIf Params.Rows(i).Item("型").Equals("INT") Then
-                    tOdbCom.Parameters.Add(CStr(Params.Rows(i).Item("パラメータ名")), _
-                                                    OleDb.OleDbType.Decimal).Value = _
-                                                            CInt(Params.Rows(i).Item("値"))
-                End If
-            Next
-
-            '出力パラメータ設定
-            Dim paramOut As OleDb.OleDbParameter = Nothing
-
-            If OutParam.Rows(0).Item("型").Equals("VARCHAR2") Then
-                paramOut = New System.Data.OleDb.OleDbParameter(CStr(OutParam.Rows(0).Item("パラメータ名")), _
-                System.Data.DbType.String)
-
-            ElseIf OutParam.Rows(0).Item("型").Equals("INT") Then
-                paramOut = New System.Data.OleDb.OleDbParameter(CStr(OutParam.Rows(0).Item("パラメータ名")), _
-                                System.Data.DbType.Decimal)
-
+            Dim tOpened As Boolean = False
+            If myConnection.State <> ConnectionState.Open Then
+                myConnection.Open()
+                tOpened = True
             End If
+            Dim tOdbCom As New System.Data.OleDb.OleDbCommand(ProcedureName, myConnection, myTrans)
+            Try
+                With tOdbCom
+                    .CommandType = CommandType.StoredProcedure
+                    .CommandText = ProcedureName
+                End With
 
-            paramOut.Direction = System.Data.ParameterDirection.Output
-            tOdbCom.Parameters.Add(paramOut)
+                '入力パラメータ設定
+                For i As Integer = 0 To Params.Rows.Count - 1
+                    If Params.Rows(i).Item("型").Equals("VARCHAR2") Then
+                        tOdbCom.Parameters.Add(CStr(Params.Rows(i).Item("パラメータ名")), _
+                                                        OleDb.OleDbType.VarChar).Value = _
+                                                                CStr(Params.Rows(i).Item("値"))
+                    ElseIf Params.Rows(i).Item("型").Equals("INT") Then
+                        tOdbCom.Parameters.Add(CStr(Params.Rows(i).Item("パラメータ名")), _
+                                                        OleDb.OleDbType.Decimal).Value = _
+                                                                CInt(Params.Rows(i).Item("値"))
+                    End If
+                Next
 
-            tOdbCom.ExecuteNonQuery()
-            tOdbCom.Dispose()
-            tOdbCom = Nothing
+                '出力パラメータ設定
+                Dim paramOut As OleDb.OleDbParameter = Nothing
 
-            myConnection.Close()
-            myConnection.Dispose()
-            myConnection = Nothing
+                If OutParam.Rows(0).Item("型").Equals("VARCHAR2") Then
+                    paramOut = New System.Data.OleDb.OleDbParameter(CStr(OutParam.Rows(0).Item("パラメータ名")), _
+                    OleDb.OleDbType.VarChar, 4000)
 
+                ElseIf OutParam.Rows(0).Item("型").Equals("INT") Then
+                    paramOut = New System.Data.OleDb.OleDbParameter(CStr(OutParam.Rows(0).Item("パラメータ名")), _
+                                    OleDb.OleDbType.Decimal)
 
-            Return CInt(paramOut.Value.ToString())
+                End If
+
+                paramOut.Direction = System.Data.ParameterDirection.Output
+                tOdbCom.Parameters.Add(paramOut)
+
+                tOdbCom.ExecuteNonQuery()
+
+                Return CInt(paramOut.Value.ToString())
+            Finally
+                tOdbCom.Dispose()
+                tOdbCom = Nothing
+
+                If tOpened Then
+                    myConnection.Close()
+                End If
+            End Try
         End Function
         ''' <summary>ファイルに記載されたSQLを実行する(Where等の変更可)</summary>
         ''' <param name="SqlFilePath">ファイルパス</param>
@@ -260,6 +266,9 @@ Namespace Common.DataBase
         ''' <returns>真偽値</returns>
         Public Function IsConnect() As Boolean Implements  _
             IDataBase.IsConnect
+            If IsNothing(myConnection) Then
+                Return False
+            End If
             If myConnection.State = ConnectionState.Open Then
                 Return True
             End If
