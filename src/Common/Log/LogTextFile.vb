@@ -20,14 +20,17 @@ Public Class LogTextFile
     Public Function WriteTrace(ByVal e As System.Exception) As Boolean Implements ILog.WriteTrace
         mSw.WriteLine(Now.ToString & " ")
         mSw.WriteLine(e.ToString)
+        Return True
     End Function
 
     Public Function Write(ByVal ErrroString As String) As Boolean Implements ILog.Write
         mSw.Write(ErrroString)
+        Return True
     End Function
 
     Public Function WriteLine(ByVal ErrroString As String) As Boolean Implements ILog.WriteLine
         mSw.WriteLine(Now.ToString & " " & ErrroString)
+        Return True
     End Function
 
     ''' <summary>
