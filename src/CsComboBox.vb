@@ -47,6 +47,7 @@ Public Class CsComboBox
         Finally
             'リソースを解放する
             p.Dispose()
+            g.Dispose()
         End Try
     End Sub
 
