@@ -117,6 +117,8 @@ Public Class G010_Login
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
+            '再表示する
+            Call Me.Show()
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here
             ' even if an error occurred.
             If Not IsNothing(g030OfficeForm) Then
@@ -186,6 +188,10 @@ Public Class G010_Login
             ' current office.
             gOfficeNo = cmbOfficeNo.SelectedValue.ToString
 
+            'ログインチェック用の接続を閉じる
+            tAccdb.DisConnect()
+            tAccdb = Nothing
+
             '自身を非表示にする
             Call Me.Hide()
 
@@ -211,8 +217,10 @@ Public Class G010_Login
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
-            ' This Finally runs only after the menu dialog returns, so the connection opened for
-            ' the check stays open for the whole menu session.
+            '再表示する
+            Call Me.Show()
+            ' Closes the connection if an error or an early exit left it open. After a successful
+            ' check it is already closed before the menu opens.
             If Not IsNothing(tAccdb) Then
                 If tAccdb.IsConnect() Then
                     tAccdb.DisConnect()
@@ -469,6 +477,8 @@ Public Class G010_Login
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
+            '再表示する
+            Call Me.Show()
             If Not IsNothing(tG910_BackupForm) Then
                 tG910_BackupForm.Dispose()
                 tG910_BackupForm = Nothing
@@ -511,6 +521,8 @@ Public Class G010_Login
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
+            '再表示する
+            Call Me.Show()
             If Not IsNothing(tG920_RestoreForm) Then
                 tG920_RestoreForm.Dispose()
                 tG920_RestoreForm = Nothing
