@@ -137,6 +137,7 @@ Public Class G020_Menu
                                   )
             logTextFile.Close()
             logTextFile = Nothing
+            Me.Show()
             ShowMessage("E900", Nothing)
 
         Finally
@@ -194,6 +195,7 @@ Public Class G020_Menu
                                   )
             logTextFile.Close()
             logTextFile = Nothing
+            Me.Show()
             ShowMessage("E900", Nothing)
 
         Finally
@@ -239,6 +241,7 @@ Public Class G020_Menu
                                   )
             logTextFile.Close()
             logTextFile = Nothing
+            Me.Show()
             ShowMessage("E900", Nothing)
 
         Finally
@@ -284,6 +287,7 @@ Public Class G020_Menu
                                   )
             logTextFile.Close()
             logTextFile = Nothing
+            Me.Show()
             ShowMessage("E900", Nothing)
 
         Finally
@@ -330,6 +334,7 @@ Public Class G020_Menu
                                   )
             logTextFile.Close()
             logTextFile = Nothing
+            Me.Show()
             ShowMessage("E900", Nothing)
 
         Finally
@@ -376,6 +381,7 @@ Public Class G020_Menu
                                   )
             logTextFile.Close()
             logTextFile = Nothing
+            Me.Show()
             ShowMessage("E900", Nothing)
 
         Finally
@@ -432,6 +438,7 @@ Public Class G020_Menu
             ' This runs however the menu is closed, whether through the logout button or the
             ' window's close box, so gOfficeNo is cleared in both cases.
             gOfficeNo = String.Empty
+            RemoveHandler Application.Idle, AddressOf Application_Idle
 
         Catch ex As Exception
             'Err時処理（メッセージ表示、ログ出力）
