@@ -282,4 +282,8 @@ Public Class G030_Office
     Private Sub Application_Idle(sender As Object, e As EventArgs)
         gBtnProcessing = False
     End Sub
+
+    Private Sub G030_Office_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+    End Sub
 End Class
