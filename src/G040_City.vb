@@ -380,6 +380,11 @@ Public Class G040_City
 
     End Sub
 
+    Private Sub G040_City_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' アイドルイベント解除
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+    End Sub
+
     Private Sub Application_Idle(sender As Object, e As EventArgs)
         ' The flag is cleared only here, once the message queue is empty, so a second click queued
         ' while a handler runs is dropped; the handlers never clear it themselves, including on
