@@ -411,7 +411,7 @@ Partial Public Class G050_Jyukyusya
         If e.KeyCode = Keys.Enter Then
             ' Enter moves focus on as Tab does, which raises txtJksyNo_Leave and so starts the
             ' lookup.
-            ProcessTabKey(Not ((e.KeyCode And Keys.Shift) = Keys.Shift))
+            ProcessTabKey(Not ((e.Modifiers And Keys.Shift) = Keys.Shift))
         End If
 
     End Sub
