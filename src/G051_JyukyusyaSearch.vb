@@ -267,4 +267,14 @@ Public Class G051_JyukyusyaSearch
         gBtnProcessing = False
     End Sub
 
+    ''' <summary>
+    ''' 画面クローズ時処理
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub G051_JyukyusyaSearch_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+    End Sub
+
 End Class
