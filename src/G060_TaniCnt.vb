@@ -209,6 +209,10 @@ Public Class G060_TaniCnt
 
 
             Dim dsCityName As DataSet = db.GetDataSetForResource(gAsmName & ".City", "SEL_CityName", {importTargetCity})
+            If dsCityName.Tables(0).Rows.Count = 0 Then
+                ShowMessage("E010")
+                Exit Sub
+            End If
             Dim cityName As String = dsCityName.Tables(0).Rows(0)("CITY_NAME").ToString()
 
             '確認メッセージ
@@ -320,5 +324,10 @@ Public Class G060_TaniCnt
 
     Private Sub Application_Idle(sender As Object, e As EventArgs)
         gBtnProcessing = False
+    End Sub
+
+    Private Sub G060_TaniCnt_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' アイドルイベント解除
+        RemoveHandler Application.Idle, AddressOf Application_Idle
     End Sub
 End Class

@@ -54,6 +54,8 @@ Public Class G060TaniCntTests
         Dim short19 = WriteCsv(dir, "b.csv", first.Substring(0, first.Length - 1))
         Dim kbn3 = WriteCsv(dir, "c.csv", "3" & first.Substring(1))
         Dim mixed = WriteCsv(dir, "d.csv", first, first.Replace("272035", "271007"))
+        Dim empty = Path.Combine(dir, "e.csv")
+        File.WriteAllText(empty, "")
         Using ui As New UiDriver
             ui.Answer(DialogResult.Cancel, DialogResult.OK)
             RunFromMenu(ui, Sub()
@@ -64,12 +66,13 @@ Public Class G060TaniCntTests
                                 Import(ui, short19)
                                 Import(ui, kbn3)
                                 Import(ui, mixed)
+                                Import(ui, empty)
                                 Import(ui, Sample("273011"))
                                 ' 確認で取り消すと何も変わらない
                                 Import(ui, Sample("272035"), Sub() Assert.Equal("0", Count("1=1")))
                                 Import(ui, Sample("272035"))
                             End Sub)
-            Assert.Equal({"E003", "E005", "E009", "E005", "E010", "E010", "E010", "E002", "Q001", "Q001", "I001"}, ui.Messages)
+            Assert.Equal({"E003", "E005", "E009", "E005", "E010", "E010", "E010", "E010", "E002", "Q001", "Q001", "I001"}, ui.Messages)
         End Using
         Assert.Equal("21", Count($"OFFICE_NO = '{OfficeNo}' AND CITY_NO = '272035'"))
         Assert.Equal("1|272035|01|011100|011100 移動支援（身体介護あり）|",
