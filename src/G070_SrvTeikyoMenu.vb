@@ -103,6 +103,7 @@ Public Class G070_SrvTeikyoMenu
             LogText.WriteLine(vbCrLf & "エラー発生日時：" & Now.ToString & vbCrLf & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name() & vbCrLf & "エラー内容：" & ex.ToString & vbCrLf)
             LogText.Close()
             LogText = Nothing
+            Me.Show()
             Message.ShowMessage("E900")
         Finally
             'フォームインスタンス破棄
@@ -145,6 +146,7 @@ Public Class G070_SrvTeikyoMenu
             LogText.WriteLine(vbCrLf & "エラー発生日時：" & Now.ToString & vbCrLf & "エラー発生関数：" & System.Reflection.MethodBase.GetCurrentMethod().Name() & vbCrLf & "エラー内容：" & ex.ToString & vbCrLf)
             LogText.Close()
             LogText = Nothing
+            Me.Show()
             Message.ShowMessage("E900")
         Finally
             'フォームインスタンス破棄
@@ -162,6 +164,11 @@ Public Class G070_SrvTeikyoMenu
     Private Sub Application_Idle(sender As Object, e As EventArgs)
         ' Runs once the message queue is empty, opening both buttons to clicks again.
         gBtnProcessing = False
+    End Sub
+
+    '二重起動防止用イベント解除
+    Private Sub G070_SrvTeikyoMenu_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Application.Idle, AddressOf Application_Idle
     End Sub
 
 End Class
