@@ -105,10 +105,10 @@ Partial Public Class G071_SrvTeikyoInput01
                     '分割後　Array(0):サービス内容コンボボックス、Array(1):実際提供時間、Array(2):算定対象時間、Array(3):算定対象時間外
                     Dim keiyakuNaiyoArray() As String = dtMeisai.Rows(rowIdx).Item("BIKO").ToString.Split("|"c)
                     ' BIKO is split on "|" into code, actual time, billable hours and non-billable
-                    ' time. This block reads element 2, so every record must carry at least three
-                    ' fields. For example, "0150" in element 2 becomes "01.50" for
+                    ' time. This block reads element 2, so it runs only when at least three
+                    ' fields are present. For example, "0150" in element 2 becomes "01.50" for
                     ' SetCmbSeikyuSrv.
-                    If keiyakuNaiyoArray.Length > 0 Then
+                    If keiyakuNaiyoArray.Length > 2 Then
                         'サービス内容コンボボックスのコード取得
                         Dim oldSantei_Time_Num As String = keiyakuNaiyoArray(2).Insert(keiyakuNaiyoArray(2).Length - 2, ".")
                         'コンボボックスに追加
@@ -347,6 +347,7 @@ Partial Public Class G071_SrvTeikyoInput01
 
                         If Not CheckTaniMstUmu() Then
                             ' Cancelling keeps focus on the month field until the check passes.
+                            pSrvTeikyoYM = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -436,9 +437,10 @@ Partial Public Class G071_SrvTeikyoInput01
                     '項目が変わるとフォーカス次項目に飛ぶのでそもそも保持している必要がない
                     ClearNotKeyValue()
 
-                    If Not String.IsNullOrWhiteSpace(txtJksyNo.Text) Then
+                    If Not String.IsNullOrWhiteSpace(pJksyNo) Then
 
                         If Not CheckTaniMstUmu() Then
+                            pSrvTeikyoYM = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -518,9 +520,10 @@ Partial Public Class G071_SrvTeikyoInput01
                     '項目が変わるとフォーカス次項目に飛ぶのでそもそも保持している必要がない
                     ClearNotKeyValue()
 
-                    If Not String.IsNullOrWhiteSpace(txtJksyNo.Text) Then
+                    If Not String.IsNullOrWhiteSpace(pJksyNo) Then
 
                         If Not CheckTaniMstUmu() Then
+                            pSrvTeikyoYM = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -610,6 +613,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         ClearNotKeyValue()
 
                         If Not CheckTaniMstUmu() Then
+                            pJksyNo = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -653,6 +657,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         ' nothing was chosen. In that case this handler exits without cancelling
                         ' and keeps the previous recipient.
                         jksyInfoDialog.ShowDialog()
+                        jksyInfoDialog.Dispose()
                         'ダイアログが閉じられた段階でデータベースはclose済
                         If String.IsNullOrWhiteSpace(jksyInfoDialog.pSyokisaiCityNo) OrElse String.IsNullOrWhiteSpace(jksyInfoDialog.pJksyNo) Then
                             '重複行のため処理を中断
@@ -670,6 +675,7 @@ Partial Public Class G071_SrvTeikyoInput01
                             ClearNotKeyValue()
 
                             If Not CheckTaniMstUmu() Then
+                                pJksyNo = ""
                                 e.Cancel = True
                                 Exit Sub
                             End If

@@ -164,9 +164,17 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
             f.txtSrvTeikyoYM_Y.Text = "31"
         End Sub)
         Mon("3")
+        ' そのまま離れ直しても受け付けない
+        Mon("3")
         Go(Sub(f)
-            Assert.Equal({"E009"}, ui.Messages)
+            Assert.Equal({"E009", "E009"}, ui.Messages)
             Assert.Equal("", f.lblSrvJksyName.Text)
+            f.cmbSrvTeikyoYM_E.SelectedValue = "令和"
+            f.txtSrvTeikyoYM_Y.Text = (CInt(lastYM.Substring(0, 4)) - 2018).ToString
+        End Sub)
+        Mon(lastYM.Substring(4).TrimStart("0"c))
+        Go(Sub(f)
+            Assert.Equal("山田　太郎", f.lblSrvJksyName.Text)
             f.Close()
         End Sub)
         RunMenu()
