@@ -166,11 +166,14 @@ Partial Public Class G071_SrvTeikyoInput01
                     If strStart_DateTime.Length - strStart_DateTime.Replace(":".ToString, "").Length >= 2 OrElse
                         InStr(strStart_DateTime, ":") >= 4 OrElse InStr(strStart_DateTime, ":") <> 0 AndAlso Strings.Right(strStart_DateTime, strStart_DateTime.Length - InStr(strStart_DateTime, ":")).Length >= 3 Then
                         Message.ShowMessage("E005", "開始時間", "時間形式")
-                        ' The actual time, non-billable time and next-day flag all derive from the
-                        ' start time, so they are cleared together with the rejected value.
+                        ' The actual time, non-billable time, billing hours, billing service and
+                        ' next-day flag all derive from the start time, so they are cleared together
+                        ' with the rejected value.
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_STA_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -190,6 +193,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_STA_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -217,6 +222,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_STA_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -352,6 +359,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_STA_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -376,6 +385,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_END_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -393,6 +404,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_END_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -418,6 +431,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_END_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -532,6 +547,8 @@ Partial Public Class G071_SrvTeikyoInput01
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SRV_END_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("JITSURIYO_TIME").Value = ""
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
+                        Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEI_TIME_NUM").Value = ""
+                        SetCmbSeikyuSrv(lngRowIndex, "")
                         '日付の変わり、初期処理 180708
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("NEXT_DAY").Value = False
                         Exit Sub
@@ -806,7 +823,7 @@ Partial Public Class G071_SrvTeikyoInput01
                     Else
                         strSanteigai = strSTA_TIME
                     End If
-                    If strSanteigai.ToString.Length = 5 Then
+                    If strSanteigai.ToString.Length >= 5 Then
                         Message.ShowMessage("E005", "算定外時間", "時間形式")
                         Me.dgvMeisai.Rows(lngRowIndex).Cells("SANTEIGAI_TIME").Value = ""
                         Me.dgvMeisai.CommitEdit(DataGridViewDataErrorContexts.Commit)
