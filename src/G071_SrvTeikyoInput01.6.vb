@@ -13,6 +13,7 @@ Partial Public Class G071_SrvTeikyoInput01
     Private Sub btnSrvRegist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSrvRegist.Click
 
         Dim db As AccessAccdb = Nothing
+        Dim NewFlag As Boolean = False
 
         Try
 
@@ -61,7 +62,7 @@ Partial Public Class G071_SrvTeikyoInput01
             End If
 
             'サービス提供実績記録表入力チェック-----------------------------------------------
-            Dim NewFlag As Boolean = False
+            NewFlag = False
 
             ' With two or more rows, the last row is dropped before checking and saving, and
             ' NewFlag records this. A single row is kept and checked. Every later exit before
@@ -278,6 +279,30 @@ Partial Public Class G071_SrvTeikyoInput01
             End With
 
             Call Message.ShowMessage("E900", Nothing)
+
+            If NewFlag Then
+                '新規扱いの場合、空行の削除は行わないので、エラー移動先の空行を追加
+                Dim dc As New DataGridViewRow()
+                dgvMeisai.Rows.Add(dc)
+                dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells("SRVMEISAINO").Value = dgvMeisai.Rows.Count.ToString()
+                dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells("SRVMEISAINO").ReadOnly = True
+
+                If String.IsNullOrWhiteSpace(Me.dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells("SEIKYU_SRV").Value) Then
+                    If Not New StackFrame(1, False).GetMethod.Name = "btnRowPast_Click" Then
+
+                        Call Me.SetCmbSeikyuSrv(Me.dgvMeisai.Rows.Count - 1, "")
+                    End If
+                End If
+
+                If gCityNo = "271007" Then
+                    If String.IsNullOrWhiteSpace(Me.dgvMeisai.Rows(dgvMeisai.Rows.Count - 1).Cells("OSAKA_GO_OUT_PURPOSE").Value) Then
+
+                        Call Me.SetCmbOsakaGoOutPurpose(Me.dgvMeisai.Rows.Count - 1)
+                    End If
+                End If
+
+            End If
+
             Exit Sub
         Finally
 
@@ -605,6 +630,11 @@ Partial Public Class G071_SrvTeikyoInput01
 
         gBtnProcessing = False
 
+    End Sub
+
+    Private Sub G071_SrvTeikyoInput01_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' アイドルイベント解除
+        RemoveHandler Application.Idle, AddressOf Application_Idle
     End Sub
 
     Private Sub SetCmbSeikyuSrv(RowNo As Integer, TempSanteiNum As String, Optional ByRef SeikyuSrvCount As Integer = 0)
