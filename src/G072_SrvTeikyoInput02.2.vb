@@ -74,14 +74,13 @@ Partial Public Class G072_SrvTeikyoInput02
 
                     'SEIKYU_SRV
                     Dim sp() As String = seikyuSrvDT.Rows(rowIdx)("BIKO").ToString.Split("|"c)
-                    ' Split always returns at least one element, so this block always runs; it
-                    ' reads sp(2), so BIKO must hold at least three "|"-separated fields (service
-                    ' code, actual time, billed hours). Fewer fields throw, and the catch below
-                    ' logs the error and shows E900.
+                    ' Split always returns at least one element, so this block always runs. BIKO
+                    ' holds "|"-separated fields (service code, actual time, billed hours); when
+                    ' the billed-hours field is missing the combo is loaded without it.
                     If sp.Length > 0 Then
                         ' The combo is loaded from the billed-hours field with a dot placed before
                         ' its last two characters, e.g. "0150" gives "01.50".
-                        Dim sansyoSrvCode As String = sp(2).Insert(sp(2).Length - 2, ".")
+                        Dim sansyoSrvCode As String = If(sp.Length > 2, sp(2).Insert(sp(2).Length - 2, "."), "")
                         SetCmbSeikyuSrv(rowIdx, sansyoSrvCode, 0)
 
                         '請求サービスコンボ_契約支給量マスタの内容がコンボの一覧に存在するか判定
@@ -294,6 +293,7 @@ Partial Public Class G072_SrvTeikyoInput02
                     If Not (String.IsNullOrWhiteSpace(pJksyNo)) Then
                         '提供年月が確定したら契約支給量取得
                         If Not CheckTaniMstUmu() Then
+                            pSrvTeikyoYM = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -368,9 +368,10 @@ Partial Public Class G072_SrvTeikyoInput02
 
                     ClearNotKeyValue()
 
-                    If Not (String.IsNullOrWhiteSpace(txtJksyNo.Text)) Then
+                    If Not (String.IsNullOrWhiteSpace(pJksyNo)) Then
                         '提供年月が確定したら契約支給量取得
                         If Not CheckTaniMstUmu() Then
+                            pSrvTeikyoYM = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -443,9 +444,10 @@ Partial Public Class G072_SrvTeikyoInput02
 
                     ClearNotKeyValue()
 
-                    If Not (String.IsNullOrWhiteSpace(txtJksyNo.Text)) Then
+                    If Not (String.IsNullOrWhiteSpace(pJksyNo)) Then
                         '提供年月が確定したら契約支給量取得
                         If Not CheckTaniMstUmu() Then
+                            pSrvTeikyoYM = ""
                             e.Cancel = True
                             Exit Sub
                         End If
@@ -528,6 +530,7 @@ Partial Public Class G072_SrvTeikyoInput02
 
                             '提供年月が確定したら契約支給量取得
                             If Not CheckTaniMstUmu() Then
+                                pJksyNo = ""
                                 e.Cancel = True
                                 Exit Sub
                             End If
@@ -556,6 +559,7 @@ Partial Public Class G072_SrvTeikyoInput02
                             G051.pSyokisaiCityNo = "0"
                             G051.pAutoSearch = True
                             G051.ShowDialog()
+                            G051.Dispose()
                             ' Closing the dialog without a choice keeps the previous keys and does
                             ' not hold the focus.
                             If String.IsNullOrWhiteSpace(G051.pSyokisaiCityNo) OrElse String.IsNullOrWhiteSpace(G051.pJksyNo) Then
@@ -571,6 +575,7 @@ Partial Public Class G072_SrvTeikyoInput02
 
                             '提供年月が確定したら契約支給量取得
                             If Not CheckTaniMstUmu() Then
+                                pJksyNo = ""
                                 e.Cancel = True
                                 Exit Sub
                             End If
