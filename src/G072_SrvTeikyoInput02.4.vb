@@ -126,8 +126,10 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E005", "開始時間", "時間形式")
                         dgvMeisai.Rows(iRow).Cells("SRV_STA_TIME").Value = ""
                         dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
-                        ' Rejecting a start time also clears time used and the overnight flag,
-                        ' because neither is valid without a start.
+                        dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
+                        ' Rejecting a start time also clears time used, billed hours, the billing
+                        ' service and the overnight flag, because none is valid without a start.
                         dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                         Exit Sub
                     End If
@@ -143,6 +145,8 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E005", "開始時間", "時間形式")
                         dgvMeisai.Rows(iRow).Cells("SRV_STA_TIME").Value = ""
                         dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                        dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
                         dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                         Exit Sub
                     End If
@@ -159,6 +163,8 @@ Partial Public Class G072_SrvTeikyoInput02
                             Call ShowMessage("E005", "開始時間", "時間形式")
                             dgvMeisai.Rows(iRow).Cells("SRV_STA_TIME").Value = ""
                             dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                            dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                            Call SetCmbSeikyuSrv(iRow, "", 0)
                             dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                             Exit Sub
                         End If
@@ -224,6 +230,8 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E005", "開始時間", "00:00～23:59の範囲")
                         dgvMeisai.Rows(iRow).Cells("SRV_STA_TIME").Value = ""
                         dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                        dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
                         dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                         Exit Sub
                     End If
@@ -244,6 +252,8 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E005", "終了時間", "時間形式")
                         dgvMeisai.Rows(iRow).Cells("SRV_END_TIME").Value = ""
                         dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                        dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
                         dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                         Exit Sub
                     End If
@@ -259,6 +269,8 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E005", "終了時間", "時間形式")
                         dgvMeisai.Rows(iRow).Cells("SRV_END_TIME").Value = ""
                         dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                        dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
                         dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                         Exit Sub
                     End If
@@ -273,6 +285,8 @@ Partial Public Class G072_SrvTeikyoInput02
                             Call ShowMessage("E005", "終了時間", "時間形式")
                             dgvMeisai.Rows(iRow).Cells("SRV_END_TIME").Value = ""
                             dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                            dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                            Call SetCmbSeikyuSrv(iRow, "", 0)
                             dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                             Exit Sub
                         End If
@@ -331,6 +345,8 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E005", "終了時間", "00:00～23:59の範囲")
                         dgvMeisai.Rows(iRow).Cells("SRV_END_TIME").Value = ""
                         dgvMeisai.Rows(iRow).Cells("JITSURIYO_TIME").Value = ""
+                        dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
                         dgvMeisai.Rows(iRow).Cells("NEXT_DAY").Value = False
                         Exit Sub
                     End If
@@ -527,6 +543,7 @@ Partial Public Class G072_SrvTeikyoInput02
                         Call ShowMessage("E009", "算定時間に対する請求サービス")
                         dgvMeisai.Rows(iRow).Cells("SANTEI_TIME_NUM").Value = ""
                         dgvMeisai.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                        Call SetCmbSeikyuSrv(iRow, "", 0)
                         Exit Sub
                     End If
 
