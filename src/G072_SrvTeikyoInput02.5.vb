@@ -1107,6 +1107,11 @@ Partial Public Class G072_SrvTeikyoInput02
         gBtnProcessing = False
     End Sub
 
+    Private Sub G072_SrvTeikyoInput02_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' アイドルイベント解除
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+    End Sub
+
     '------------------セルコンボボックス変換部分 ※メイン処理内で呼び出し------------------
     '請求給付費種類　コンボボックスオンジェネレート
     Private Sub SetCmbSeikyuSrv(ByVal RowNo As Integer, ByVal TempSanteiNum As String, Optional ByRef SeikyuSrvCount As Integer = 0)
@@ -1199,7 +1204,7 @@ Partial Public Class G072_SrvTeikyoInput02
                     Case Else
                         ResultTime = ""
                 End Select
-                ResultTime = ResultTime.Insert(2, ":")
+                If ResultTime <> "" Then ResultTime = ResultTime.Insert(2, ":")
             Else
                 '非該当
                 ResultTime = ""
