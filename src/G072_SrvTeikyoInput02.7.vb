@@ -47,7 +47,7 @@ Partial Public Class G072_SrvTeikyoInput02
 
                 ' Any line whose service name does not start with "029" becomes a new row. row
                 ' counts the rows added so far, so row - 1 is the latest service row.
-                If tgtSvc.Substring(0, 3) <> "029" Then
+                If Not tgtSvc.StartsWith("029", StringComparison.Ordinal) Then
                     dtWork.Rows.Add(dtMeisai.Rows(i)("ROW_NO").ToString, tgtSvc, "", "", "", "", "", "")
                     row = row + 1
                 Else
