@@ -712,6 +712,7 @@ Public Class G080_SrvTeikyoOutput
                     logText.Close()
                     logText = Nothing
 
+                    MyBase.Show()
                     ShowMessage("E900", Nothing)
 
                 Finally
@@ -1293,8 +1294,8 @@ Public Class G080_SrvTeikyoOutput
         ' Writes one PDF per checked row through fncCreateRep01 or fncCreateRep02. There is no
         ' transaction and no status update, so PDFs written before a failure stay in the folder.
         ' The office name is read from Rows(0) before the loop, so a missing office record fails
-        ' the whole run before any file is written. On error this only logs and returns False, and
-        ' the caller then shows no message.
+        ' the whole run before any file is written. On error this logs, shows E900 and returns
+        ' False.
         Dim tmpDb As Common.DataBase.AccessAccdb = Nothing
         Dim SorNum As Integer = 1           '処理済件数
         Dim frmProcess As New G081_Process
@@ -1374,9 +1375,12 @@ Public Class G080_SrvTeikyoOutput
                         Dim FileSetNum As Integer
                         ' The sequence number is one more than the number of PDFs whose names
                         ' begin with this prefix, so repeated exports add new files. Example: with
-                        ' _001 and _002 present, the next file ends in _003.pdf. If _002 is
-                        ' deleted, the count gives 2 and the next file is again named _003.pdf.
+                        ' _001 and _002 present, the next file ends in _003.pdf. If a file was
+                        ' deleted, the number is raised until it names no existing file.
                         FileSetNum = System.IO.Directory.GetFiles(txtOutFldr.Text, FilePreFix & "*.pdf", System.IO.SearchOption.TopDirectoryOnly).Length + 1
+                        Do While System.IO.File.Exists(txtOutFldr.Text & "\" & FilePreFix & "_" & FileSetNum.ToString("000") & ".pdf")
+                            FileSetNum += 1
+                        Loop
                         Dim FilePath As String = txtOutFldr.Text & "\" & FilePreFix & "_" & FileSetNum.ToString("000") & ".pdf"
 
                         'サービス種類コードにより作成する帳票を分ける
@@ -1425,6 +1429,7 @@ Public Class G080_SrvTeikyoOutput
                     "エラー内容：" & ex.ToString & vbCrLf)
             logText.Close()
             logText = Nothing
+            ShowMessage("E900", Nothing)
             Return False
 
         Finally
@@ -1750,8 +1755,12 @@ Public Class G080_SrvTeikyoOutput
 
                 ' Hours and minutes come straight from the HHMM text. Example: "0130" adds 1 hour
                 ' 30 minutes to the total.
-                Dim TmpRiyouST As TimeSpan = New TimeSpan(Integer.Parse(riyouST), Integer.Parse(riyouED), 0)
-                Dim TmpSnganED As TimeSpan = New TimeSpan(Integer.Parse(snganST), Integer.Parse(snganED), 0)
+                Dim TmpRiyouST As TimeSpan = ZeroTime
+                Dim TmpSnganED As TimeSpan = ZeroTime
+                If bikoTmp.Length >= 4 Then
+                    TmpRiyouST = New TimeSpan(Integer.Parse(riyouST), Integer.Parse(riyouED), 0)
+                    TmpSnganED = New TimeSpan(Integer.Parse(snganST), Integer.Parse(snganED), 0)
+                End If
                 RiyouTotal = RiyouTotal + TmpRiyouST
                 SnganTotal = SnganTotal + TmpSnganED
                 SanteiSum = SanteiSum + santei
@@ -1977,7 +1986,10 @@ Public Class G080_SrvTeikyoOutput
 
 
                 End If
-                Dim TmpRiyouST As TimeSpan = New TimeSpan(Integer.Parse(riyouST), Integer.Parse(riyouED), 0)
+                Dim TmpRiyouST As TimeSpan = New TimeSpan(0, 0, 0)
+                If bikoTmp.Length >= 4 Then
+                    TmpRiyouST = New TimeSpan(Integer.Parse(riyouST), Integer.Parse(riyouED), 0)
+                End If
                 RiyouTotal = RiyouTotal + TmpRiyouST
                 SanteiSum = SanteiSum + santei
 
@@ -2062,6 +2074,11 @@ Public Class G080_SrvTeikyoOutput
     ''' </summary>
     Private Sub Application_Idle(ByVal sender As Object, ByVal e As EventArgs)
         gBtnProcessing = False
+    End Sub
+
+    Private Sub G080_SrvTeikyoOutput_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' アイドルイベント解除
+        RemoveHandler Application.Idle, AddressOf Application_Idle
     End Sub
 
 End Class

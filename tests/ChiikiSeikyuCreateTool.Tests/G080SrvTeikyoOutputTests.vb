@@ -259,16 +259,18 @@ Public Class G080SrvTeikyoOutputTests
             End Sub),
             pdf(Sub(f) Assert.Empty(Directory.GetFiles(OutDir))),
             pdf(Sub(f) Assert.Equal(3, Directory.GetFiles(OutDir).Length)),
+            pdf(Sub(f) File.Delete(Path.Combine(OutDir, $"{OfficeNo}_01_202405_272035_0000000003_001.pdf"))),
             pdf(Sub(f)
                 ' 様式がなければ PDF は残らない
                 File.Delete(Path.Combine(gExePath, "Template", "G082_Rep02_273011.rdlc"))
                 f.btnAllCan.PerformClick()
                 ClickCell(f, 0, 2)
             End Sub))
-            Assert.Equal({"E003", "E009", "E002", "Q001", "Q001", "I001", "Q001", "I001", "Q001"}, ui.Messages)
+            Assert.Equal({"E003", "E009", "E002", "Q001", "Q001", "I001", "Q001", "I001", "Q001", "I001", "Q001", "E900"}, ui.Messages)
         End Using
         Assert.False(G080.gRet)
-        Assert.Equal(6, Directory.GetFiles(OutDir).Length)
+        ' 途中の PDF を消しても、残っている PDF は上書きしない
+        Assert.Equal(8, Directory.GetFiles(OutDir).Length)
         Dim osaka = text("01", "202404", "271021", "0000000001", "001")
         Assert.Equal(osaka, text("01", "202404", "271021", "0000000001", "002"))
         For Each t In {"SVCYM: 令和06年04月分", "OFFICENAME: テスト事業所", "CITYNAME: 大阪市都島区", "JKSYNO: 0000000001", "JKSYKANA: ﾄﾞｳｼﾞﾏ",
