@@ -53,6 +53,7 @@ Public Class G082_RepForm
                 Rep082Viewer.LocalReport.ReportPath = gExePath & "\Template\G082_Rep02.rdlc"
             End If
 
+            Rep082Viewer.LocalReport.DataSources.Clear()
             Rep082Viewer.LocalReport.DataSources.Add(rpDs1)
             Rep082Viewer.RefreshReport()
 

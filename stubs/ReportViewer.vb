@@ -93,13 +93,10 @@ Namespace Global.Microsoft.Reporting.WinForms
             Return WritePdf(pages)
         End Function
 
-        ''' <summary>同名でデータを持つデータソースのうち、最後に追加されたもの（デザイナの空のものは飛ばす）</summary>
+        ''' <summary>同名のデータソースのうち最初のもののデータ</summary>
         Private Function FindTable(name As String) As DataTable
-            For i As Integer = DataSources.Count - 1 To 0 Step -1
-                If DataSources(i).Name = name AndAlso DataSources(i).Value IsNot Nothing Then
-                    Return CType(DataSources(i).Value, DataTable)
-                End If
-            Next
+            Dim tSource = DataSources.FirstOrDefault(Function(d) d.Name = name)
+            If tSource IsNot Nothing AndAlso tSource.Value IsNot Nothing Then Return CType(tSource.Value, DataTable)
             Throw New InvalidOperationException("データソース '" & name & "' のデータが渡されていません。" &
                                                 "(A data source instance has not been supplied for the data source '" & name & "'.)")
         End Function
