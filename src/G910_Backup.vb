@@ -206,6 +206,15 @@ Public Class G910_Backup
 
     End Sub
 
+    ''' <summary>
+    ''' 画面破棄時にアイドル時処理の登録を解除する
+    ''' </summary>
+    Private Sub G910_Backup_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+
+    End Sub
+
 #End Region
 
 End Class
