@@ -189,6 +189,16 @@ Public Class G920_Restore
     End Sub
 
     ''' <summary>
+    ''' 画面クローズ処理
+    ''' </summary>
+    ''' <param name="sender">イベントの発生したコンポーネント</param>
+    ''' <param name="e">イベントオブジェクト</param>
+    ''' <remarks></remarks>
+    Private Sub G920_Restore_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+    End Sub
+
+    ''' <summary>
     ''' ボタンの連続押下抑止
     ''' </summary>
     ''' <param name="sender">イベントの発生したコンポーネント</param>
