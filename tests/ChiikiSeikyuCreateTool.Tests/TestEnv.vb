@@ -114,7 +114,10 @@ Public Class UiDriver
         Try
             Dim forms = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList()
             For Each f In forms
-                If f.Text.StartsWith("ﾒｯｾｰｼﾞ:") AndAlso answered.Add(f) Then
+                If f.Text.StartsWith("ﾒｯｾｰｼﾞ:") AndAlso Not answered.Contains(f) Then
+                    ' 人と同じく、画面が Idle になって（二度押し防止フラグが戻って）から答える
+                    If Not idleSeen Then Return
+                    answered.Add(f) : idleSeen = False
                     Dim id = f.Text.Substring(f.Text.IndexOf(":") + 1)
                     Messages.Add(id)
                     f.DialogResult = If(id.StartsWith("Q") AndAlso answers.Count > 0, answers.Dequeue(), DialogResult.OK)
