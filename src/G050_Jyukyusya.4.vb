@@ -565,4 +565,9 @@ Partial Public Class G050_Jyukyusya
         gBtnProcessing = False
     End Sub
 
+    Private Sub G050_Jyukyusya_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' アイドルイベント解除
+        RemoveHandler Application.Idle, AddressOf Application_Idle
+    End Sub
+
 End Class
