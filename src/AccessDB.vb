@@ -76,7 +76,7 @@ Public Class AccessDB
         If IsNothing(gTransaction) = True Then
             gTransaction = gConnection.BeginTransaction()
         Else
-            Err.Raise(-9999, "トランザクションは既に開始されています")
+            Err.Raise(-9999, , "トランザクションは既に開始されています")
         End If
 
         Return True
@@ -91,7 +91,7 @@ Public Class AccessDB
     Public Function Commit() As Boolean
 
         If IsNothing(gTransaction) = True Then
-            Err.Raise(-9999, "トランザクションは開始されていません")
+            Err.Raise(-9999, , "トランザクションは開始されていません")
         Else
             gTransaction.Commit()
             ' Clearing the reference is what lets TransStart begin the next transaction.
@@ -110,7 +110,7 @@ Public Class AccessDB
     Public Function Rollback() As Boolean
 
         If IsNothing(gTransaction) = True Then
-            Err.Raise(-9999, "トランザクションは開始されていません")
+            Err.Raise(-9999, , "トランザクションは開始されていません")
         Else
             gTransaction.Rollback()
             ' As with Commit, clearing the reference allows a new TransStart.
