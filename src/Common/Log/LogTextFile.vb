@@ -23,13 +23,13 @@ Public Class LogTextFile
         Return True
     End Function
 
-    Public Function Write(ByVal ErrroString As String) As Boolean Implements ILog.Write
-        mSw.Write(ErrroString)
+    Public Function Write(ByVal ErrorString As String) As Boolean Implements ILog.Write
+        mSw.Write(ErrorString)
         Return True
     End Function
 
-    Public Function WriteLine(ByVal ErrroString As String) As Boolean Implements ILog.WriteLine
-        mSw.WriteLine(Now.ToString & " " & ErrroString)
+    Public Function WriteLine(ByVal ErrorString As String) As Boolean Implements ILog.WriteLine
+        mSw.WriteLine(Now.ToString & " " & ErrorString)
         Return True
     End Function
 
