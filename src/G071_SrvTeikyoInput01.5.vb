@@ -339,19 +339,19 @@ Partial Public Class G071_SrvTeikyoInput01
 
                 ' The buffer is as wide as the grid so that paste can check the column count.
                 ' Hidden columns stay Nothing.
-                ReDim RowCopyDate(0, dgvMeisai.ColumnCount - 1)
+                ReDim RowCopyData(0, dgvMeisai.ColumnCount - 1)
                 For j As Integer = 0 To dgvMeisai.ColumnCount - 1
                     If dgvMeisai.Columns(j).Visible Then
                         ' The NEXT_DAY column is found by its header text. Its check state is
                         ' stored as "0" or "1", not as a Boolean.
                         If dgvMeisai.Columns(j).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
                             If Not CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                                RowCopyDate(0, j) = "0"
+                                RowCopyData(0, j) = "0"
                             ElseIf CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                                RowCopyDate(0, j) = "1"
+                                RowCopyData(0, j) = "1"
                             End If
                         Else
-                            RowCopyDate(0, j) = dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells(j).Value
+                            RowCopyData(0, j) = dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells(j).Value
                         End If
                     End If
                 Next
@@ -391,7 +391,7 @@ Partial Public Class G071_SrvTeikyoInput01
                     End If
                 Next
 
-                ReDim RowCopyDate(index.Count - 1, dgvMeisai.ColumnCount - 1)
+                ReDim RowCopyData(index.Count - 1, dgvMeisai.ColumnCount - 1)
                 ' The rows are contiguous by the check above, so the buffer row is the offset from
                 ' the first row. Rows 5 to 7 fill buffer rows 0 to 2.
                 For i As Integer = index(0) To index(index.Count - 1)
@@ -399,12 +399,12 @@ Partial Public Class G071_SrvTeikyoInput01
                         If dgvMeisai.Columns(j).Visible Then
                             If dgvMeisai.Columns(j).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
                                 If Not CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) Then
-                                    RowCopyDate(i - index(0), j) = "0"
+                                    RowCopyData(i - index(0), j) = "0"
                                 ElseIf CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) Then
-                                    RowCopyDate(i - index(0), j) = "1"
+                                    RowCopyData(i - index(0), j) = "1"
                                 End If
                             Else
-                                RowCopyDate(i - index(0), j) = dgvMeisai.Rows(i).Cells(j).Value
+                                RowCopyData(i - index(0), j) = dgvMeisai.Rows(i).Cells(j).Value
                             End If
                         End If
                     Next
@@ -446,14 +446,14 @@ Partial Public Class G071_SrvTeikyoInput01
             End If
             '1.
             Dim index As Integer = dgvMeisai.CurrentCell.RowIndex
-            ' Before any row copy, RowCopyDate is Nothing and this throws. The catch below then
+            ' Before any row copy, RowCopyData is Nothing and this throws. The catch below then
             ' logs the error and disables paste.
-            Dim rowscnt As Integer = RowCopyDate.GetLength(0)
+            Dim rowscnt As Integer = RowCopyData.GetLength(0)
 
             If rowscnt >= 1 Then
 
                 For i As Integer = 0 To rowscnt - 1
-                    Dim colcnt As Integer = RowCopyDate.GetLength(1)
+                    Dim colcnt As Integer = RowCopyData.GetLength(1)
 
                     ' The buffer must be as wide as the grid. Otherwise the paste is aborted
                     ' through the catch, which also disables paste.
@@ -495,7 +495,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         ' Column 0 keeps the number just assigned. Column 9 is restored further
                         ' down, after its list has been rebuilt.
                         If j <> 0 And j <> 9 Then
-                            dgvMeisai.Rows(index).Cells(j).Value = If(j = dgvMeisai.Columns("NEXT_DAY").Index, CBool(RowCopyDate(i, j)), RowCopyDate(i, j))
+                            dgvMeisai.Rows(index).Cells(j).Value = If(j = dgvMeisai.Columns("NEXT_DAY").Index, CBool(RowCopyData(i, j)), RowCopyData(i, j))
                         End If
                     Next
 
@@ -505,7 +505,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         Call SetCmbSeikyuSrv(index, dgvMeisai.Rows(index).Cells("SANTEI_TIME_NUM").Value)
                     End If
 
-                    If String.IsNullOrEmpty(RowCopyDate(i, 8)) = False Then
+                    If String.IsNullOrEmpty(RowCopyData(i, 8)) = False Then
                         Dim dc As DataGridViewComboBoxCell
                         dc = dgvMeisai.Rows(index).Cells(9)
 
@@ -514,7 +514,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         Dim maxCount As Integer = dc.DataSource.Rows.Count - 1
                         For k As Integer = 0 To maxCount
 
-                            If RowCopyDate(i, 9) = dc.DataSource.rows(k).ItemArray(1) Then
+                            If RowCopyData(i, 9) = dc.DataSource.rows(k).ItemArray(1) Then
                                 dc.Value = dc.Items(k).row.itemArray(1)
 
                             End If
@@ -577,12 +577,12 @@ Partial Public Class G071_SrvTeikyoInput01
             If dgvMeisai.SelectedCells.Count = 1 Then
                 If dgvMeisai.Columns(dgvMeisai.CurrentCell.ColumnIndex).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
                     If Not CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                        ItemCopyDate = "0"
+                        ItemCopyData = "0"
                     ElseIf CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                        ItemCopyDate = "1"
+                        ItemCopyData = "1"
                     End If
                 Else
-                    ItemCopyDate = dgvMeisai.CurrentCell.Value
+                    ItemCopyData = dgvMeisai.CurrentCell.Value
                 End If
 
                 ' The source column is remembered because item paste only accepts this same
@@ -631,11 +631,11 @@ Partial Public Class G071_SrvTeikyoInput01
             ' The 請求サービス column is refused even when it is the column that was copied.
             If CStr(dgvMeisai.Columns.Item(index).HeaderCell.Value) <> "請求サービス" Then
                 If gCopyColNo = index Then
-                    dgvMeisai.Rows(indexRow).Cells(index).Value = If(index = dgvMeisai.Columns("NEXT_DAY").Index, CBool(ItemCopyDate), ItemCopyDate)
+                    dgvMeisai.Rows(indexRow).Cells(index).Value = If(index = dgvMeisai.Columns("NEXT_DAY").Index, CBool(ItemCopyData), ItemCopyData)
                     ' A non-blank value pasted into column 8 rebuilds that row's service list from
                     ' the pasted value.
-                    If index = 8 AndAlso Not String.IsNullOrWhiteSpace(ItemCopyDate) Then
-                        Call SetCmbSeikyuSrv(indexRow, ItemCopyDate)
+                    If index = 8 AndAlso Not String.IsNullOrWhiteSpace(ItemCopyData) Then
+                        Call SetCmbSeikyuSrv(indexRow, ItemCopyData)
                     End If
                 Else
                     ShowMessage("E013", New String() {"項目コピーをした列と貼り付け先の列が異なるため、貼り付け"})

@@ -62,12 +62,12 @@ Partial Public Class G071_SrvTeikyoInput01
     ' コントロール格納クラスの定義
 
     ' アイテムコピー時のデータ格納
-    Dim RowCopyDate(,) As Object
+    Dim RowCopyData(,) As Object
     ''' <summary>
     ''' This holds a single Object, unlike the two-dimensional row buffer above, and stays Nothing
     ''' until an item is copied.
     ''' </summary>
-    Dim ItemCopyDate As Object
+    Dim ItemCopyData As Object
 
     Dim Syokaiflg As Boolean = False
     Dim Editflg As Boolean = False              'データの更新モードフラグ

@@ -492,7 +492,7 @@ Partial Public Class G072_SrvTeikyoInput02
             End If
             '1.
             Dim index As Integer = dgvMeisai.CurrentCell.RowIndex
-            Dim rowscnt As Integer = RowCopyDate.GetLength(0)
+            Dim rowscnt As Integer = RowCopyData.GetLength(0)
             '算定時間・請求サービスの列位置
             Dim santeiCol As Integer = dgvMeisai.Columns("SANTEI_TIME_NUM").Index
             Dim seikyuCol As Integer = dgvMeisai.Columns("SEIKYU_SRV").Index
@@ -500,7 +500,7 @@ Partial Public Class G072_SrvTeikyoInput02
             If rowscnt >= 1 Then
 
                 For i As Integer = 0 To rowscnt - 1
-                    Dim colcnt As Integer = RowCopyDate.GetLength(1)
+                    Dim colcnt As Integer = RowCopyData.GetLength(1)
 
                     If colcnt <> dgvMeisai.ColumnCount Then
                         Throw New ApplicationException("列数が違います。")
@@ -530,7 +530,7 @@ Partial Public Class G072_SrvTeikyoInput02
                     'No.と請求サービス以外をコピーする
                     For j As Integer = 0 To colcnt - 1
                         If j <> 0 And j <> seikyuCol Then
-                            dgvMeisai.Rows(index).Cells(j).Value = If(j = dgvMeisai.Columns("NEXT_DAY").Index, CBool(RowCopyDate(i, j)), RowCopyDate(i, j))
+                            dgvMeisai.Rows(index).Cells(j).Value = If(j = dgvMeisai.Columns("NEXT_DAY").Index, CBool(RowCopyData(i, j)), RowCopyData(i, j))
                         End If
                     Next
 
@@ -540,13 +540,13 @@ Partial Public Class G072_SrvTeikyoInput02
                     End If
 
                     'コピーした請求サービスがコンボにあれば選択する
-                    If String.IsNullOrEmpty(RowCopyDate(i, santeiCol)) = False Then
+                    If String.IsNullOrEmpty(RowCopyData(i, santeiCol)) = False Then
                         Dim dc As DataGridViewComboBoxCell
                         dc = dgvMeisai.Rows(index).Cells(seikyuCol)
 
                         Dim maxCount As Integer = dc.DataSource.Rows.Count - 1
                         For k As Integer = 0 To maxCount
-                            If RowCopyDate(i, seikyuCol) = dc.DataSource.rows(k).ItemArray(1) Then
+                            If RowCopyData(i, seikyuCol) = dc.DataSource.rows(k).ItemArray(1) Then
                                 dc.Value = dc.Items(k).row.itemArray(1)
                             End If
                         Next
@@ -684,17 +684,17 @@ Partial Public Class G072_SrvTeikyoInput02
                 dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Selected = True
 
                 '表示されている列だけを保持する（翌日は"0"/"1"）
-                ReDim RowCopyDate(0, dgvMeisai.ColumnCount - 1)
+                ReDim RowCopyData(0, dgvMeisai.ColumnCount - 1)
                 For j As Integer = 0 To dgvMeisai.ColumnCount - 1
                     If dgvMeisai.Columns(j).Visible Then
                         If dgvMeisai.Columns(j).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
                             If Not CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                                RowCopyDate(0, j) = "0"
+                                RowCopyData(0, j) = "0"
                             ElseIf CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                                RowCopyDate(0, j) = "1"
+                                RowCopyData(0, j) = "1"
                             End If
                         Else
-                            RowCopyDate(0, j) = dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells(j).Value
+                            RowCopyData(0, j) = dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells(j).Value
                         End If
                     End If
                 Next
@@ -725,18 +725,18 @@ Partial Public Class G072_SrvTeikyoInput02
                     End If
                 Next
 
-                ReDim RowCopyDate(index.Count - 1, dgvMeisai.ColumnCount - 1)
+                ReDim RowCopyData(index.Count - 1, dgvMeisai.ColumnCount - 1)
                 For i As Integer = index(0) To index(index.Count - 1)
                     For j As Integer = 0 To dgvMeisai.ColumnCount - 1
                         If dgvMeisai.Columns(j).Visible Then
                             If dgvMeisai.Columns(j).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
                                 If Not CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) Then
-                                    RowCopyDate(i - index(0), j) = "0"
+                                    RowCopyData(i - index(0), j) = "0"
                                 ElseIf CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) Then
-                                    RowCopyDate(i - index(0), j) = "1"
+                                    RowCopyData(i - index(0), j) = "1"
                                 End If
                             Else
-                                RowCopyDate(i - index(0), j) = dgvMeisai.Rows(i).Cells(j).Value
+                                RowCopyData(i - index(0), j) = dgvMeisai.Rows(i).Cells(j).Value
                             End If
                         End If
                     Next
@@ -791,12 +791,12 @@ Partial Public Class G072_SrvTeikyoInput02
             If dgvMeisai.SelectedCells.Count = 1 Then
                 If dgvMeisai.Columns(dgvMeisai.CurrentCell.ColumnIndex).HeaderText = dgvMeisai.Columns("NEXT_DAY").HeaderText Then
                     If Not CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                        ItemCopyDate = "0"
+                        ItemCopyData = "0"
                     ElseIf CBool(dgvMeisai.Rows(dgvMeisai.CurrentCell.RowIndex).Cells("NEXT_DAY").Value) Then
-                        ItemCopyDate = "1"
+                        ItemCopyData = "1"
                     End If
                 Else
-                    ItemCopyDate = dgvMeisai.CurrentCell.Value
+                    ItemCopyData = dgvMeisai.CurrentCell.Value
                 End If
 
                 'コピー元の列（項目貼付は同じ列にのみ可能）
@@ -844,10 +844,10 @@ Partial Public Class G072_SrvTeikyoInput02
             Dim indexRow As Integer = dgvMeisai.CurrentCell.RowIndex
             If CStr(dgvMeisai.Columns.Item(index).HeaderCell.Value) <> "請求サービス" Then
                 If gCopyColNo = index Then
-                    dgvMeisai.Rows(indexRow).Cells(index).Value = If(index = dgvMeisai.Columns("NEXT_DAY").Index, CBool(ItemCopyDate), ItemCopyDate)
+                    dgvMeisai.Rows(indexRow).Cells(index).Value = If(index = dgvMeisai.Columns("NEXT_DAY").Index, CBool(ItemCopyData), ItemCopyData)
                     '算定時間を貼り付けた場合は請求サービスのコンボを作成する
-                    If index = dgvMeisai.Columns("SANTEI_TIME_NUM").Index AndAlso Not String.IsNullOrWhiteSpace(ItemCopyDate) Then
-                        Call SetCmbSeikyuSrv(indexRow, ItemCopyDate)
+                    If index = dgvMeisai.Columns("SANTEI_TIME_NUM").Index AndAlso Not String.IsNullOrWhiteSpace(ItemCopyData) Then
+                        Call SetCmbSeikyuSrv(indexRow, ItemCopyData)
                     End If
                 Else
                     'E013 コピー元と異なる列には貼り付けしない

@@ -83,8 +83,8 @@ Partial Public Class G072_SrvTeikyoInput02
     New PaintHeader.HeaderCell(0, 15, 3, 1, "サービス" & vbCrLf & "提供者名")
     }
 
-    Dim RowCopyDate As Object(,)
-    Dim ItemCopyDate As Object
+    Dim RowCopyData As Object(,)
+    Dim ItemCopyData As Object
 
     '起動確認処理
     Dim Syokaiflg As Boolean = False
