@@ -109,7 +109,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Function
 
     <Fact>
-    Public Sub J1_2_メニューから前月で開く()
+    Public Sub メニューから前月で開く()
         Query("UPDATE TBD001_OFFICE SET SERVICE02 = '1'")
         ui.OnForm(Of G020_Menu)(Sub(m) m.btnG070.PerformClick())
         ui.OnForm(Of G070_SrvTeikyoMenu)(Sub(m) Assert.False(m.btnSrvTeikyoInput02.Enabled))
@@ -135,7 +135,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J3_提供年月と受給者の選択()
+    Public Sub 提供年月と受給者の選択()
         AddRecipient()
         FromMenu()
         Mon("")
@@ -181,7 +181,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J4_明細の入力と合計()
+    Public Sub 明細の入力と合計()
         Start()
         Ed(0, "DAY", "32") : Ed(0, "DAY", "5")
         Ed(0, "SRV_STA_TIME", "1:2:3") : Ed(0, "SRV_STA_TIME", "22") : Ed(0, "SRV_END_TIME", "1")
@@ -203,7 +203,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J5_行と項目の操作()
+    Public Sub 行と項目の操作()
         Start()
         FillRow(0, "5", "1.5")
         FillRow(1, "6", "1")
@@ -238,7 +238,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J6_登録は月の記録を置き換える()
+    Public Sub 登録は月の記録を置き換える()
         AddRecords(lastYM, B, B, B)
         Start()
         FillRow(0, "5", "1.5")
@@ -277,7 +277,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J7_削除とクリアと閉じる()
+    Public Sub 削除とクリアと閉じる()
         AddRecords(lastYM, B, B)
         ui.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.Cancel, DialogResult.OK)
         Start()
@@ -299,7 +299,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J8_集計画面から開いて登録()
+    Public Sub 集計画面から開いて登録()
         AddRecipient()
         AddRecords("202404", "161003|0130|0150|0000", "169999|0100|0100|0000")  ' 2 行目は選べないコード
         Go(Sub(f)
@@ -319,7 +319,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J10_行見出しで選んだ行を行削除する()
+    Public Sub 行見出しで選んだ行を行削除する()
         Start()
         FillRow(0, "5", "1.5")
         FillRow(1, "6", "1")
@@ -334,7 +334,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J11_翌日の行は読み込みと行貼り付けでもチェックを表示し登録で1を書く()
+    Public Sub 翌日の行は読み込みと行貼り付けでもチェックを表示し登録で1を書く()
         AddRecipient()
         AddRecords("202404", "161003|0130|0150|0000")
         Query("UPDATE TBD007_SRVTEIKYO_JISSEKI SET SRV_STR_TIME = '23:30', SRV_END_TIME = '01:00', NEXTDAY_FLG = '1'")
@@ -354,7 +354,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','161111','20','201
     End Sub
 
     <Fact>
-    Public Sub J9_大阪市の外出目的と行き先()
+    Public Sub 大阪市の外出目的と行き先()
         Start("271021", "271007")
         FillRow(0, "5", "1.5")
         Ed(0, "OSAKA_GO_OUT_DISTINATION", "駅｜前") : Ed(0, "OSAKA_GO_OUT_DISTINATION", "市役所")

@@ -111,7 +111,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Function
 
     <Fact>
-    Public Sub J1_メニューから前月で開く()
+    Public Sub メニューから前月で開く()
         FromMenu()
         Go(Sub(f)
                Assert.Equal("テスト事業所", f.lblSrvOfficeName.Text)
@@ -127,7 +127,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J2_提供年月と受給者の選択()
+    Public Sub 提供年月と受給者の選択()
         Seed("272035") : FromMenu()
         Lv(Function(f) f.txtSrvTeikyoYM_M, "")
         Lv(Function(f) f.txtSrvTeikyoYM_M, "13")
@@ -153,7 +153,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J3_明細の入力と決定サービスごとの合計()
+    Public Sub 明細の入力と決定サービスごとの合計()
         Start()
         Ed(0, "DAY", "32") : Ed(0, "DAY", "3")
         Ed(0, "SRV_STA_TIME", "1:2:3") : Ed(0, "SRV_STA_TIME", "22") : Ed(0, "SRV_END_TIME", "2") : Ed(0, "NEXT_DAY", "True")
@@ -174,7 +174,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J4_行と項目の操作とEnterでの移動()
+    Public Sub 行と項目の操作とEnterでの移動()
         Start()
         FillRow(0, "3", "4") : FillRow(1, "4", "1.5")
         Go(Sub(f)
@@ -208,7 +208,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J5_登録と削除とクリアと閉じる()
+    Public Sub 登録と削除とクリアと閉じる()
         AddRecords(ym, "029101|0400|0400|", "029101|0400|0400|")
         ui.Answer(DialogResult.Cancel)
         Start()
@@ -251,7 +251,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J6_集計画面から保存済みの月を開く()
+    Public Sub 集計画面から保存済みの月を開く()
         Seed("272035")
         AddRecords("202404", "029101|0400|0400|", "029999|0130|0150|")  ' 2 行目は選べないコード
         Go(Sub(f)
@@ -270,7 +270,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J7_島本町の加算列()
+    Public Sub 島本町の加算列()
         Start("273011")
         FillRow(0, "3", "4")
         Ed(0, "SYTAVEL_SOGEI", "3") : Ed(0, "SYTAVEL_SOGEI", "2") : Ed(0, "SYTAVEL_SYOKUJI", "a") : Ed(0, "SYTAVEL_IRYOCARE", "1")
@@ -293,7 +293,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J8_行見出しで選んだ行を行削除する()
+    Public Sub 行見出しで選んだ行を行削除する()
         Start()
         FillRow(0, "3", "4")
         FillRow(1, "4", "4")
@@ -308,7 +308,7 @@ INSERT INTO TBD005_JKSY_KEIYAKU VALUES ('{o}','{city}','{No}','021001','20','200
     End Sub
 
     <Fact>
-    Public Sub J9_翌日の行は読み込みと行貼り付けでもチェックを表示し登録で1を書く()
+    Public Sub 翌日の行は読み込みと行貼り付けでもチェックを表示し登録で1を書く()
         Seed("272035")
         AddRecords("202404", "029101|0400|0400|")
         Query("UPDATE TBD007_SRVTEIKYO_JISSEKI SET SRV_STR_TIME = '22:00', SRV_END_TIME = '02:00', NEXTDAY_FLG = '1'")
