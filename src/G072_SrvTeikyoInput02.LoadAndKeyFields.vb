@@ -234,7 +234,7 @@ Partial Public Class G072_SrvTeikyoInput02
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub G071_SrvTeikyoInput02_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub G072_SrvTeikyoInput02_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             If TypeOf Me.Owner Is G080_SrvTeikyoOutput Then
                 ' Reset after showing so the E002 message appears only once per opening.
