@@ -477,7 +477,7 @@ Partial Public Class G072_SrvTeikyoInput02
                             ' Whole days are removed from the hour part for the range check only.
                             ' For example, if the formatted text is "25:30", then 25 - (25 \ 24) *
                             ' 24 = 1, and "1:30" is what IsHhmm checks.
-                            stdJitsuriyoTime1 = stdJitsuriyoTime1 - ((stdJitsuriyoTime1 \ 24) * 24) 'Card#10127の応急修正
+                            stdJitsuriyoTime1 = stdJitsuriyoTime1 - ((stdJitsuriyoTime1 \ 24) * 24)
                             strTmpTimeFormat = Create_TimeFormat(stdJitsuriyoTime1.ToString + ":" + stdJitsuriyoTime2)
                             If IsHhmm(strTmpTimeFormat) = False Then
                                 Call ShowMessage("E005", "実利用時間", "時間形式")
