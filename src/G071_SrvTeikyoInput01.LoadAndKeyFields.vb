@@ -133,7 +133,7 @@ Partial Public Class G071_SrvTeikyoInput01
                                 ' it once the grid is visible.
                                 dgvMeisai.Rows(rowIdx).Cells("SEIKYU_SRV").Value = ""
                                 '表示後にエラーメッセージ出すためカウント
-                                blnSeikyuSrvChkErrCnt += 1
+                                intSeikyuSrvChkErrCnt += 1
                             Else
                                 'サービス内容コンボボックスにコード指定
                                 dgvMeisai.Rows(rowIdx).Cells("SEIKYU_SRV").Value = keiyakuNaiyoArray(0)
@@ -283,9 +283,9 @@ Partial Public Class G071_SrvTeikyoInput01
     Private Sub G071_SrvTeikyoInput01_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             'サービス提供実績入力からの連動、かつ、契約内容とのサービス内容コンボボックスの値が異なる場合、エラーメッセージを出す
-            If TypeOf Owner Is G080_SrvTeikyoOutput AndAlso blnSeikyuSrvChkErrCnt > 0 Then
+            If TypeOf Owner Is G080_SrvTeikyoOutput AndAlso intSeikyuSrvChkErrCnt > 0 Then
                 ShowMessage("E002", "登録されていた請求サービスが受給者情報管理の契約支給量に登録されている内容と異なるため、該当する項目が初期化されています。ご確認のうえ、正しい請求サービス")
-                blnSeikyuSrvChkErrCnt = 0
+                intSeikyuSrvChkErrCnt = 0
             End If
 
         Catch ex As Exception

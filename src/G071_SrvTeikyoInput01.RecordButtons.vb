@@ -197,12 +197,12 @@ Partial Public Class G071_SrvTeikyoInput01
                 Dim StrKetteiSRVCD As String = db.GetDataSetForResource(gAsmName & ".SrvTeikyoInput", "SEL_KetteiSRVCD", {gOfficeNo, pSyokisaiCityNo, "01", StrSRVCD, strSeirekiSrvTeikyoYM}).Tables(0).Rows(0).Item("KETTEI_SRV_CD").ToString
 
                 '翌日初時チェックボックス
-                Dim intNextDay As String = String.Empty
+                Dim strNextDay As String = String.Empty
                 ' The next-day checkbox is stored as "0" or "1".
                 If Not CBool(dgvMeisai.Rows(MeisaiRow).Cells("NEXT_DAY").Value) Then
-                    intNextDay = "0"
+                    strNextDay = "0"
                 ElseIf CBool(dgvMeisai.Rows(MeisaiRow).Cells("NEXT_DAY").Value) Then
-                    intNextDay = "1"
+                    strNextDay = "1"
                 End If
 
                 'おおさか版 外出内容と目的
@@ -241,7 +241,7 @@ Partial Public Class G071_SrvTeikyoInput01
                 ' Parameters are positional and must follow the order of INS_SrvTeikyoJissekiRec.
                 ' The decided service code is stored here; the code the user selected travels only
                 ' inside strTeikyoInfoSITE.
-                db.ExecuteSqlForResource(gAsmName & ".SrvTeikyoInput", "INS_SrvTeikyoJissekiRec", {strSeirekiSrvTeikyoYM, pSyokisaiCityNo, gOfficeNo, txtJksyNo.Text, "01", CStr(dgvMeisai.Rows(MeisaiRow).Cells("SRVMEISAINO").Value), CStr(dgvMeisai.Rows(MeisaiRow).Cells("DAY").Value), StrKetteiSRVCD, CStr(dgvMeisai.Rows(MeisaiRow).Cells("SRV_STA_TIME").Value), CStr(dgvMeisai.Rows(MeisaiRow).Cells("SRV_END_TIME").Value), intNextDay, strTeikyoInfoSITE, "", "", "", "", "", strGO_OUT, strSrvTeikyoName, "1"})
+                db.ExecuteSqlForResource(gAsmName & ".SrvTeikyoInput", "INS_SrvTeikyoJissekiRec", {strSeirekiSrvTeikyoYM, pSyokisaiCityNo, gOfficeNo, txtJksyNo.Text, "01", CStr(dgvMeisai.Rows(MeisaiRow).Cells("SRVMEISAINO").Value), CStr(dgvMeisai.Rows(MeisaiRow).Cells("DAY").Value), StrKetteiSRVCD, CStr(dgvMeisai.Rows(MeisaiRow).Cells("SRV_STA_TIME").Value), CStr(dgvMeisai.Rows(MeisaiRow).Cells("SRV_END_TIME").Value), strNextDay, strTeikyoInfoSITE, "", "", "", "", "", strGO_OUT, strSrvTeikyoName, "1"})
 
             Next
 

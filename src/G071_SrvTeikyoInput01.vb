@@ -72,7 +72,7 @@ Partial Public Class G071_SrvTeikyoInput01
     Dim Syokaiflg As Boolean = False
     Dim Editflg As Boolean = False              'データの更新モードフラグ
 
-    Dim blnSeikyuSrvChkErrCnt As Integer = 0    '**請求サービス項目の未選択チェック、重複チェック
+    Dim intSeikyuSrvChkErrCnt As Integer = 0    '**請求サービス項目の未選択チェック、重複チェック
 
     ' 実行フラグ
     Dim gblnHanteiNextDayFlg As Boolean = False  '**翌日判定の計算処理中

@@ -534,18 +534,18 @@ Partial Public Class G072_SrvTeikyoInput02
             '明細の行数分処理
             For i As Integer = 0 To dgvMeisai.Rows.Count - 1
 
-                ' NextMonth becomes "0" or "1" from NEXT_DAY. An empty cell converts to False,
+                ' NextDay becomes "0" or "1" from NEXT_DAY. An empty cell converts to False,
                 ' while a DBNull value throws.
-                Dim NextMonth As String = String.Empty
+                Dim NextDay As String = String.Empty
                 Dim MainKasan As String = String.Empty
                 Dim SrvTeikyoNameNo As String = String.Empty
 
 
                 '翌月フラグの変換
                 If CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) = False Then
-                    NextMonth = "0"
+                    NextDay = "0"
                 ElseIf CBool(dgvMeisai.Rows(i).Cells("NEXT_DAY").Value) = True Then
-                    NextMonth = "1"
+                    NextDay = "1"
                 End If
 
                 'サービス提供_名称処理
@@ -583,7 +583,7 @@ Partial Public Class G072_SrvTeikyoInput02
                             ' sequence number.
                             ldb.ExecuteSqlForResource(gAsmName & ".SrvTeikyoInput", "INS_SrvTeikyoJissekiRec", New String() _
                                   {SrvTeikyoYM, pSyokisaiCityNo, gOfficeNo, JksyNo, "02", SrvOtherItemNo.ToString, dgvMeisai.Rows(i).Cells("DAY").Value, KetteiFruiCd _
-                                 , dgvMeisai.Rows(i).Cells("SRV_STA_TIME").Value, dgvMeisai.Rows(i).Cells("SRV_END_TIME").Value, NextMonth, MainKasan _
+                                 , dgvMeisai.Rows(i).Cells("SRV_STA_TIME").Value, dgvMeisai.Rows(i).Cells("SRV_END_TIME").Value, NextDay, MainKasan _
                                  , dgvMeisai.Rows(i).Cells("SRVMEISAINO").Value, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty _
                                  , SrvTeikyoNameNo, "1"})
                             ' Numbering starts at the detail row count plus one and runs across

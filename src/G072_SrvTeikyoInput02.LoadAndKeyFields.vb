@@ -102,7 +102,7 @@ Partial Public Class G072_SrvTeikyoInput02
                             dgvMeisai.Rows(rowIdx).Cells("SEIKYU_SRV").Value = ""
                             ' The count is only reported in the Shown handler, so the message
                             ' appears once, over the visible form, after all rows are checked.
-                            Me.blnSeikyuSrvChkErrCnt += 1
+                            Me.intSeikyuSrvChkErrCnt += 1
                         Else
                             dgvMeisai.Rows(rowIdx).Cells("SEIKYU_SRV").Value = sp(0)
                         End If
@@ -238,9 +238,9 @@ Partial Public Class G072_SrvTeikyoInput02
         Try
             If TypeOf Me.Owner Is G080_SrvTeikyoOutput Then
                 ' Reset after showing so the E002 message appears only once per opening.
-                If Me.blnSeikyuSrvChkErrCnt > 0 Then
+                If Me.intSeikyuSrvChkErrCnt > 0 Then
                     ShowMessage("E002", "登録されていた請求サービスが受給者情報管理の契約支給量に登録されている内容と異なるため、該当する項目が初期化されています。ご確認のうえ、正しい請求サービス")
-                    Me.blnSeikyuSrvChkErrCnt = 0
+                    Me.intSeikyuSrvChkErrCnt = 0
                 End If
             End If
 

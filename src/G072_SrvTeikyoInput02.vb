@@ -93,7 +93,7 @@ Partial Public Class G072_SrvTeikyoInput02
     Dim Editflg As Boolean = False
 
     '請求単位数取得フラグ
-    Dim blnSeikyuSrvChkErrCnt As Integer = 0
+    Dim intSeikyuSrvChkErrCnt As Integer = 0
 
     Dim gblnHanteiNextDayFlg As Boolean = False
 
