@@ -1986,7 +1986,7 @@ Public Class G080_SrvTeikyoOutput
 
 
                 End If
-                Dim TmpRiyouST As TimeSpan = New TimeSpan(0, 0, 0)
+                Dim TmpRiyouST As TimeSpan = TimeSpan.Zero
                 If bikoTmp.Length >= 4 Then
                     TmpRiyouST = New TimeSpan(Integer.Parse(riyouST), Integer.Parse(riyouED), 0)
                 End If
