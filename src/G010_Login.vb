@@ -114,11 +114,11 @@ Public Class G010_Login
                             & "エラー内容：" & ex.ToString & vbCrLf)
                 .Close()
             End With
+            '再表示する
+            Call Me.Show()
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
-            '再表示する
-            Call Me.Show()
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here
             ' even if an error occurred.
             If Not IsNothing(g030OfficeForm) Then
@@ -214,11 +214,11 @@ Public Class G010_Login
                             & "エラー内容：" & ex.ToString & vbCrLf)
                 .Close()
             End With
+            '再表示する
+            Call Me.Show()
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
-            '再表示する
-            Call Me.Show()
             ' Closes the connection if an error or an early exit left it open. After a successful
             ' check it is already closed before the menu opens.
             If Not IsNothing(tAccdb) Then
@@ -474,11 +474,11 @@ Public Class G010_Login
                             & "エラー内容：" & ex.ToString & vbCrLf)
                 .Close()
             End With
+            '再表示する
+            Call Me.Show()
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
-            '再表示する
-            Call Me.Show()
             If Not IsNothing(tG910_BackupForm) Then
                 tG910_BackupForm.Dispose()
                 tG910_BackupForm = Nothing
@@ -518,11 +518,11 @@ Public Class G010_Login
                             & "エラー内容：" & ex.ToString & vbCrLf)
                 .Close()
             End With
+            '再表示する
+            Call Me.Show()
             'エラーメッセージ
             Call ShowMessage("E900", Nothing)
         Finally
-            '再表示する
-            Call Me.Show()
             If Not IsNothing(tG920_RestoreForm) Then
                 tG920_RestoreForm.Dispose()
                 tG920_RestoreForm = Nothing
