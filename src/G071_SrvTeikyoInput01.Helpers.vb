@@ -123,6 +123,7 @@ Partial Public Class G071_SrvTeikyoInput01
                         dgvTotal.Columns.Add(addTotalColumn)
                     End If
                 Next
+                HC_G070_dgvMeisai = MeisaiHeaderCellOther                               'ヘッダー情報を書き込み
             End If
 
         Catch ex As Exception

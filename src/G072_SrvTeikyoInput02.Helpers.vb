@@ -142,6 +142,8 @@ Partial Public Class G072_SrvTeikyoInput02
                         dgvTotal.Columns.Add(txt)
                     End If
                 Next
+                'Header情報を書き込み
+                PaintHeader.HC_G070_dgvMeisai = sHeaderRaw
             End If
         Catch ex As Exception
             Throw ex
